@@ -1,0 +1,382 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class liveTestResultByDate
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim DataGridViewCellStyle21 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle22 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle23 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle24 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle25 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle26 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle27 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle28 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle29 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle30 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle31 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle32 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle33 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(liveTestResultByDate))
+        Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
+        Me.websiteLinkLabel = New LorbeVia.WebsiteLinkLabel()
+        Me.applicationName = New System.Windows.Forms.Label()
+        Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.sn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.userId = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.fullNameAndCity = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.timeTaken = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.correctWord = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.incorrectWord = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.skippedWord = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.netSpeed = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.grossSpeed = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.accuracy = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.marks = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Label42 = New System.Windows.Forms.Label()
+        Me.TableLayoutPanel1.SuspendLayout()
+        Me.TableLayoutPanel2.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'TableLayoutPanel1
+        '
+        Me.TableLayoutPanel1.ColumnCount = 1
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel1.Controls.Add(Me.websiteLinkLabel, 0, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.applicationName, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.TableLayoutPanel2, 0, 1)
+        Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 0)
+        Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
+        Me.TableLayoutPanel1.RowCount = 3
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 15.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 80.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 5.0!))
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(800, 450)
+        Me.TableLayoutPanel1.TabIndex = 7
+        '
+        'websiteLinkLabel
+        '
+        Me.websiteLinkLabel.AutoSize = True
+        Me.websiteLinkLabel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.websiteLinkLabel.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.websiteLinkLabel.ForeColor = System.Drawing.Color.LightSeaGreen
+        Me.websiteLinkLabel.Location = New System.Drawing.Point(3, 427)
+        Me.websiteLinkLabel.Name = "websiteLinkLabel"
+        Me.websiteLinkLabel.Size = New System.Drawing.Size(794, 23)
+        Me.websiteLinkLabel.TabIndex = 2
+        Me.websiteLinkLabel.Text = "www.keyboardpractice.example"
+        Me.websiteLinkLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'applicationName
+        '
+        Me.applicationName.AutoSize = True
+        Me.applicationName.BackColor = System.Drawing.Color.LightSeaGreen
+        Me.applicationName.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.applicationName.Font = New System.Drawing.Font("Calibri", 48.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.applicationName.ForeColor = System.Drawing.Color.White
+        Me.applicationName.Location = New System.Drawing.Point(3, 0)
+        Me.applicationName.Name = "applicationName"
+        Me.applicationName.Size = New System.Drawing.Size(794, 67)
+        Me.applicationName.TabIndex = 1
+        Me.applicationName.Text = "Label1"
+        Me.applicationName.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'TableLayoutPanel2
+        '
+        Me.TableLayoutPanel2.ColumnCount = 1
+        Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel2.Controls.Add(Me.Label42, 0, 1)
+        Me.TableLayoutPanel2.Controls.Add(Me.GroupBox1, 0, 0)
+        Me.TableLayoutPanel2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TableLayoutPanel2.Location = New System.Drawing.Point(3, 70)
+        Me.TableLayoutPanel2.Name = "TableLayoutPanel2"
+        Me.TableLayoutPanel2.RowCount = 2
+        Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 30.0!))
+        Me.TableLayoutPanel2.Size = New System.Drawing.Size(794, 354)
+        Me.TableLayoutPanel2.TabIndex = 3
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.TextBox1)
+        Me.GroupBox1.Controls.Add(Me.Label1)
+        Me.GroupBox1.Controls.Add(Me.DataGridView1)
+        Me.GroupBox1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupBox1.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox1.Location = New System.Drawing.Point(50, 10)
+        Me.GroupBox1.Margin = New System.Windows.Forms.Padding(50, 10, 50, 10)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(694, 304)
+        Me.GroupBox1.TabIndex = 4
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "Live Tests Result"
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(183, 31)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(232, 27)
+        Me.TextBox1.TabIndex = 5
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(44, 34)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(133, 19)
+        Me.Label1.TabIndex = 1
+        Me.Label1.Text = "Search your name :"
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.AllowUserToDeleteRows = False
+        Me.DataGridView1.AllowUserToResizeColumns = False
+        Me.DataGridView1.AllowUserToResizeRows = False
+        DataGridViewCellStyle21.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.DataGridView1.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle21
+        Me.DataGridView1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        DataGridViewCellStyle22.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle22.BackColor = System.Drawing.SystemColors.ControlDark
+        DataGridViewCellStyle22.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle22.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle22.SelectionBackColor = System.Drawing.Color.Transparent
+        DataGridViewCellStyle22.SelectionForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle22.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.DataGridView1.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle22
+        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.sn, Me.userId, Me.fullNameAndCity, Me.timeTaken, Me.correctWord, Me.incorrectWord, Me.skippedWord, Me.netSpeed, Me.grossSpeed, Me.accuracy, Me.marks})
+        Me.DataGridView1.Location = New System.Drawing.Point(0, 63)
+        Me.DataGridView1.Margin = New System.Windows.Forms.Padding(10)
+        Me.DataGridView1.MultiSelect = False
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.RowHeadersVisible = False
+        Me.DataGridView1.Size = New System.Drawing.Size(688, 400)
+        Me.DataGridView1.TabIndex = 0
+        '
+        'sn
+        '
+        DataGridViewCellStyle23.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle23.BackColor = System.Drawing.Color.White
+        DataGridViewCellStyle23.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle23.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle23.SelectionBackColor = System.Drawing.Color.Transparent
+        DataGridViewCellStyle23.SelectionForeColor = System.Drawing.Color.Transparent
+        Me.sn.DefaultCellStyle = DataGridViewCellStyle23
+        Me.sn.Frozen = True
+        Me.sn.HeaderText = "S.No."
+        Me.sn.Name = "sn"
+        Me.sn.ReadOnly = True
+        Me.sn.Width = 50
+        '
+        'userId
+        '
+        DataGridViewCellStyle24.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle24.BackColor = System.Drawing.Color.White
+        DataGridViewCellStyle24.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle24.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle24.SelectionBackColor = System.Drawing.Color.Transparent
+        DataGridViewCellStyle24.SelectionForeColor = System.Drawing.Color.Transparent
+        Me.userId.DefaultCellStyle = DataGridViewCellStyle24
+        Me.userId.HeaderText = "User ID"
+        Me.userId.Name = "userId"
+        Me.userId.ReadOnly = True
+        '
+        'fullNameAndCity
+        '
+        DataGridViewCellStyle25.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle25.BackColor = System.Drawing.Color.White
+        DataGridViewCellStyle25.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle25.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle25.SelectionBackColor = System.Drawing.Color.Transparent
+        DataGridViewCellStyle25.SelectionForeColor = System.Drawing.Color.Transparent
+        Me.fullNameAndCity.DefaultCellStyle = DataGridViewCellStyle25
+        Me.fullNameAndCity.HeaderText = "Full Name and city"
+        Me.fullNameAndCity.Name = "fullNameAndCity"
+        Me.fullNameAndCity.ReadOnly = True
+        '
+        'timeTaken
+        '
+        DataGridViewCellStyle26.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle26.BackColor = System.Drawing.Color.White
+        DataGridViewCellStyle26.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle26.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle26.SelectionBackColor = System.Drawing.Color.Transparent
+        DataGridViewCellStyle26.SelectionForeColor = System.Drawing.Color.Transparent
+        Me.timeTaken.DefaultCellStyle = DataGridViewCellStyle26
+        Me.timeTaken.HeaderText = "Time Taken"
+        Me.timeTaken.Name = "timeTaken"
+        Me.timeTaken.ReadOnly = True
+        '
+        'correctWord
+        '
+        DataGridViewCellStyle27.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle27.BackColor = System.Drawing.Color.White
+        DataGridViewCellStyle27.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle27.ForeColor = System.Drawing.Color.Green
+        DataGridViewCellStyle27.SelectionBackColor = System.Drawing.Color.Transparent
+        DataGridViewCellStyle27.SelectionForeColor = System.Drawing.Color.Transparent
+        Me.correctWord.DefaultCellStyle = DataGridViewCellStyle27
+        Me.correctWord.HeaderText = "Correct Word"
+        Me.correctWord.Name = "correctWord"
+        Me.correctWord.ReadOnly = True
+        '
+        'incorrectWord
+        '
+        DataGridViewCellStyle28.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle28.BackColor = System.Drawing.Color.White
+        DataGridViewCellStyle28.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle28.ForeColor = System.Drawing.Color.Red
+        DataGridViewCellStyle28.SelectionBackColor = System.Drawing.Color.Transparent
+        DataGridViewCellStyle28.SelectionForeColor = System.Drawing.Color.Transparent
+        Me.incorrectWord.DefaultCellStyle = DataGridViewCellStyle28
+        Me.incorrectWord.HeaderText = "Incorrect Word"
+        Me.incorrectWord.Name = "incorrectWord"
+        Me.incorrectWord.ReadOnly = True
+        '
+        'skippedWord
+        '
+        DataGridViewCellStyle29.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle29.BackColor = System.Drawing.Color.White
+        DataGridViewCellStyle29.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle29.ForeColor = System.Drawing.Color.Red
+        DataGridViewCellStyle29.SelectionBackColor = System.Drawing.Color.Transparent
+        DataGridViewCellStyle29.SelectionForeColor = System.Drawing.Color.Transparent
+        Me.skippedWord.DefaultCellStyle = DataGridViewCellStyle29
+        Me.skippedWord.HeaderText = "Skipped Word"
+        Me.skippedWord.Name = "skippedWord"
+        Me.skippedWord.ReadOnly = True
+        '
+        'netSpeed
+        '
+        DataGridViewCellStyle30.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle30.BackColor = System.Drawing.Color.White
+        DataGridViewCellStyle30.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle30.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle30.SelectionBackColor = System.Drawing.Color.Transparent
+        DataGridViewCellStyle30.SelectionForeColor = System.Drawing.Color.Transparent
+        Me.netSpeed.DefaultCellStyle = DataGridViewCellStyle30
+        Me.netSpeed.HeaderText = "Net Speed"
+        Me.netSpeed.Name = "netSpeed"
+        Me.netSpeed.ReadOnly = True
+        '
+        'grossSpeed
+        '
+        DataGridViewCellStyle31.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle31.BackColor = System.Drawing.Color.White
+        DataGridViewCellStyle31.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle31.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle31.SelectionBackColor = System.Drawing.Color.Transparent
+        DataGridViewCellStyle31.SelectionForeColor = System.Drawing.Color.Transparent
+        Me.grossSpeed.DefaultCellStyle = DataGridViewCellStyle31
+        Me.grossSpeed.HeaderText = "Gross Speed"
+        Me.grossSpeed.Name = "grossSpeed"
+        Me.grossSpeed.ReadOnly = True
+        '
+        'accuracy
+        '
+        DataGridViewCellStyle32.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle32.BackColor = System.Drawing.Color.White
+        DataGridViewCellStyle32.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle32.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle32.SelectionBackColor = System.Drawing.Color.Transparent
+        DataGridViewCellStyle32.SelectionForeColor = System.Drawing.Color.Transparent
+        Me.accuracy.DefaultCellStyle = DataGridViewCellStyle32
+        Me.accuracy.HeaderText = "Accuracy"
+        Me.accuracy.Name = "accuracy"
+        Me.accuracy.ReadOnly = True
+        '
+        'marks
+        '
+        DataGridViewCellStyle33.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle33.BackColor = System.Drawing.Color.White
+        DataGridViewCellStyle33.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle33.ForeColor = System.Drawing.Color.Black
+        DataGridViewCellStyle33.SelectionBackColor = System.Drawing.Color.Transparent
+        DataGridViewCellStyle33.SelectionForeColor = System.Drawing.Color.Transparent
+        Me.marks.DefaultCellStyle = DataGridViewCellStyle33
+        Me.marks.HeaderText = "Marks = (Net speed X 30) / 100 - (incorrect word / 2) - (skipped word / 2)"
+        Me.marks.Name = "marks"
+        Me.marks.ReadOnly = True
+        '
+        'Label42
+        '
+        Me.Label42.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Label42.AutoSize = True
+        Me.Label42.Font = New System.Drawing.Font("Calibri", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label42.Location = New System.Drawing.Point(10, 326)
+        Me.Label42.Margin = New System.Windows.Forms.Padding(0)
+        Me.Label42.Name = "Label42"
+        Me.Label42.Size = New System.Drawing.Size(774, 26)
+        Me.Label42.TabIndex = 34
+        Me.Label42.Text = resources.GetString("Label42.Text")
+        Me.Label42.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'liveTestResultByDate
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(800, 450)
+        Me.Controls.Add(Me.TableLayoutPanel1)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "liveTestResultByDate"
+        Me.Text = "liveTestResultByDate"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.TableLayoutPanel1.ResumeLayout(False)
+        Me.TableLayoutPanel1.PerformLayout()
+        Me.TableLayoutPanel2.ResumeLayout(False)
+        Me.TableLayoutPanel2.PerformLayout()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents websiteLinkLabel As WebsiteLinkLabel
+    Friend WithEvents applicationName As Label
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents sn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents userId As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents fullNameAndCity As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents timeTaken As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents correctWord As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents incorrectWord As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents skippedWord As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents netSpeed As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents grossSpeed As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents accuracy As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents marks As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+End Class

@@ -326,6 +326,49 @@ Partial Public Class EnglishKeyboardLayout
         showHideKeyboard()
     End Sub
 
+    Private Sub showHideKeyboard()
+        Dim style As TableLayoutRowStyleCollection = Me.TableLayoutPanel2.RowStyles
+        Dim index As Integer = 0
+        ' Rows of TableLayoutPanel2 are matched by position: 0 top bar, 1 paraContent, 2
+        ' userContent, 3 keyboard, 4 infoLbl. Shown, the percent rows are 30+15+55=100; hidden,
+        ' they are 50+50+0=100 and the keyboard and information rows collapse to zero.
+        For Each t As RowStyle In style
+            If index = 0 Then
+                t.SizeType = SizeType.Absolute
+                t.Height = 30.0F
+            ElseIf index = 1 Then
+                t.SizeType = SizeType.Percent
+                If showKeyboard.Checked = True Then
+                    t.Height = 30.0F
+                Else
+                    t.Height = 50.0F
+                End If
+            ElseIf index = 2 Then
+                t.SizeType = SizeType.Percent
+                If showKeyboard.Checked = True Then
+                    t.Height = 15.0F
+                Else
+                    t.Height = 50.0F
+                End If
+            ElseIf index = 3 Then
+                t.SizeType = SizeType.Percent
+                If showKeyboard.Checked = True Then
+                    t.Height = 55.0F
+                Else
+                    t.Height = 0.0F
+                End If
+            ElseIf index = 4 Then
+                t.SizeType = SizeType.Absolute
+                If showKeyboard.Checked = True Then
+                    t.Height = 27.0F
+                Else
+                    t.Height = 0.0F
+                End If
+            End If
+            index = index + 1
+        Next
+    End Sub
+
     Private Sub lessonCB_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lessonCB.SelectedIndexChanged
 
         ' This flag is set just before the selection is reset below, so the re-raised event exits
@@ -374,7 +417,7 @@ Partial Public Class EnglishKeyboardLayout
                     Try
                         ' If decryption throws, the line is used as plain text, so plain lesson
                         ' files load as well.
-                        paraContent.Text = passwordDecrypt("", inputString, "key")
+                        paraContent.Text = EncryptionDecrytion.passwordDecrypt("", inputString, "key")
                     Catch ex As Exception
                         paraContent.Text = inputString
                     End Try

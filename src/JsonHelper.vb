@@ -52,7 +52,8 @@ Public NotInheritable Class JsonHelper
 
     ''' <summary>
     ''' Gives Nothing for reference types and the default value for value types on empty or failed
-    ''' input. The top-level JSON must be an object.
+    ''' input. The top-level JSON must be an object, except for a List (read from an array) and a
+    ''' Dictionary keyed by String (read from an object whose values take the dictionary's type).
     ''' </summary>
     Public Shared Function FromJson(Of T)(json As String) As T
         If String.IsNullOrEmpty(json) Then
@@ -60,6 +61,10 @@ Public NotInheritable Class JsonHelper
         End If
 
         Try
+            If GetType(T).IsGenericType AndAlso (GetType(T).GetGenericTypeDefinition() Is GetType(List(Of )) OrElse
+                                                 GetType(T).GetGenericTypeDefinition() Is GetType(Dictionary(Of ,))) Then
+                Return DirectCast(ConvertValue(New JsonDeserializer(json).DeserializeValue(), GetType(T)), T)
+            End If
             Dim dict As Dictionary(Of String, Object) = FromJson(json)
             Return ConvertToObject(Of T)(dict)
         Catch ex As Exception
@@ -588,6 +593,20 @@ Public NotInheritable Class JsonHelper
             Return genericList
         End If
 
+        ' Handle generic dictionaries keyed by String
+        If targetType.IsGenericType AndAlso
+           targetType.GetGenericTypeDefinition() Is GetType(Dictionary(Of ,)) Then
+            Dim source As Dictionary(Of String, Object) = CType(value, Dictionary(Of String, Object))
+            Dim valueType As Type = targetType.GetGenericArguments()(1)
+            Dim genericDict As IDictionary = CType(Activator.CreateInstance(targetType), IDictionary)
+
+            For Each pair In source
+                genericDict.Add(pair.Key, ConvertValue(pair.Value, valueType))
+            Next
+
+            Return genericDict
+        End If
+
         ' Handle complex objects
         If TypeOf value Is Dictionary(Of String, Object) Then
             Dim dict As Dictionary(Of String, Object) = CType(value, Dictionary(Of String, Object))
@@ -639,6 +658,14 @@ Public NotInheritable Class JsonHelper
             End If
 
             Return New Dictionary(Of String, Object)()
+        End Function
+
+        ''' <summary>
+        ''' The first complete value of any kind: a Dictionary, an ArrayList, a String, a number, a
+        ''' Boolean or Nothing.
+        ''' </summary>
+        Public Function DeserializeValue() As Object
+            Return Parse()
         End Function
 
         Private Function Parse() As Object

@@ -304,7 +304,7 @@ Partial Public Class KrutidevKeyboardLayout
         Dim fileContent As String
         Try
             If My.Computer.FileSystem.FileExists(folderNameWhereToRead & "\" & lessonCB.SelectedItem & ".txt") Then
-                Dim sr As New IO.StreamReader(folderNameWhereToRead & "\" & lessonCB.SelectedItem & ".txt")
+                Dim sr As New IO.StreamReader(CStr(folderNameWhereToRead & "\" & lessonCB.SelectedItem & ".txt"))
                 ' Only the first line is read, so a lesson paragraph must sit on a single line.
                 fileContent = sr.ReadLine()
                 sr.Close()

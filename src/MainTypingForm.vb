@@ -1198,18 +1198,7 @@ Public Class mainTypingForm
             End If
 
             Dim outputPath As String = pdfSaveDialog.FileName
-            Dim pdfWriter As New SimplePdfWriter()
-            pdfWriter.SetShowCumulativeWordCount(True)
-            pdfWriter.SetFont("Nirmala UI", 14)
-            pdfWriter.SetWatermark("www.ixraliatyping.com", 14)
-            pdfWriter.SetMargins(50, 50, 50, 55)
-            pdfWriter.SetLineSpacing(1.15)
-            pdfWriter.SetDisclaimer(
-                "This PDF was generated using the Ixralia Typing Application from content supplied or selected by the user. " &
-                "The user is solely responsible for reviewing and verifying the accuracy, completeness, spelling, and suitability " &
-                "of the content before relying on, distributing, or publishing this document. " &
-                "Ixralia Typing Application and www.ixraliatyping.com make no representation or warranty regarding the content " &
-                "and disclaim responsibility for errors or omissions in material.")
+            Dim pdfWriter As SimplePdfWriter = newParagraphPdfWriter()
 
             Dim sourceParagraphContent As String = paragraphContent
             pdfWriter.AddParagraph(defaultFileName, sourceParagraphContent)
@@ -1222,6 +1211,25 @@ Public Class mainTypingForm
                     "PDF Error", MessageBoxButtons.OK, MessageBoxIcon.[Error])
         End Try
     End Sub
+
+    ''' <summary>
+    ''' A PDF writer set up as every paragraph PDF is written (createPdf and CreateMultiplePdf).
+    ''' </summary>
+    Public Shared Function newParagraphPdfWriter() As SimplePdfWriter
+        Dim pdfWriter As New SimplePdfWriter()
+            pdfWriter.SetShowCumulativeWordCount(True)
+            pdfWriter.SetFont("Nirmala UI", 14)
+            pdfWriter.SetWatermark("www.ixraliatyping.com", 14)
+            pdfWriter.SetMargins(50, 50, 50, 55)
+            pdfWriter.SetLineSpacing(1.15)
+            pdfWriter.SetDisclaimer(
+                "This PDF was generated using the Ixralia Typing Application from content supplied or selected by the user. " &
+                "The user is solely responsible for reviewing and verifying the accuracy, completeness, spelling, and suitability " &
+                "of the content before relying on, distributing, or publishing this document. " &
+                "Ixralia Typing Application and www.ixraliatyping.com make no representation or warranty regarding the content " &
+                "and disclaim responsibility for errors or omissions in material.")
+        Return pdfWriter
+    End Function
 
     Private Sub keyboardSound_Click(sender As Object, e As EventArgs) Handles keyboardSound.Click
         Dim keyboardSoundPath As String = Path.Combine(Application.StartupPath, Path.Combine("Other Files", "keyboardSound.mp3"))

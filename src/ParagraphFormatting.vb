@@ -410,7 +410,7 @@ Public Class ParagraphFormatting
     ''' <param name="paragraph"></param>
     ''' <returns></returns>
     Public Function removeSpecialCharacters(ByVal paragraph As String) As String
-        For i = 0 To paragraph.Length - 1
+        For i As Integer = 0 To paragraph.Length - 1
 
             Try
                 If i <= paragraph.Length - 1 Then

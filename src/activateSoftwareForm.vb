@@ -15,7 +15,7 @@ Public Class activateSoftwareForm
     }
     Private Sub activateSoftware_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If My.Resources.application_name = "Job Seeker Adda" Then
-            UtilityMethods.openForm(activationProcessAnother)
+            UtilityMethods.openForm(activationForm)
             Me.Close()
         Else
             Me.Text = appName

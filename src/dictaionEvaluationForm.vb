@@ -22,6 +22,81 @@ Public Class dictaionEvaluationForm
         AddHandler Me.Load, AddressOf dictaionEvaluationForm_Load
     End Sub
 
+    Private Sub dictaionEvaluationForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Me.Text = appName
+        applicationName.Text = appName
+
+        'Set Score Board
+        userName.Text = My.Settings.userName
+        examType.Text = My.Settings.chooseYourExam
+        timeTaken.Text = My.Settings.min & " min " & My.Settings.sec & " sec."
+
+        'Default Font Style
+        givenContent.Font = New Font(My.Settings.fontName, My.Settings.englishFontSize, FontStyle.Regular)
+        userResponse.Font = New Font(My.Settings.fontName, My.Settings.englishFontSize, FontStyle.Regular)
+
+        'Set given content and user response in form
+        givenContent.Text = removeSpacesAndLineBreaks(My.Settings.dictationGivenContent).Trim()
+        userResponse.Text = My.Settings.userDictationContent
+
+        ' Both boxes are rebuilt and coloured by the checker: wrong words red, omitted words on red,
+        ' extra typed words on red.
+        Dim result As DictationComparison.ErrorCountResult = DictationComparison.Text_Checker_DictationChecker.CheckErrors(givenContent, userResponse, New DictationComparison.ErrorTypeBean())
+
+        paraContentArray = givenContent.Text.Split(New Char() {" "c, ControlChars.Cr, ControlChars.Lf, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries)
+        userResponseArray = userResponse.Text.Split(New Char() {" "c, ControlChars.Cr, ControlChars.Lf, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries)
+        givenContentTotalWords = paraContentArray.Length
+        userResponseTotalWords = userResponseArray.Length
+
+        crtWord = result.CheckCorrect
+        incrtWord = result.WrongCount
+
+        ' Omitted words at the end of the given matter were never reached, so they are not typed
+        ' words; the other omitted words were skipped. With nothing typed every word is not typed.
+        Dim notTypedWord As Integer = 0
+        Dim omittedPositions As New List(Of Integer)
+        For Each d In result.Details
+            If d.Type = DictationComparison.DifferenceType.Omitted Then
+                omittedPositions.Add(d.ReferencePosition)
+            End If
+        Next
+        Do While omittedPositions.Contains(givenContentTotalWords - notTypedWord)
+            notTypedWord += 1
+        Loop
+        skippedWord = result.OmittedCount - notTypedWord
+
+        correctWord.Text = crtWord
+        incorrectWord.Text = incrtWord
+        ommitedWordOfTable.Text = skippedWord
+        notTypedWordOfTable.Text = notTypedWord
+
+        ' dictationForm stores min as the whole elapsed minutes (hours included), so hour is not
+        ' added again. Gross speed counts every typed word, net speed only the correct ones.
+        Dim minutes As Double = My.Settings.min + My.Settings.sec / 60
+        grossSpeed.Text = Math.Round(userResponseTotalWords / minutes, 2) & " wpm."
+        netSpeed.Text = Math.Round(crtWord / minutes, 2) & " wpm."
+        accuracy.Text = If(userResponseTotalWords > 0, Math.Round(Math.Round(crtWord / minutes, 2) * 100 / Math.Round(userResponseTotalWords / minutes, 2), 2) & " %", "N/A - No attempt")
+
+        'Set marks table (-0.5 for each incorrect, ommited and not typed word)
+        Dim maxMarks As Integer = 70
+        dictationMaxMarks.Text = maxMarks
+        totalIncorrectWords.Text = incrtWord
+        totalOmmitedWords.Text = skippedWord
+        totalNotTypedWords.Text = notTypedWord
+        dictationIncorrectWords.Text = "- " & (incrtWord * 0.5)
+        dictationOmmitedWords.Text = "- " & (skippedWord * 0.5)
+        dictationNotTypedWords.Text = "- " & (notTypedWord * 0.5)
+        Dim marks As Double = maxMarks - (incrtWord + skippedWord + notTypedWord) * 0.5
+        dictationTotalMarks.Text = If(marks < 0, 0, marks)
+
+        'Set min , sec and hour properties to zero to avoid continous calling of values
+        My.Settings.min = 0
+        My.Settings.sec = 0
+        My.Settings.hour = 0
+
+    End Sub
+
     ''' <summary>
     ''' Line breaks become one space, then runs of 10 down to 2 spaces are each cut to one space,
     ''' longest first. For example, 12 spaces become 1 plus 2 left over, and the 3-space step turns

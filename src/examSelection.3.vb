@@ -348,7 +348,7 @@ Public Class ExamSelectionGroupBean
     ''' The exams array is stored by reference, not copied. Changes to it show in every group entry
     ''' that holds the same array.
     ''' </summary>
-    Public Shared Function createObjectByWithKeywordWithoutOptionalValues(ByVal eLanguage As String, ByVal eDuration As Integer, ByVal exam As ExamSelectionBean()) As ExamSelectionGroupBean
+    Public Shared Function createObjectByWithKeywordWithoutOptionalValues(ByVal eLanguage As String, ByVal eDuration As Integer, ByVal ParamArray exam As ExamSelectionBean()) As ExamSelectionGroupBean
         Dim examSelection As ExamSelectionGroupBean =
             New ExamSelectionGroupBean() With {
                 .language = eLanguage,

@@ -229,9 +229,9 @@ Public Class typingOption
                 My.Settings.paraName = "Para-01"
             Else : My.Settings.paraName = selectedParagraph
             End If
-            ' RRB NTPC and SSC open a separate typing form.
+            ' RRB NTPC and SSC open the same typing form as the other exams.
             If My.Settings.chooseYourExam = "RRB NTPC" Or My.Settings.chooseYourExam = "SSC" Then
-                UtilityMethods.openForm(rrbNtpcTypingForm)
+                UtilityMethods.openForm(typingForm)
             Else
                 UtilityMethods.openForm(typingForm)
             End If

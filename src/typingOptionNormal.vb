@@ -211,9 +211,9 @@ Public Class typingOptionNormal
                 My.Settings.paraName = selectedParagraph
             End If
 
-            ' The exam setting decides which typing form runs the test.
+            ' Every exam, RRB NTPC included, runs the test in typingForm.
             If My.Settings.chooseYourExam = "RRB NTPC" Then
-                UtilityMethods.openForm(rrbNtpcTypingForm)
+                UtilityMethods.openForm(typingForm)
             Else
                 UtilityMethods.openForm(typingForm)
             End If

@@ -37,6 +37,7 @@ Partial Public Class EnglishKeyboardLayout
         Dim englishPracticeDirectoryLength As Integer = englishPracticeDirectory.Length + 1
 
         Dim englishLessonFiles() As String = Directory.GetFiles(englishPracticeDirectory)
+        Array.Sort(englishLessonFiles)
 
         Dim count As Integer = 0
 
@@ -389,11 +390,11 @@ Partial Public Class EnglishKeyboardLayout
             End If
         Else
             Try
-                If My.Computer.FileSystem.FileExists("English Practice\" & lessonCB.SelectedItem & ".txt") Then
+                If My.Computer.FileSystem.FileExists("English Practice/" & lessonCB.SelectedItem & ".txt") Then
 
 
                     Dim myKeyFile As System.IO.StreamReader
-                    myKeyFile = New System.IO.StreamReader("English Practice\" & CStr(lessonCB.SelectedItem) & ".txt")
+                    myKeyFile = New System.IO.StreamReader("English Practice/" & CStr(lessonCB.SelectedItem) & ".txt")
 
                     ' Only the first line is read, so a lesson's text must be on one line.
                     Dim inputString As String = myKeyFile.ReadLine()

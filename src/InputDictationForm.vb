@@ -47,7 +47,7 @@ Public Class InputDictationForm
 
     Private Sub input_Click(sender As Object, e As EventArgs) Handles input.Click
         fileName = dictationName.Text.Trim() + ".mp3"
-        destinationPath = directoryPath + "\Dictation\" & dictationSpeedCB.SelectedItem & "\" & fileName
+        destinationPath = directoryPath + "/Dictation/" & dictationSpeedCB.SelectedItem & "/" & fileName
         dictationParagraph = content.Text.Trim()
 
         If dictationName.Text.Trim() = "" Then
@@ -72,13 +72,13 @@ Public Class InputDictationForm
 
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
-        If Not My.Computer.FileSystem.DirectoryExists(directoryPath + "\Dictation\" & dictationSpeedCB.SelectedItem) Then
-            My.Computer.FileSystem.CreateDirectory(directoryPath + "\Dictation\" & dictationSpeedCB.SelectedItem)
+        If Not My.Computer.FileSystem.DirectoryExists(directoryPath + "/Dictation/" & dictationSpeedCB.SelectedItem) Then
+            My.Computer.FileSystem.CreateDirectory(directoryPath + "/Dictation/" & dictationSpeedCB.SelectedItem)
 
         End If
 
-        If Not My.Computer.FileSystem.DirectoryExists(directoryPath + "\Dictation\" & dictationSpeedCB.SelectedItem & "\matter") Then
-            My.Computer.FileSystem.CreateDirectory(directoryPath + "\Dictation\" & dictationSpeedCB.SelectedItem & "\matter")
+        If Not My.Computer.FileSystem.DirectoryExists(directoryPath + "/Dictation/" & dictationSpeedCB.SelectedItem & "/matter") Then
+            My.Computer.FileSystem.CreateDirectory(directoryPath + "/Dictation/" & dictationSpeedCB.SelectedItem & "/matter")
 
         End If
 
@@ -91,7 +91,7 @@ Public Class InputDictationForm
             dictationData = dictationParagraph
         End Try
 
-        File.WriteAllText(directoryPath & "\Dictation\" & dictationSpeedCB.SelectedItem & "\matter\" & dictationName.Text & ".txt", dictationData)
+        File.WriteAllText(directoryPath & "/Dictation/" & dictationSpeedCB.SelectedItem & "/matter/" & dictationName.Text & ".txt", dictationData)
 
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
         MessageBox.Show("Dictation Inputted Successfully.")

@@ -28,6 +28,7 @@ Partial Public Class KrutidevKeyboardLayout
         ' and the file name.
         lenghtOfFolderName = folderNameWhereToRead.Length() + 1
         Dim fileNames As String() = IO.Directory.GetFiles(folderNameWhereToRead)
+        Array.Sort(fileNames)
         Dim i As Integer = 0
         Dim lessonName As String
         lessonCB.Items.Clear()
@@ -303,8 +304,8 @@ Partial Public Class KrutidevKeyboardLayout
         End If
         Dim fileContent As String
         Try
-            If My.Computer.FileSystem.FileExists(folderNameWhereToRead & "\" & lessonCB.SelectedItem & ".txt") Then
-                Dim sr As New IO.StreamReader(CStr(folderNameWhereToRead & "\" & lessonCB.SelectedItem & ".txt"))
+            If My.Computer.FileSystem.FileExists(folderNameWhereToRead & "/" & lessonCB.SelectedItem & ".txt") Then
+                Dim sr As New IO.StreamReader(CStr(folderNameWhereToRead & "/" & lessonCB.SelectedItem & ".txt"))
                 ' Only the first line is read, so a lesson paragraph must sit on a single line.
                 fileContent = sr.ReadLine()
                 sr.Close()

@@ -16,15 +16,15 @@ Public Class LiveDictationResult
             Cursor.Current = Cursors.WaitCursor
             ' A cached file for this test is used first, and when it exists the cloud database is
             ' not queried.
-            If My.Computer.FileSystem.FileExists("Live_Test_Result\" & My.Settings.attemptedLiveTestName & ".txt") Then
-                Dim fileData As String = My.Computer.FileSystem.ReadAllText("Live_Test_Result\" & My.Settings.attemptedLiveTestName & ".txt")
+            If My.Computer.FileSystem.FileExists("Live_Test_Result/" & My.Settings.attemptedLiveTestName & ".txt") Then
+                Dim fileData As String = My.Computer.FileSystem.ReadAllText("Live_Test_Result/" & My.Settings.attemptedLiveTestName & ".txt")
                 data = JsonHelper.FromJson(Of Dictionary(Of String, LiveDictationResultBean))(fileData)
             Else
                 Dim dataJson As String = firebaseHelper.GetDataSync("liveTestResult/" & My.Settings.attemptedLiveTestName)
                 If Not StringHelper.IsNullOrWhiteSpace(dataJson) Then
                     data = JsonHelper.FromJson(Of Dictionary(Of String, LiveDictationResultBean))(dataJson)
                     If data IsNot Nothing Then
-                        System.IO.File.WriteAllText("Live_Test_Result\" & My.Settings.attemptedLiveTestName & ".txt", JsonHelper.ToJson(data, True))
+                        System.IO.File.WriteAllText("Live_Test_Result/" & My.Settings.attemptedLiveTestName & ".txt", JsonHelper.ToJson(data, True))
                     End If
                 End If
             End If

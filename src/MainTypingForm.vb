@@ -260,7 +260,7 @@ Public Class mainTypingForm
                     paragraphContent = chosenParagraph.ReadLine()
                     chosenParagraph.Close()
                     Try
-                        paragraphContent = passwordDecrypt(language & courtMatter & "\" & chooseParagraph & ".txt", paragraphContent, "key")
+                        paragraphContent = passwordDecrypt(language & courtMatter & "/" & chooseParagraph & ".txt", paragraphContent, "key")
                     Catch ex As Exception
 
                     End Try
@@ -271,13 +271,13 @@ Public Class mainTypingForm
                         paragraphContent = chosenParagraph.ReadLine()
                         chosenParagraph.Close()
                         Try
-                            paragraphContent = passwordDecrypt(language & courtMatter & "\" & chooseParagraph & ".txt", paragraphContent, "key")
+                            paragraphContent = passwordDecrypt(language & courtMatter & "/" & chooseParagraph & ".txt", paragraphContent, "key")
                         Catch ex2 As Exception
 
                         End Try
                     Catch ex2 As Exception
                         Try
-                            chosenParagraph = New StreamReader(Path.Combine("User Input Paragraph" & "\" & language, $"{chooseParagraph}.txt"))
+                            chosenParagraph = New StreamReader(Path.Combine("User Input Paragraph" & "/" & language, $"{chooseParagraph}.txt"))
                             paragraphContent = chosenParagraph.ReadLine()
                             chosenParagraph.Close()
                         Catch ex3 As Exception
@@ -516,16 +516,16 @@ Public Class mainTypingForm
         Dim Path As String = "User Input Paragraph"
         Try
             If testLanguage = "Hindi" Or testLanguage = "Hindi Court Matter" Then
-                If My.Computer.FileSystem.DirectoryExists(Path & "\Hindi") Then
-                    Path &= "\Hindi"
+                If My.Computer.FileSystem.DirectoryExists(Path & "/Hindi") Then
+                    Path &= "/Hindi"
                 End If
             ElseIf testLanguage = "English" Or testLanguage = "English Court Matter" Then
-                If My.Computer.FileSystem.DirectoryExists(Path & "\English") Then
-                    Path &= "\English"
+                If My.Computer.FileSystem.DirectoryExists(Path & "/English") Then
+                    Path &= "/English"
                 End If
             Else
-                If My.Computer.FileSystem.DirectoryExists(Path & "\Hindi Krutidev") Then
-                    Path &= "\Hindi Krutidev"
+                If My.Computer.FileSystem.DirectoryExists(Path & "/Hindi Krutidev") Then
+                    Path &= "/Hindi Krutidev"
                 End If
             End If
 
@@ -619,6 +619,7 @@ Public Class mainTypingForm
         Catch ex As Exception
             files = {}
         End Try
+        Array.Sort(files)
 
         While index < files.Length
             If Not files(index).EndsWith(".txt") Then

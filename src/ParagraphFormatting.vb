@@ -68,7 +68,7 @@ Public Class ParagraphFormatting
             suffix = prefix + "-" & k
         End If
 
-        System.IO.File.WriteAllText(writingFolder & "\" & suffix & ".txt", inText, System.Text.Encoding.ASCII)
+        System.IO.File.WriteAllText(writingFolder & "/" & suffix & ".txt", inText, System.Text.Encoding.ASCII)
         Return inText
 
     End Function
@@ -109,7 +109,7 @@ Public Class ParagraphFormatting
         Else
             suffix = "Para-" & k
         End If
-        System.IO.File.WriteAllText(writingFolder & "\" & suffix & ".txt", cryptTxt, System.Text.Encoding.Unicode)
+        System.IO.File.WriteAllText(writingFolder & "/" & suffix & ".txt", cryptTxt, System.Text.Encoding.Unicode)
         Return cryptTxt
 
     End Function
@@ -398,7 +398,7 @@ Public Class ParagraphFormatting
             suffix = "Para-" & fileCount
         End If
 
-        System.IO.File.WriteAllText(writingFolder & "\" & suffix & ".txt", para, System.Text.Encoding.Unicode)
+        System.IO.File.WriteAllText(writingFolder & "/" & suffix & ".txt", para, System.Text.Encoding.Unicode)
         Return ""
 
     End Function

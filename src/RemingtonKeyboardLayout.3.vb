@@ -26,11 +26,12 @@ Partial Public Class RemingtonKeyboardLayout
         mistakesCB.SelectedIndex = 0
 
 
-        Dim dirPath As String = "Hindi Practice\Remington"
+        Dim dirPath As String = "Hindi Practice/Remington"
         ' The extra 1 skips the backslash that GetFiles places between this relative path and each
         ' file name.
         Dim dirPathLength As Integer = dirPath.Length + 1
         Dim paths() As String = IO.Directory.GetFiles(dirPath)
+        Array.Sort(paths)
         Dim count As Integer = 0
 
 

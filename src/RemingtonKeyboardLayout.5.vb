@@ -259,8 +259,8 @@ Partial Public Class RemingtonKeyboardLayout
                 Try
                     ' If the lesson file is missing, the paragraph text is left as it was, but the
                     ' buffers below are still reset.
-                    If My.Computer.FileSystem.FileExists("Hindi Practice\Remington\" & lessonCB.SelectedItem & ".txt") Then
-                        Dim sr As New StreamReader(CStr("Hindi Practice\Remington\" & lessonCB.SelectedItem & ".txt"))
+                    If My.Computer.FileSystem.FileExists("Hindi Practice/Remington/" & lessonCB.SelectedItem & ".txt") Then
+                        Dim sr As New StreamReader(CStr("Hindi Practice/Remington/" & lessonCB.SelectedItem & ".txt"))
                         Dim str As String = sr.ReadLine()
 
                         sr.Close()

@@ -75,7 +75,7 @@ Public Class dictationOption
         If durationCB.SelectedItem = "Audio length" Then
 
             ' A path that points to the audio file.
-            Dim path As Object = Application.StartupPath & "\Dictation\" & dictationSpeedCB.SelectedItem & "\"
+            Dim path As Object = Application.StartupPath & "/Dictation/" & dictationSpeedCB.SelectedItem & "/"
 
             Dim fileName As Object = selectDictationCB.SelectedItem & ".mp3"
 
@@ -94,7 +94,7 @@ Public Class dictationOption
 
             Dim dictationStorePath As String = My.Settings.dictationPath
 
-            Dim mattetFullPath As String = dictationStorePath & "\matter\" & mattetTxtFileName & ".txt"
+            Dim mattetFullPath As String = dictationStorePath & "/matter/" & mattetTxtFileName & ".txt"
             If My.Computer.FileSystem.FileExists(mattetFullPath) Then
                 Dim reader As StreamReader = Nothing
                 Try
@@ -164,17 +164,18 @@ Public Class dictationOption
         duration = durationCB.SelectedItem
 
 
-        Dim noOfCharactersInName As Integer = ("Dictation\" & dictationSpeedCB.SelectedItem).Length + 1
+        Dim noOfCharactersInName As Integer = ("Dictation/" & dictationSpeedCB.SelectedItem).Length + 1
 
         Dim singleFile() As String = {}
 
-        If My.Computer.FileSystem.DirectoryExists("Dictation\" & dictationSpeedCB.SelectedItem) Then
+        If My.Computer.FileSystem.DirectoryExists("Dictation/" & dictationSpeedCB.SelectedItem) Then
 
             ' This folder is relative, so it resolves against the current working directory, while
             ' startTest_Click builds its path from Application.StartupPath; both must reach the
             ' same folder.
-            singleFile = Directory.GetFiles("Dictation\" & dictationSpeedCB.SelectedItem)
+            singleFile = Directory.GetFiles("Dictation/" & dictationSpeedCB.SelectedItem)
         End If
+        Array.Sort(singleFile)
 
         Dim i As Integer = 0
         selectDictationCB.Items.Clear()

@@ -19,9 +19,9 @@ Public Class editParagraph
     paragraphTypeCB.Items.Add("English Court Matter")
     paragraphTypeCB.Items.Add("Hindi Court Matter")
     paragraphTypeCB.Items.Add("Hindi Krutidev")
-    paragraphTypeCB.Items.Add("User Input Paragraph\English")
-    paragraphTypeCB.Items.Add("User Input Paragraph\Hindi")
-    paragraphTypeCB.Items.Add("User Input Paragraph\Hindi Krutidev")
+    paragraphTypeCB.Items.Add("User Input Paragraph/English")
+    paragraphTypeCB.Items.Add("User Input Paragraph/Hindi")
+    paragraphTypeCB.Items.Add("User Input Paragraph/Hindi Krutidev")
     paragraphTypeCB.SelectedIndex = 0
 
     Me.BackColor = Color.WhiteSmoke
@@ -44,20 +44,20 @@ Public Class editParagraph
     Dim folderName As String = language
     Dim fileName As String = selectParagraphCB.SelectedItem
 
-    If paragraphTypeCB.SelectedItem = "English" Or paragraphTypeCB.SelectedItem = "English Court Matter" Or paragraphTypeCB.SelectedItem = "User Input Paragraph\English" Then
+    If paragraphTypeCB.SelectedItem = "English" Or paragraphTypeCB.SelectedItem = "English Court Matter" Or paragraphTypeCB.SelectedItem = "User Input Paragraph/English" Then
       content.Font = New Drawing.Font("Calibri", 16, FontStyle.Regular)
-    ElseIf paragraphTypeCB.SelectedItem = "Hindi Krutidev" Or paragraphTypeCB.SelectedItem = "User Input Paragraph\Hindi Krutidev" Then
+    ElseIf paragraphTypeCB.SelectedItem = "Hindi Krutidev" Or paragraphTypeCB.SelectedItem = "User Input Paragraph/Hindi Krutidev" Then
       content.Font = New Drawing.Font("Kruti Dev 010", 18, FontStyle.Regular)
     Else
       content.Font = New Drawing.Font("Mangal", 14, FontStyle.Regular)
     End If
 
-    If My.Computer.FileSystem.FileExists(folderName & "\" & fileName & ".txt") Then
-      Dim reader As StreamReader = New StreamReader(folderName & "\" & fileName & ".txt")
+    If My.Computer.FileSystem.FileExists(folderName & "/" & fileName & ".txt") Then
+      Dim reader As StreamReader = New StreamReader(folderName & "/" & fileName & ".txt")
 
       Dim outText As String = reader.ReadLine()
       reader.Close()
-      If folderName = "User Input Paragraph\English" Or folderName = "User Input Paragraph\Hindi" Or folderName = "User Input Paragraph\Hindi Krutidev" Then
+      If folderName = "User Input Paragraph/English" Or folderName = "User Input Paragraph/Hindi" Or folderName = "User Input Paragraph/Hindi Krutidev" Then
         content.Text = outText
       Else
         Try
@@ -87,8 +87,8 @@ Public Class editParagraph
     Dim msgResult As DialogResult
     msgResult = MessageBox.Show("Do you really want to delete the file.", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
     If msgResult = Windows.Forms.DialogResult.Yes Then
-      If My.Computer.FileSystem.FileExists(language & "\" & selectParagraphCB.SelectedItem & ".txt") Then
-        My.Computer.FileSystem.DeleteFile(language & "\" & selectParagraphCB.SelectedItem & ".txt")
+      If My.Computer.FileSystem.FileExists(language & "/" & selectParagraphCB.SelectedItem & ".txt") Then
+        My.Computer.FileSystem.DeleteFile(language & "/" & selectParagraphCB.SelectedItem & ".txt")
         MessageBox.Show("File successfully deleted.")
       Else
         MessageBox.Show("File not present.")
@@ -130,6 +130,7 @@ Public Class editParagraph
     Catch ex As Exception
       ReDim dirs(-1)
     End Try
+    Array.Sort(dirs)
     Dim i As Integer = 0
 
     selectParagraphCB.Items.Clear()
@@ -167,49 +168,49 @@ Public Class editParagraph
     If paragraphTypeCB.SelectedIndex <= 4 Then
       language = language
     End If
-    If paragraphTypeCB.SelectedItem = "Hindi" Or paragraphTypeCB.SelectedItem = "Hindi Court Matter" Or paragraphTypeCB.SelectedItem = "User Input Paragraph\Hindi" Then
+    If paragraphTypeCB.SelectedItem = "Hindi" Or paragraphTypeCB.SelectedItem = "Hindi Court Matter" Or paragraphTypeCB.SelectedItem = "User Input Paragraph/Hindi" Then
 
-      If My.Computer.FileSystem.FileExists(language & "\" & selectParagraphCB.SelectedItem & ".txt") Then
-        My.Computer.FileSystem.DeleteFile(language & "\" & selectParagraphCB.SelectedItem & ".txt")
+      If My.Computer.FileSystem.FileExists(language & "/" & selectParagraphCB.SelectedItem & ".txt") Then
+        My.Computer.FileSystem.DeleteFile(language & "/" & selectParagraphCB.SelectedItem & ".txt")
       End If
-      If paragraphTypeCB.SelectedItem = "User Input Paragraph\Hindi" Then
+      If paragraphTypeCB.SelectedItem = "User Input Paragraph/Hindi" Then
       Else
         outText = passwordEncrypt("", outText, "key")
 
       End If
 
-      File.WriteAllText(language & "\" & selectParagraphCB.SelectedItem & ".txt", outText.Trim, System.Text.Encoding.Unicode)
+      File.WriteAllText(language & "/" & selectParagraphCB.SelectedItem & ".txt", outText.Trim, System.Text.Encoding.Unicode)
 
-      Dim sFile As New FileInfo(language & "\" & selectParagraphCB.SelectedItem & ".txt")
+      Dim sFile As New FileInfo(language & "/" & selectParagraphCB.SelectedItem & ".txt")
       sFile.Attributes = FileAttributes.Hidden
 
-    ElseIf paragraphTypeCB.SelectedItem = "English" Or paragraphTypeCB.SelectedItem = "English Court Matter" Or paragraphTypeCB.SelectedItem = "User Input Paragraph\English" Then
-      If My.Computer.FileSystem.FileExists(language & "\" & selectParagraphCB.SelectedItem & ".txt") Then
-        My.Computer.FileSystem.DeleteFile(language & "\" & selectParagraphCB.SelectedItem & ".txt")
+    ElseIf paragraphTypeCB.SelectedItem = "English" Or paragraphTypeCB.SelectedItem = "English Court Matter" Or paragraphTypeCB.SelectedItem = "User Input Paragraph/English" Then
+      If My.Computer.FileSystem.FileExists(language & "/" & selectParagraphCB.SelectedItem & ".txt") Then
+        My.Computer.FileSystem.DeleteFile(language & "/" & selectParagraphCB.SelectedItem & ".txt")
       End If
-      If paragraphTypeCB.SelectedItem = "User Input Paragraph\English" Then
+      If paragraphTypeCB.SelectedItem = "User Input Paragraph/English" Then
 
       Else
         outText = passwordEncrypt("", outText, "key")
 
       End If
 
-      File.WriteAllText(language & "\" & selectParagraphCB.SelectedItem & ".txt", outText.Trim, Encoding.ASCII)
+      File.WriteAllText(language & "/" & selectParagraphCB.SelectedItem & ".txt", outText.Trim, Encoding.ASCII)
 
-      Dim sFile As New FileInfo(language & "\" & selectParagraphCB.SelectedItem & ".txt")
+      Dim sFile As New FileInfo(language & "/" & selectParagraphCB.SelectedItem & ".txt")
       sFile.Attributes = FileAttributes.Hidden
     Else
 
-      If My.Computer.FileSystem.FileExists(language & "\" & selectParagraphCB.SelectedItem & ".txt") Then
-        My.Computer.FileSystem.DeleteFile(language & "\" & selectParagraphCB.SelectedItem & ".txt")
+      If My.Computer.FileSystem.FileExists(language & "/" & selectParagraphCB.SelectedItem & ".txt") Then
+        My.Computer.FileSystem.DeleteFile(language & "/" & selectParagraphCB.SelectedItem & ".txt")
       End If
-      If paragraphTypeCB.SelectedItem <> "User Input Paragraph\Hindi Krutidev" Then
+      If paragraphTypeCB.SelectedItem <> "User Input Paragraph/Hindi Krutidev" Then
         outText = passwordEncrypt("", outText, "key")
       End If
 
-      File.WriteAllText(language & "\" & selectParagraphCB.SelectedItem & ".txt", outText.Trim, Encoding.ASCII)
+      File.WriteAllText(language & "/" & selectParagraphCB.SelectedItem & ".txt", outText.Trim, Encoding.ASCII)
 
-      Dim sFile As New FileInfo(language & "\" & selectParagraphCB.SelectedItem & ".txt")
+      Dim sFile As New FileInfo(language & "/" & selectParagraphCB.SelectedItem & ".txt")
       sFile.Attributes = FileAttributes.Hidden
     End If
     totalWords.Text = "Total Words : " & content.Text.Split(" ").Length

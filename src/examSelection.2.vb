@@ -215,7 +215,7 @@ Partial Public Class examSelection
                 ' The updater is started only when its executable exists. Otherwise only the
                 ' progress form opens.
                 If My.Computer.FileSystem.FileExists("checkUpdates7+.exe") = True Then
-                    Dim aass As String = My.Application.Info.DirectoryPath & "\checkUpdates7+.exe"
+                    Dim aass As String = My.Application.Info.DirectoryPath & "/checkUpdates7+.exe"
                     System.Diagnostics.Process.Start(aass)
                 End If
             Else

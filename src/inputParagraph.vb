@@ -69,8 +69,8 @@ Public Class inputParagraph
             content.Text = check
 
             If paragraphTypeCB.SelectedItem = "Hindi" Or paragraphTypeCB.SelectedItem = "Hindi Court Matter" Then
-                If Not Directory.Exists("User Input Paragraph\Hindi") Then
-                    Directory.CreateDirectory("User Input Paragraph\Hindi")
+                If Not Directory.Exists("User Input Paragraph/Hindi") Then
+                    Directory.CreateDirectory("User Input Paragraph/Hindi")
                 End If
                 ' Paths are relative to the working directory. Saving again under the same name
                 ' lands in the catch, because overwriting a hidden file throws
@@ -78,31 +78,31 @@ Public Class inputParagraph
                 Try
                     ' Hindi is saved as UTF-16 because Devanagari needs it. The ASCII writes below
                     ' turn any non-ASCII character into '?'.
-                    File.WriteAllText("User Input Paragraph\Hindi\" & paraName.Text & ".txt", check.Trim(), System.Text.Encoding.Unicode)
-                    Dim fileInfo As New IO.FileInfo("User Input Paragraph\Hindi\" & paraName.Text & ".txt")
+                    File.WriteAllText("User Input Paragraph/Hindi/" & paraName.Text & ".txt", check.Trim(), System.Text.Encoding.Unicode)
+                    Dim fileInfo As New IO.FileInfo("User Input Paragraph/Hindi/" & paraName.Text & ".txt")
                     fileInfo.Attributes = FileAttributes.Hidden
                 Catch ex As Exception
                     MessageBox.Show("File name not valid.")
                 End Try
 
             ElseIf paragraphTypeCB.SelectedItem = "English" Or paragraphTypeCB.SelectedItem = "English Court Matter" Then
-                If Not Directory.Exists("User Input Paragraph\English") Then
-                    Directory.CreateDirectory("User Input Paragraph\English")
+                If Not Directory.Exists("User Input Paragraph/English") Then
+                    Directory.CreateDirectory("User Input Paragraph/English")
                 End If
                 Try
-                    File.WriteAllText("User Input Paragraph\English\" & paraName.Text & ".txt", check.Trim(), System.Text.Encoding.ASCII)
-                    Dim fileInfo As New IO.FileInfo("User Input Paragraph\English\" & paraName.Text & ".txt")
+                    File.WriteAllText("User Input Paragraph/English/" & paraName.Text & ".txt", check.Trim(), System.Text.Encoding.ASCII)
+                    Dim fileInfo As New IO.FileInfo("User Input Paragraph/English/" & paraName.Text & ".txt")
                     fileInfo.Attributes = FileAttributes.Hidden
                 Catch ex As Exception
                     MessageBox.Show("File name not valid.")
                 End Try
             Else
-                If Not Directory.Exists("User Input Paragraph\Hindi Krutidev") Then
-                    Directory.CreateDirectory("User Input Paragraph\Hindi Krutidev")
+                If Not Directory.Exists("User Input Paragraph/Hindi Krutidev") Then
+                    Directory.CreateDirectory("User Input Paragraph/Hindi Krutidev")
                 End If
                 Try
-                    File.WriteAllText("User Input Paragraph\Hindi Krutidev\" & paraName.Text & ".txt", check.Trim(), System.Text.Encoding.ASCII)
-                    Dim fileInfo As New IO.FileInfo("User Input Paragraph\Hindi Krutidev\" & paraName.Text & ".txt")
+                    File.WriteAllText("User Input Paragraph/Hindi Krutidev/" & paraName.Text & ".txt", check.Trim(), System.Text.Encoding.ASCII)
+                    Dim fileInfo As New IO.FileInfo("User Input Paragraph/Hindi Krutidev/" & paraName.Text & ".txt")
                     fileInfo.Attributes = FileAttributes.Hidden
                 Catch ex As Exception
                     MessageBox.Show("File name not valid.")

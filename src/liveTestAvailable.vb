@@ -52,10 +52,10 @@ Public Class liveTestAvailable
                     ' otherwise the paragraph is fetched, shown, encrypted and cached.
                     If (KeyValue.Value.examType = 1) Then 'exam type 1 typing test
                         'storing file of Live tests
-                        If My.Computer.FileSystem.FileExists("Live_Test_Paragraphs\" & liveTestBean.language & "\" & KeyValue.Key & ".txt") Then
+                        If My.Computer.FileSystem.FileExists("Live_Test_Paragraphs/" & liveTestBean.language & "/" & KeyValue.Key & ".txt") Then
                             Dim paraContentEncryptedText As String
                             Dim paraContent As String
-                            paraContentEncryptedText = My.Computer.FileSystem.ReadAllText("Live_Test_Paragraphs\" & liveTestBean.language & "\" & KeyValue.Key & ".txt")
+                            paraContentEncryptedText = My.Computer.FileSystem.ReadAllText("Live_Test_Paragraphs/" & liveTestBean.language & "/" & KeyValue.Key & ".txt")
                             paraContent = passwordDecrypt("", paraContentEncryptedText, "key")
                             ' Cells are S.No. (1-based count), key (shown as Date), exam name,
                             ' type label and paragraph. The click handler reads cells 1 and 4.
@@ -84,7 +84,7 @@ Public Class liveTestAvailable
                                 ' File.WriteAllText does not create folders, so they must exist
                                 ' before the write.
                                 createHindiEnglishFolderInsideLiveTestParagraphFolder()
-                                File.WriteAllText("Live_Test_Paragraphs\" & paraLanguage & "\" & KeyValue.Key & ".txt", encryptedParaText)
+                                File.WriteAllText("Live_Test_Paragraphs/" & paraLanguage & "/" & KeyValue.Key & ".txt", encryptedParaText)
                             Else
                                 MessageBox.Show("Paragraph is not added of live test dated : " & KeyValue.Key)
                             End If
@@ -93,10 +93,10 @@ Public Class liveTestAvailable
                     ElseIf KeyValue.Value.examType = 2 Then
                         'check if dictation paragraph is copied
                         'if not then copy it
-                        If My.Computer.FileSystem.FileExists("Live_Test_Dictation\Paragraph\" & KeyValue.Key & ".txt") Then
+                        If My.Computer.FileSystem.FileExists("Live_Test_Dictation/Paragraph/" & KeyValue.Key & ".txt") Then
                             Dim paraContentEncryptedText As String
                             Dim paraContent As String
-                            paraContentEncryptedText = My.Computer.FileSystem.ReadAllText("Live_Test_Dictation\Paragraph\" & KeyValue.Key & ".txt")
+                            paraContentEncryptedText = My.Computer.FileSystem.ReadAllText("Live_Test_Dictation/Paragraph/" & KeyValue.Key & ".txt")
                             paraContent = passwordDecrypt("", paraContentEncryptedText, "key")
                             DataGridView1.Rows.Add(count, KeyValue.Key, KeyValue.Value.examName, "Dictation", paraContent)
                         Else
@@ -113,7 +113,7 @@ Public Class liveTestAvailable
                                 DataGridView1.Rows.Add(count, KeyValue.Key, KeyValue.Value.examName, "Dictation", liveTestDateBean_para.paraContent)
                                 Dim encryptedParaText = passwordEncrypt("", liveTestDateBean_para.paraContent, "key")
                                 createParagraphFolderInsideLiveDictation()
-                                IO.File.WriteAllText("Live_Test_Dictation\Paragraph\" & KeyValue.Key & ".txt", encryptedParaText)
+                                IO.File.WriteAllText("Live_Test_Dictation/Paragraph/" & KeyValue.Key & ".txt", encryptedParaText)
                             Else
                                 MessageBox.Show("Paragraph is not added of live dictation dated : " & KeyValue.Key)
                             End If
@@ -156,7 +156,7 @@ Public Class liveTestAvailable
                 If liveTestDateBeanArray(e.RowIndex).isLive = True Then
                     ' Check whether live test is attempted or not
                     'If the examType = 1.(exame type 1 means live test typing)
-                    If My.Computer.FileSystem.FileExists("Live_Test_Attempt\" & My.Settings.attemptedLiveTestName & ".txt") Then
+                    If My.Computer.FileSystem.FileExists("Live_Test_Attempt/" & My.Settings.attemptedLiveTestName & ".txt") Then
                         MessageBox.Show("You have already attempted this test.")
                     ElseIf My.Settings.allowedLiveTest = False Then
                         ' check whether the software is activated
@@ -177,11 +177,11 @@ Public Class liveTestAvailable
                         Dim dictationName As Object = DataGridView1.Rows(e.RowIndex).Cells(1).Value
                         ' the file exist then open dictation form and pass the file name, otherwise download the audio
                         My.Settings.chooseYourExam = "Live Test"
-                        If My.Computer.FileSystem.FileExists("Live_Test_Dictation\Audio\" & dictationName & ".mp3") Then
+                        If My.Computer.FileSystem.FileExists("Live_Test_Dictation/Audio/" & dictationName & ".mp3") Then
                             ' The relative paths in this class resolve against the current working
                             ' directory. The absolute paths built from directoryPath name the same
                             ' files only while that directory is the application folder.
-                            Dim mDictationPath As String = directoryPath & "\Live_Test_Dictation\Audio\"
+                            Dim mDictationPath As String = directoryPath & "/Live_Test_Dictation/Audio/"
                             Dim mDictationFileName As Object = dictationName & ".mp3"
                             My.Settings.dictationPath = mDictationPath
                             My.Settings.dictationFileName = mDictationFileName
@@ -192,8 +192,8 @@ Public Class liveTestAvailable
                             Dim paraText = ""
                             ' Strips the 4-character ".mp3", for example "abc.mp3" becomes "abc".
                             Dim dictationParaName As String = My.Settings.dictationFileName.Substring(0, My.Settings.dictationFileName.Length - 4)
-                            If My.Computer.FileSystem.FileExists(directoryPath & "\Live_Test_Dictation\Paragraph\" & dictationParaName & ".txt") Then
-                                Dim mText As New StreamReader(directoryPath & "\Live_Test_Dictation\Paragraph\" & dictationParaName & ".txt")
+                            If My.Computer.FileSystem.FileExists(directoryPath & "/Live_Test_Dictation/Paragraph/" & dictationParaName & ".txt") Then
+                                Dim mText As New StreamReader(directoryPath & "/Live_Test_Dictation/Paragraph/" & dictationParaName & ".txt")
                                 ' Convert.ToBase64String output has no line breaks, so the whole
                                 ' ciphertext is on the first line.
                                 paraText = mText.ReadLine
@@ -224,9 +224,9 @@ Public Class liveTestAvailable
                             End If
                             If dictationBean IsNot Nothing Then
                                 'check audio folder in dictation
-                                If Not My.Computer.FileSystem.DirectoryExists("Live_Test_Dictation\Audio") Then
+                                If Not My.Computer.FileSystem.DirectoryExists("Live_Test_Dictation/Audio") Then
                                     ' The audio folder exists before the progress form opens.
-                                    My.Computer.FileSystem.CreateDirectory("Live_Test_Dictation\Audio")
+                                    My.Computer.FileSystem.CreateDirectory("Live_Test_Dictation/Audio")
                                 End If
                                 My.Settings.liveTestDictationUrl = dictationBean.dictationLink
                                 My.Settings.liveTestDictationName = dictationName
@@ -272,8 +272,8 @@ Public Class liveTestAvailable
         If liveTestTempOb.isLive = False Then
             ' A test that is no longer live is copied to "<language>\" and to "<language> Court
             ' Matter\". Files already present are not overwritten.
-            If Not My.Computer.FileSystem.FileExists(folderName & "\" & fileName & ".txt") Then
-                My.Computer.FileSystem.CopyFile("Live_Test_Paragraphs\" & folderName & "\" & fileName & ".txt", folderName & "\" & fileName & ".txt")
+            If Not My.Computer.FileSystem.FileExists(folderName & "/" & fileName & ".txt") Then
+                My.Computer.FileSystem.CopyFile("Live_Test_Paragraphs/" & folderName & "/" & fileName & ".txt", folderName & "/" & fileName & ".txt")
             End If
         End If
         ' if live test is not live then copy it to the language paragraph folder
@@ -284,8 +284,8 @@ Public Class liveTestAvailable
             mFolderName = "English Court Matter"
         End If
         If liveTestTempOb.isLive = False Then
-            If Not My.Computer.FileSystem.FileExists(mFolderName & "\" & fileName & ".txt") Then
-                My.Computer.FileSystem.CopyFile("Live_Test_Paragraphs\" & folderName & "\" & fileName & ".txt", mFolderName & "\" & fileName & ".txt")
+            If Not My.Computer.FileSystem.FileExists(mFolderName & "/" & fileName & ".txt") Then
+                My.Computer.FileSystem.CopyFile("Live_Test_Paragraphs/" & folderName & "/" & fileName & ".txt", mFolderName & "/" & fileName & ".txt")
             End If
         End If
     End Sub
@@ -349,11 +349,11 @@ Public Class liveTestAvailable
     End Sub
     Private Sub createHindiEnglishFolderInsideLiveTestParagraphFolder()
         'create Hindi and English inside the live_test_paragraph folder
-        If Not IO.Directory.Exists("Live_Test_Paragraphs\Hindi") Then
-            IO.Directory.CreateDirectory("Live_Test_Paragraphs\Hindi")
+        If Not IO.Directory.Exists("Live_Test_Paragraphs/Hindi") Then
+            IO.Directory.CreateDirectory("Live_Test_Paragraphs/Hindi")
         End If
-        If Not IO.Directory.Exists("Live_Test_Paragraphs\English") Then
-            IO.Directory.CreateDirectory("Live_Test_Paragraphs\English")
+        If Not IO.Directory.Exists("Live_Test_Paragraphs/English") Then
+            IO.Directory.CreateDirectory("Live_Test_Paragraphs/English")
         End If
     End Sub
     Private Function isPlainPathSegment(name As String) As Boolean
@@ -364,8 +364,8 @@ Public Class liveTestAvailable
     End Function
     Private Sub createParagraphFolderInsideLiveDictation()
         'create Paragraph inside the live_test_dictation folder
-        If Not My.Computer.FileSystem.DirectoryExists("Live_Test_Dictation\Paragraph") Then
-            My.Computer.FileSystem.CreateDirectory("Live_Test_Dictation\Paragraph")
+        If Not My.Computer.FileSystem.DirectoryExists("Live_Test_Dictation/Paragraph") Then
+            My.Computer.FileSystem.CreateDirectory("Live_Test_Dictation/Paragraph")
         End If
     End Sub
 

@@ -16,8 +16,8 @@ Public Class liveTestResultByDate
             Cursor.Current = Cursors.WaitCursor
             ' A cached file for this test is used first, and when it exists the cloud database is
             ' not queried.
-            If My.Computer.FileSystem.FileExists("Live_Test_Result\" & My.Settings.attemptedLiveTestName & ".txt") Then
-                Dim fileData As String = My.Computer.FileSystem.ReadAllText("Live_Test_Result\" & My.Settings.attemptedLiveTestName & ".txt")
+            If My.Computer.FileSystem.FileExists("Live_Test_Result/" & My.Settings.attemptedLiveTestName & ".txt") Then
+                Dim fileData As String = My.Computer.FileSystem.ReadAllText("Live_Test_Result/" & My.Settings.attemptedLiveTestName & ".txt")
                 data = JsonHelper.FromJson(Of Dictionary(Of String, LiveTestResultUserIdBean))(fileData)
             Else
                 Dim dataJson As String = firebaseHelper.GetDataSync("liveTestResult/" & My.Settings.attemptedLiveTestName)
@@ -26,7 +26,7 @@ Public Class liveTestResultByDate
                     If data IsNot Nothing Then
                         ' The cache is written only after the cloud data parses, so later loads
                         ' read this file.
-                        System.IO.File.WriteAllText("Live_Test_Result\" & My.Settings.attemptedLiveTestName & ".txt", JsonHelper.ToJson(data, True))
+                        System.IO.File.WriteAllText("Live_Test_Result/" & My.Settings.attemptedLiveTestName & ".txt", JsonHelper.ToJson(data, True))
                     End If
                 End If
             End If

@@ -13,8 +13,8 @@ Public Class liveTestResultOfCPCT
       Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
       ' An existing cache file always wins, so once a test is saved, later loads never query the
       ' database.
-      If My.Computer.FileSystem.FileExists("Live_Test_Result\" + My.Settings.attemptedLiveTestName + ".txt") Then
-        Dim jsonString As String = My.Computer.FileSystem.ReadAllText("Live_Test_Result\" + My.Settings.attemptedLiveTestName + ".txt")
+      If My.Computer.FileSystem.FileExists("Live_Test_Result/" + My.Settings.attemptedLiveTestName + ".txt") Then
+        Dim jsonString As String = My.Computer.FileSystem.ReadAllText("Live_Test_Result/" + My.Settings.attemptedLiveTestName + ".txt")
         data = JsonHelper.FromJson(Of System.Collections.Generic.Dictionary(Of String, LiveTestResultUserIdBean))(jsonString)
       Else
         Dim jsonString As String = firebaseHelper.GetDataSync("liveTestResult/" + My.Settings.attemptedLiveTestName)
@@ -23,7 +23,7 @@ Public Class liveTestResultOfCPCT
           If Not data Is Nothing Then
             ' The cache is written only after the download parses. An empty or unreadable reply
             ' leaves no file, so the next load tries again. If the folder is missing, this throws.
-            System.IO.File.WriteAllText("Live_Test_Result\" + My.Settings.attemptedLiveTestName + ".txt", JsonHelper.ToJson(data, True))
+            System.IO.File.WriteAllText("Live_Test_Result/" + My.Settings.attemptedLiveTestName + ".txt", JsonHelper.ToJson(data, True))
           End If
         End If
       End If

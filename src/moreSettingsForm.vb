@@ -476,7 +476,7 @@ Public Class moreSettingsForm
         If language = "Hindi Remington Gail" Then
             language = "Hindi"
         End If
-        language = language & "\" & paraTypeShortMediumLong()
+        language = language & "/" & paraTypeShortMediumLong()
     End Sub
 
     Private Function paraTypeShortMediumLong() As String
@@ -499,7 +499,7 @@ Public Class moreSettingsForm
     End Sub
 
     Private Sub paragraphTypeShortLong_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
-        language = language & "\" & paraTypeShortMediumLong()
+        language = language & "/" & paraTypeShortMediumLong()
     End Sub
 
     Private Sub durationCB_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)

@@ -27,7 +27,7 @@ Public Class progressBarForm
         ' call Async Download method
         ' Note that url is a valid URL to a file
         ' and TestFile is a valid path & file name
-        wClient.DownloadFileAsync(New Uri(url), directoryPath + "\Live_Test_Dictation\Audio\" + My.Settings.liveTestDictationName + ".mp3")
+        wClient.DownloadFileAsync(New Uri(url), directoryPath + "/Live_Test_Dictation/Audio/" + My.Settings.liveTestDictationName + ".mp3")
 
         Return True
     End Function
@@ -52,14 +52,14 @@ Public Class progressBarForm
     Public Sub client_DownloadCompleted(ByVal sender As Object,
                                     ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
 
-        Dim dictationPath As String = directoryPath + "\Live_Test_Dictation\Audio\"
+        Dim dictationPath As String = directoryPath + "/Live_Test_Dictation/Audio/"
         Dim dictationFileName As String = My.Settings.liveTestDictationName + ".mp3"
         My.Settings.dictationPath = dictationPath
         My.Settings.dictationFileName = dictationFileName
         Dim encryptedParagraph As String = ""
         Dim prefixDictat As String = My.Settings.dictationFileName.Substring(0, My.Settings.dictationFileName.Length - 4)
-        If My.Computer.FileSystem.FileExists(directoryPath + "\Live_Test_Dictation\Paragraph\" + prefixDictat + ".txt") Then
-            Dim reader As New StreamReader(directoryPath + "\Live_Test_Dictation\Paragraph\" + prefixDictat + ".txt")
+        If My.Computer.FileSystem.FileExists(directoryPath + "/Live_Test_Dictation/Paragraph/" + prefixDictat + ".txt") Then
+            Dim reader As New StreamReader(directoryPath + "/Live_Test_Dictation/Paragraph/" + prefixDictat + ".txt")
             encryptedParagraph = reader.ReadLine()
             reader.Close()
         Else

@@ -133,7 +133,7 @@ Public Class typingOption
         If My.Settings.isSoftwareActivated = True Then
             Dim sr As StreamReader
             Try
-                sr = New StreamReader(language + "\" + selectedParagraph + ".txt")
+                sr = New StreamReader(language + "/" + selectedParagraph + ".txt")
                 ' Only the first line is read, so each paragraph file must hold its text on one
                 ' line.
                 paragraphContent = sr.ReadLine()
@@ -141,12 +141,12 @@ Public Class typingOption
                 sr.Close()
                 Try
                     ' If decryption fails, the raw first line is kept as the paragraph.
-                    paragraphContent = passwordDecrypt(language + "\" + selectedParagraph + ".txt", paragraphContent, "PARAGRAPH_PASSWORD_PLACEHOLDER")
+                    paragraphContent = passwordDecrypt(language + "/" + selectedParagraph + ".txt", paragraphContent, "PARAGRAPH_PASSWORD_PLACEHOLDER")
                 Catch ex As Exception
                 End Try
             Catch ex As Exception
                 Try
-                    sr = New StreamReader("User Input Paragraph" + "\" + selectedParagraph + ".txt")
+                    sr = New StreamReader("User Input Paragraph" + "/" + selectedParagraph + ".txt")
                     paragraphContent = sr.ReadLine()
                     sr.Close()
                 Catch ex1 As Exception
@@ -387,7 +387,7 @@ Public Class typingOption
         End If
         ' Builds a relative folder such as "English\Short Paragraph". "Hindi Remington Gail"
         ' shares the "Hindi" folder. A missing folder gives an empty list, not an error.
-        language = language + "\" + paraTypeShortMediumLong()
+        language = language + "/" + paraTypeShortMediumLong()
         Dim i As Integer = language.Length + 1
         Dim filePaths() As String
 
@@ -396,6 +396,7 @@ Public Class typingOption
         Catch ex As Exception
             ReDim filePaths(-1)
         End Try
+        Array.Sort(filePaths)
         Dim k As Integer = 0
         selectParagraphCB.Items.Clear()
         While k < filePaths.Length
@@ -415,20 +416,21 @@ Public Class typingOption
         ReDim filePaths(-1)
         Try
             If testLanguage = "Hindi" Or testLanguage = "Hindi Court Matter" Then
-                If My.Computer.FileSystem.DirectoryExists(x + "\Hindi") Then
-                    filePaths = Directory.GetFiles(x + "\Hindi")
+                If My.Computer.FileSystem.DirectoryExists(x + "/Hindi") Then
+                    filePaths = Directory.GetFiles(x + "/Hindi")
                 End If
             ElseIf testLanguage = "English" Or testLanguage = "English Court Matter" Then
-                If My.Computer.FileSystem.DirectoryExists(x + "\English") Then
-                    filePaths = Directory.GetFiles(x + "\English")
+                If My.Computer.FileSystem.DirectoryExists(x + "/English") Then
+                    filePaths = Directory.GetFiles(x + "/English")
                 End If
             Else
-                If My.Computer.FileSystem.DirectoryExists(x + "\Hindi Krutidev") Then
-                    filePaths = Directory.GetFiles(x + "\Hindi Krutidev")
+                If My.Computer.FileSystem.DirectoryExists(x + "/Hindi Krutidev") Then
+                    filePaths = Directory.GetFiles(x + "/Hindi Krutidev")
                 End If
             End If
         Catch ex As Exception
         End Try
+        Array.Sort(filePaths)
         Dim slk As Integer = 0
         While slk < filePaths.Length
             If Not filePaths(slk).EndsWith(".txt") Then

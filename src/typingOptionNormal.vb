@@ -106,7 +106,7 @@ Public Class typingOptionNormal
         If My.Settings.isSoftwareActivated Then
             Dim reader As StreamReader = Nothing
             Try
-                reader = New StreamReader(language & "\" & selectedParagraph & ".txt")
+                reader = New StreamReader(language & "/" & selectedParagraph & ".txt")
 
                 ' Only the first line is read, so a paragraph file must hold the whole paragraph
                 ' on one line.
@@ -115,7 +115,7 @@ Public Class typingOptionNormal
                 Try
                     ' If decryption throws, paragraphContent keeps the raw line, so an unencrypted
                     ' paragraph file loads as plain text.
-                    paragraphContent = passwordDecrypt(language & "\" & selectedParagraph & ".txt", paragraphContent, "key")
+                    paragraphContent = passwordDecrypt(language & "/" & selectedParagraph & ".txt", paragraphContent, "key")
 
                 Catch ex As Exception
 
@@ -123,8 +123,8 @@ Public Class typingOptionNormal
             Catch ex As Exception
 
                 'file not found. finding text from user input file
-                If My.Computer.FileSystem.FileExists("User Input Paragraph" & "\" & selectedParagraph & ".txt") Then
-                    reader = New StreamReader("User Input Paragraph" & "\" & selectedParagraph & ".txt")
+                If My.Computer.FileSystem.FileExists("User Input Paragraph" & "/" & selectedParagraph & ".txt") Then
+                    reader = New StreamReader("User Input Paragraph" & "/" & selectedParagraph & ".txt")
 
                     paragraphContent = reader.ReadLine()
                 Else
@@ -384,7 +384,7 @@ Public Class typingOptionNormal
         ' From here on language holds the folder path, such as "English\Medium Paragraph", which
         ' the selection handler uses to build file paths; testLanguage keeps the plain language
         ' name.
-        language = language & "\" & paraTypeShortMediumLong()
+        language = language & "/" & paraTypeShortMediumLong()
 
         Dim ind As Integer = (language.Length + 1)
         Dim result() As String
@@ -395,6 +395,7 @@ Public Class typingOptionNormal
         Catch ex As Exception
             ReDim result(-1)
         End Try
+        Array.Sort(result)
 
 
         wordCheck = 0
@@ -419,18 +420,19 @@ Public Class typingOptionNormal
         Dim wordCheck2 As Integer
         ReDim result2(-1)
         If testLanguage = "Hindi" Or testLanguage = "Hindi Court Matter" Then
-            If My.Computer.FileSystem.DirectoryExists(dirName & "\" & "Hindi") Then
-                result2 = System.IO.Directory.GetFiles(dirName & "\" & "Hindi")
+            If My.Computer.FileSystem.DirectoryExists(dirName & "/" & "Hindi") Then
+                result2 = System.IO.Directory.GetFiles(dirName & "/" & "Hindi")
             End If
         ElseIf testLanguage = "English" Or testLanguage = "English Court Matter" Then
-            If My.Computer.FileSystem.DirectoryExists(dirName & "\" & "English") Then
-                result2 = System.IO.Directory.GetFiles(dirName & "\" & "English")
+            If My.Computer.FileSystem.DirectoryExists(dirName & "/" & "English") Then
+                result2 = System.IO.Directory.GetFiles(dirName & "/" & "English")
             End If
         Else
-            If My.Computer.FileSystem.DirectoryExists(dirName & "\" & "Hindi Krutidev") Then
-                result2 = System.IO.Directory.GetFiles(dirName & "\" & "Hindi Krutidev")
+            If My.Computer.FileSystem.DirectoryExists(dirName & "/" & "Hindi Krutidev") Then
+                result2 = System.IO.Directory.GetFiles(dirName & "/" & "Hindi Krutidev")
             End If
         End If
+        Array.Sort(result2)
 
         wordCheck2 = 0
         While wordCheck2 < result2.Length
@@ -502,7 +504,7 @@ Public Class typingOptionNormal
         End If
 
         Me.BeginInvoke(Sub()
-                           language = language & "\" & paraTypeShortMediumLong()
+                           language = language & "/" & paraTypeShortMediumLong()
                        End Sub)
 
 
@@ -510,6 +512,7 @@ Public Class typingOptionNormal
         Dim result() As String
         Dim wordCheck As Integer
         result = System.IO.Directory.GetFiles(language)
+        Array.Sort(result)
 
         wordCheck = 0
 

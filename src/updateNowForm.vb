@@ -52,11 +52,11 @@ Public Class updateNowForm
             MessageBox.Show("After Delete")
             wClient.DownloadFileAsync(
             New Uri("https://updates.example/windows10/Keyboard_Trainer.exe"),
-            directoryPath & "\Keyboard_Trainer.exe")
+            directoryPath & "/Keyboard_Trainer.exe")
         Else
             wClient.DownloadFileAsync(
             New Uri("https://updates.example/windows10/Keyboard_Trainer.exe"),
-            directoryPath & "\Keyboard_Trainer.exe")
+            directoryPath & "/Keyboard_Trainer.exe")
         End If
         Return True
 

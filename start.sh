@@ -8,7 +8,7 @@ run="${LORBEVIA_RUN:-$PWD/run}"
 mkdir -p "$run/ProgramData"
 dotnet build src/LorbeVia.vbproj -nologo -v q
 dotnet build stubs/FirebaseStandIn.vbproj -nologo -v q
-[ -f "$run/firebase.json" ] || cp stubs/sample-data.json "$run/firebase.json"
+[ -f "$run/firebase.json" ] || sed "s|{repo}|$PWD|g" stubs/sample-data.json > "$run/firebase.json"
 mono stubs/bin/Debug/net48/FirebaseStandIn.exe 8765 "$run/firebase.json" &
 standIn=$!
 trap 'kill $standIn' EXIT

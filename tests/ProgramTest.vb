@@ -7,6 +7,7 @@ Imports System.Threading
 ''' Base of the test classes: the program's settings, its data folder (ProgramData) in a folder of
 ''' the test run, and a message pump for forms and their timers.
 ''' </summary>
+<Collection("program")>
 Public MustInherit Class ProgramTest
     Protected Shared ReadOnly RunFolder As String = Path.Combine(Path.GetTempPath(), "lorbevia-tests")
 
@@ -33,10 +34,67 @@ Public MustInherit Class ProgramTest
         Return condition()
     End Function
 
+    ''' <summary>
+    ''' The repository's root folder (the tests run from tests/bin/Debug/net48).
+    ''' </summary>
+    Protected Shared ReadOnly Property RepoFolder As String
+        Get
+            Return Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Starts the Firebase stand-in (stubs/) on the port of the program's firebaseBasePath with a
+    ''' fresh copy of the sample data, unless one already answers there, and makes it the proxy
+    ''' for the program's connection check and time service, as the README's start command does.
+    ''' </summary>
+    Protected Shared Sub StartFirebaseStandIn()
+        Dim port As Integer = New Uri(LorbeVia.My.Resources.firebaseBasePath).Port
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & port, True, New String() {"127\.0\.0\.1"})
+        Try
+            Using probe As New Net.Sockets.TcpClient("127.0.0.1", port)
+                Return
+            End Using
+        Catch ex As Net.Sockets.SocketException
+        End Try
+        Dim dataFile As String = Path.Combine(RunFolder, "firebase.json")
+        File.WriteAllText(dataFile, File.ReadAllText(Path.Combine(RepoFolder, "stubs", "sample-data.json")).Replace("{repo}", RepoFolder))
+        standIn = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(RepoFolder, "stubs", "bin", "Debug", "net48", "FirebaseStandIn.exe") & """ " & port & " """ & dataFile & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        standIn.StandardOutput.ReadLine()
+    End Sub
+
+    ''' <summary>
+    ''' Stops the stand-in this test run started (one started elsewhere keeps running).
+    ''' </summary>
+    Protected Shared Sub StopFirebaseStandIn()
+        If standIn IsNot Nothing AndAlso Not standIn.HasExited Then standIn.Kill()
+        If standIn IsNot Nothing Then standIn.WaitForExit()
+        standIn = Nothing
+    End Sub
+
+    Private Shared standIn As Process
+
     Protected Shared Sub CloseAllForms()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Close()
         Next
         Application.DoEvents()
+    End Sub
+End Class
+
+''' <summary>
+''' One collection for every test, so that the stand-in a test run started stops when the run ends.
+''' </summary>
+<CollectionDefinition("program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of ProgramRunEnd)
+End Class
+
+Public Class ProgramRunEnd
+    Inherits ProgramTest
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StopFirebaseStandIn()
     End Sub
 End Class

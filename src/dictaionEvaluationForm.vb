@@ -71,9 +71,8 @@ Public Class dictaionEvaluationForm
         ommitedWordOfTable.Text = skippedWord
         notTypedWordOfTable.Text = notTypedWord
 
-        ' dictationForm stores min as the whole elapsed minutes (hours included), so hour is not
-        ' added again. Gross speed counts every typed word, net speed only the correct ones.
-        Dim minutes As Double = My.Settings.min + My.Settings.sec / 60
+        ' Gross speed counts every typed word, net speed only the correct ones.
+        Dim minutes As Double = My.Settings.hour * 60 + My.Settings.min + My.Settings.sec / 60
         grossSpeed.Text = Math.Round(userResponseTotalWords / minutes, 2) & " wpm."
         netSpeed.Text = Math.Round(crtWord / minutes, 2) & " wpm."
         accuracy.Text = If(userResponseTotalWords > 0, Math.Round(Math.Round(crtWord / minutes, 2) * 100 / Math.Round(userResponseTotalWords / minutes, 2), 2) & " %", "N/A - No attempt")
@@ -89,6 +88,17 @@ Public Class dictaionEvaluationForm
         dictationNotTypedWords.Text = "- " & (notTypedWord * 0.5)
         Dim marks As Double = maxMarks - (incrtWord + skippedWord + notTypedWord) * 0.5
         dictationTotalMarks.Text = If(marks < 0, 0, marks)
+
+        If My.Settings.chooseYourExam = "Live Test" Then
+            Try
+                firebaseHelper.PutDataSync("liveTestResult/" & My.Settings.attemptedLiveTestName & "/" & My.Settings.userIdFromDateTime, JsonHelper.ToJson(New LiveDictationResultBean With {.fullName = My.Settings.fullName & ", " & My.Settings.fullAddress, .correctWords = crtWord, .incorrectWords = incrtWord, .ommitedWords = skippedWord, .remainingWords = notTypedWord}, False))
+                System.IO.Directory.CreateDirectory("Live_Test_Attempt")
+                System.IO.File.WriteAllText("Live_Test_Attempt/" & My.Settings.attemptedLiveTestName & ".txt", "ATTEMPTED", System.Text.Encoding.ASCII)
+                MessageBox.Show("Thankyou for your participation in Live Test !! See your ranking when the test is completed and ready to show result (next day).")
+            Catch ex As Exception
+                MessageBox.Show("Failed to submit live test result: " + ex.Message)
+            End Try
+        End If
 
         'Set min , sec and hour properties to zero to avoid continous calling of values
         My.Settings.min = 0

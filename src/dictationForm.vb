@@ -81,9 +81,7 @@ Public Class dictationForm
 
             MessageBox.Show("!! Time Over !!")
 
-            ' min is total minutes, not minutes past the hour: 3700 seconds gives hour 1, min 61,
-            ' sec 40.
-            My.Settings.min = Int(totalSecond / 60)
+            My.Settings.min = Int(totalSecond / 60) Mod 60
             My.Settings.sec = totalSecond Mod 60
             My.Settings.hour = Int(totalSecond / 3600)
             My.Settings.userDictationContent = dictationContent.Text
@@ -139,7 +137,7 @@ Public Class dictationForm
 
     Private Sub submitDictation_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles submitDictation.Click
 
-        My.Settings.min = Int(totalSecond / 60)
+        My.Settings.min = Int(totalSecond / 60) Mod 60
         My.Settings.sec = totalSecond Mod 60
         My.Settings.hour = Int(totalSecond / 3600)
         My.Settings.userDictationContent = dictationContent.Text

@@ -116,10 +116,7 @@ Public Class progressBarForm
         cryptTxt = cryptTxt.Replace(" ", "+")
         Dim Bytes As Byte() = Convert.FromBase64String(cryptTxt)
         Using encryptor As Aes = Aes.Create()
-            Dim pdb As New Rfc2898DeriveBytes(key, New Byte() {&H0, &H0, &H0, &H0, _
-             &H0, &H0, &H0, &H0, &H0, _
-             &H0, &H0, &H0,
-             &H0})
+            Dim pdb As New Rfc2898DeriveBytes(key, System.Text.Encoding.UTF8.GetBytes("SALT_PLACEHOLDER"))
             encryptor.Key = pdb.GetBytes(32)
             encryptor.IV = pdb.GetBytes(16)
             Using ms As New MemoryStream()

@@ -98,3 +98,32 @@ Public Class ProgramRunEnd
         StopFirebaseStandIn()
     End Sub
 End Class
+
+''' <summary>
+''' While it is in use, answers every message box the program shows (OK, or Answer) and keeps its
+''' text, so that a test can run paths that show one.
+''' </summary>
+Public Class MessageBoxes
+    Implements IDisposable
+
+    Public ReadOnly Texts As New List(Of String)
+    Public Answer As DialogResult = DialogResult.OK
+    Private ReadOnly ticker As New System.Windows.Forms.Timer With {.Interval = 50}
+
+    Public Sub New()
+        AddHandler ticker.Tick, AddressOf answerOpenBoxes
+        ticker.Start()
+    End Sub
+
+    Private Sub answerOpenBoxes(sender As Object, e As EventArgs)
+        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+            Texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+            box.DialogResult = Answer
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ticker.Stop()
+        ticker.Dispose()
+    End Sub
+End Class

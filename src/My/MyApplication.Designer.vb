@@ -286,7 +286,9 @@ Namespace My
                             End If
                             If Not StringHelper.IsNullOrWhiteSpace(My.Settings.currentSoftwareVersion) Then
                                 If compareNewVersionAndCurrentVersion(My.Settings.newSoftwareVersion.Trim(), My.Settings.currentSoftwareVersion.Trim()) Then
-                                    openForm(UpdateApplicationProgressBarForm)
+                                    ' This runs on the start-up thread: the form is opened on the UI thread, through the splash screen.
+                                    System.Threading.SpinWait.SpinUntil(Function() MainForm IsNot Nothing AndAlso MainForm.IsHandleCreated, 10000)
+                                    MainForm.BeginInvoke(Sub() openForm(UpdateApplicationProgressBarForm))
                                 End If
                             End If
                         End If

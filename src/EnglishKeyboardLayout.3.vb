@@ -454,6 +454,11 @@ Partial Public Class EnglishKeyboardLayout
         End If
 
     End Sub
+
+    Private Sub EnglishKeyboardLayout_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        My.Settings.saveEnglishLearningUserContent = userContent.Text
+        My.Settings.saveEnglishLearningParagraphIndex = lessonCB.SelectedIndex
+    End Sub
  
 
 End Class

@@ -195,7 +195,7 @@ Partial Public Class EnglishKeyboardLayout
         ElseIf userContent.Text.Length >= paraContent.Text.Length Then
             'userconent.Text.length >= paraContent.Text.length, this part is executed when the target character is greater than the
             'length of paraCOntent which is equivalent to userContent.Text.Length - 1
-            If lessonCB.SelectedIndex <= My.Settings.englishLearningUnlockCount Then
+            If lessonCB.SelectedIndex >= My.Settings.englishLearningUnlockCount Then
                 My.Settings.englishLearningUnlockCount = lessonCB.SelectedIndex + 1
             End If
             MessageBox.Show("Lesson Completed. Next Lesson is unlocked.")
@@ -349,13 +349,13 @@ Partial Public Class EnglishKeyboardLayout
             paraContent.Select(lastSpaceIndex, paraContent.Text.Length)
             paraContent.SelectionColor = If(paraContentStringArray(userContentStringArray.Length - 2) = lastWord, Color.Green, Color.Red)
 
-            If lessonCB.SelectedIndex <= My.Settings.englishLearningUnlockCount Then
+            If lessonCB.SelectedIndex >= My.Settings.englishLearningUnlockCount Then
                 My.Settings.englishLearningUnlockCount = lessonCB.SelectedIndex + 1
             End If
             MessageBox.Show("Lesson Completed. Next Lesson is unlocked.")
         ElseIf userContent.Text.Split(" ").Length > paraContent.Text.Split(" ").Length Then
             'executed when the lesson is nearing the end.
-            If lessonCB.SelectedIndex <= My.Settings.englishLearningUnlockCount Then
+            If lessonCB.SelectedIndex >= My.Settings.englishLearningUnlockCount Then
                 My.Settings.englishLearningUnlockCount = lessonCB.SelectedIndex + 1
             End If
             MessageBox.Show("Lesson Completed. Next Lesson is unlocked.")

@@ -43,9 +43,9 @@ Partial Public Class KrutidevKeyboardLayout
             lessonCB.Items.Add(lessonName)
             i += 1
         End While
-        ' Setting the index raises lessonCB_SelectedIndexChanged, which loads the first lesson's
+        ' Setting the index raises lessonCB_SelectedIndexChanged, which loads the saved lesson's
         ' paragraph before the highlighting below runs.
-        lessonCB.SelectedIndex = 0
+        lessonCB.SelectedIndex = My.Settings.saveKrutidevLearningParagraphIndex
 
         paraContent.ReadOnly = True
         findParaContentSpaceIndexArray()

@@ -162,7 +162,7 @@ Partial Public Class KrutidevKeyboardLayout
             paraContent.SelectionBackColor = Color.Transparent
 
         ElseIf userContent.Text.Length >= paraContent.Text.Length Then
-            If lessonCB.SelectedIndex > My.Settings.krutidevLearningUnlockCount Then
+            If lessonCB.SelectedIndex < My.Settings.krutidevLearningUnlockCount Then
 
             Else
                 My.Settings.krutidevLearningUnlockCount = lessonCB.SelectedIndex + 1
@@ -325,7 +325,7 @@ Partial Public Class KrutidevKeyboardLayout
                 paraContent.SelectionColor = Color.Red
             End If
 
-            If lessonCB.SelectedIndex > My.Settings.krutidevLearningUnlockCount Then
+            If lessonCB.SelectedIndex < My.Settings.krutidevLearningUnlockCount Then
 
             Else
                 My.Settings.krutidevLearningUnlockCount = lessonCB.SelectedIndex + 1
@@ -333,7 +333,7 @@ Partial Public Class KrutidevKeyboardLayout
             MessageBox.Show("Lesson Completed. Next Lesson is unlocked.")
         ElseIf userContent.Text.Split(" ").Length > paraContent.Text.Split(" ").Length Then
 
-            If lessonCB.SelectedIndex > My.Settings.krutidevLearningUnlockCount Then
+            If lessonCB.SelectedIndex < My.Settings.krutidevLearningUnlockCount Then
 
             Else
 

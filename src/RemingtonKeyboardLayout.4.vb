@@ -130,9 +130,8 @@ Partial Public Class RemingtonKeyboardLayout
         End If
         ' Runs on every call made at a boundary, from either branch above.
         If (totalNoOfWordsTyped = totalNoOfWordsInPara + 1) Then
-            ' Sets the unlock count to one past the selected lesson whenever the selected index is
-            ' not above it.
-            If lessonCB.SelectedIndex <= My.Settings.hindiLearningUnlockCount Then
+            ' Raises the unlock count to one past the selected lesson; an earlier lesson leaves it.
+            If lessonCB.SelectedIndex >= My.Settings.hindiLearningUnlockCount Then
                 My.Settings.hindiLearningUnlockCount = lessonCB.SelectedIndex + 1
             End If
             MessageBox.Show("Next Lesson is unlocked.")

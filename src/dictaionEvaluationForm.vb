@@ -50,7 +50,8 @@ Public Class dictaionEvaluationForm
         userResponseTotalWords = userResponseArray.Length
 
         crtWord = result.CheckCorrect
-        incrtWord = result.WrongCount
+        ' An extra typed word is a mistake as a wrong word is, so both count as incorrect words.
+        incrtWord = result.WrongCount + result.ExtraCount
 
         ' Omitted words at the end of the given matter were never reached, so they are not typed
         ' words; the other omitted words were skipped. With nothing typed every word is not typed.

@@ -74,6 +74,13 @@ Public MustInherit Class ProgramTest
 
     Private Shared standIn As Process
 
+    ''' <summary>
+    ''' Clicks a cell of a grid as the user does, through the grid's CellContentClick.
+    ''' </summary>
+    Protected Shared Sub ClickCell(grid As DataGridView, column As String, row As Integer)
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, New Object() {New DataGridViewCellEventArgs(grid.Columns(column).Index, row)})
+    End Sub
+
     Protected Shared Sub CloseAllForms()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Close()

@@ -152,14 +152,19 @@ Public Class activateSoftwareForm
                                         "&email=" & Uri.EscapeDataString(If(My.Settings.email, String.Empty)) &
                                         "&mobile=" & Uri.EscapeDataString(If(My.Settings.mobileNo, String.Empty))
 
-                ' Tries Chrome, then Firefox, then whatever the shell opens the URL with.
+                ' Tries Chrome, then Firefox, then whatever the shell opens the URL with, and says so if
+                ' none opens.
                 Try
                     Process.Start("chrome.exe", saleUrl)
                 Catch ex As Exception
                     Try
                         Process.Start("firefox.exe", saleUrl)
                     Catch ex2 As Exception
-                        Process.Start(saleUrl)
+                        Try
+                            Process.Start(saleUrl)
+                        Catch ex3 As Exception
+                            MessageBox.Show("Unable to open payment page: " & ex3.Message)
+                        End Try
                     End Try
                 End Try
             End If

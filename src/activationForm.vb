@@ -192,7 +192,7 @@ Public Class activationForm
         Dim keyValidityMonthsList As Integer() = {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 24, 36, 48, 60}
         For i As Integer = 0 To keyValidityMonthsList.Length - 1
             Dim keyClassMonthWise As KeyClass = getKeyOfMonthWise(keyValidityMonthsList(i), keyClass)
-            Dim keyClassListOfMonthWise As List(Of KeyClass) = getListOfKeysOfMonthWise(My.Resources.noOfKeyPattern, keyClassMonthWise)
+            Dim keyClassListOfMonthWise As List(Of KeyClass) = getListOfKeysOfMonthWise(Val(My.Resources.noOfKeyPattern), keyClassMonthWise)
             For j As Integer = 0 To keyClassListOfMonthWise.Count - 1
                 Dim kk As String = keyClassListOfMonthWise(j).tb1 + keyClassListOfMonthWise(j).tb2 + keyClassListOfMonthWise(j).tb3 + keyClassListOfMonthWise(j).tb4
                 If userEnteredKey = kk Then

@@ -26,6 +26,8 @@ Partial Public Class examSelection
         tip.InitialDelay = 0
         tip.ReshowDelay = 0
         tip.AutomaticDelay = 0
+        ' A zero pop-up delay stops the tip's timer with an error under Mono; it stays up as long as the update tips.
+        tip.AutoPopDelay = 32767
 
         tip.SetToolTip(Me.bsf, "Use this for HCM/BSF/CRPF/SSB/ITBP/CISF exam.")
 
@@ -133,7 +135,7 @@ Partial Public Class examSelection
         UtilityMethods.openForm(typingOption)
     End Sub
 
-    Private Sub dictationButton_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dictationButton_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles otherExamDictationBtn.Click
         ' Unlike the exam buttons, this one leaves rollNo as it is.
         My.Settings.chooseYourExam = "Dictation"
         My.Settings.backspaceTypeCurrentBackspaceNotCount = False
@@ -226,7 +228,7 @@ Partial Public Class examSelection
         End If
     End Sub
 
-    Private Sub liveTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub liveTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles liveTestBtn.Click
         UtilityMethods.openForm(liveTestAvailable)
     End Sub
 

@@ -121,9 +121,6 @@ Partial Public Class examSelection
         setSelectedExamSettings(languageCB_otherExam, timeCB_otherExam, ExamName.PrintMode, ExamGroupName.OtherExam)
     End Sub
 
-    Private Sub otherExamDictationBtn_Click(sender As Object, e As EventArgs) Handles otherExamDictationBtn.Click
-    End Sub
-
     ''' <summary>
     ''' UseShellExecute must stay True so the URL opens in the default browser rather than being run
     ''' as a program. A failure is shown to the user instead of escaping the click handler.
@@ -252,9 +249,13 @@ Partial Public Class examSelection
 
     ''' <summary>
     ''' Builds a replacement entry for one group. Language and time come from the combos, and the
-    ''' exams list is carried over from the existing entry unchanged.
+    ''' exams list is carried over from the existing entry unchanged. The map is first refreshed in
+    ''' place from the file, so what More... saved there is kept when the caller writes it back.
     ''' </summary>
     Private Function getExamSelectionBeanObject(examType As String, languageCB As ComboBox, timeCB As ComboBox) As ExamSelectionGroupBean
+        For Each saved In UtilityMethods.createOrReadFileAndSaveExamSetting()
+            examTypeMap(saved.Key) = saved.Value
+        Next
         ' Get user-selected values from the ComboBoxes
         Dim language As Object = If(languageCB.SelectedItem = Nothing, examTypeMap(examType).language, languageCB.SelectedItem)
         ' Time items are text that starts with the minute count, for example "10 Minutes" gives

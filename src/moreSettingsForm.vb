@@ -287,6 +287,8 @@ Public Class moreSettingsForm
         resetSetting_BT.Name = UtilityMethods.getWhoPressedMoreSettingButton()
         AddHandler resetSetting_BT.Click, AddressOf resetSettingsButtonClick
 
+        ' The hidden designer panel would keep cell (0, 1) where Mono lays out invisible controls.
+        dynamicControlSection_TLP.Controls.Remove(TableLayoutPanel4)
         dynamicControlSection_TLP.RowStyles.Add(New RowStyle(SizeType.Absolute, 32))
         dynamicControlSection_TLP.RowStyles.Add(New RowStyle(SizeType.Percent, 100))
         dynamicControlSection_TLP.Controls.Add(resetSetting_BT, 0, 0)
@@ -508,5 +510,25 @@ Public Class moreSettingsForm
 
     Private Sub highlighterCB_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles highlighterCB.CheckedChanged
 
+    End Sub
+
+    Private Sub settingsButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles settingsButton.Click
+        UtilityMethods.openForm(setting)
+    End Sub
+
+    Private Sub activateSoftware_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles activateSoftware.Click
+        If My.Settings.isSoftwareActivated = True Then
+            MessageBox.Show("Already Activated. Valid Till : " + EncryptionDecrytion.decryptValidTill(My.Settings.validTill))
+        Else
+            UtilityMethods.openForm(activationForm)
+        End If
+    End Sub
+
+    Private Sub payNowButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles payNowButton.Click
+        UtilityMethods.openForm(activateSoftwareForm)
+    End Sub
+
+    Private Sub helpButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles helpButton.Click
+        UtilityMethods.openForm(helpForm)
     End Sub
 End Class

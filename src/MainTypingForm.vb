@@ -397,6 +397,8 @@ Public Class mainTypingForm
         min = time
         sec = 0
         timerText.Text = "Time Left : " & formatTime(min) & " : " & formatTime(sec)
+        backspaceCount = 0
+        bc.Text = "Backspace Count : " & backspaceCount
         userNameText.Text = My.MySettings.Default.defaultUserName
         rollNoText.Text = My.MySettings.Default.rollNo
 
@@ -415,7 +417,6 @@ Public Class mainTypingForm
 
         whatToType.Text = paragraph
         whatToTypeArray = paragraph.Split(" ")
-        whereToType.Text = ""
 
         Dim index As Integer = 0
         spaceIndex(0) = 0
@@ -425,6 +426,7 @@ Public Class mainTypingForm
             spaceIndex(index) = anotherIndex
             anotherIndex = paragraph.IndexOf(" ", anotherIndex + 1)
         End While
+        whereToType.Text = "" ' after spaceIndex is filled: its TextChanged selects words by it
 
         ApplyTypingAreaTheme(True)
 
@@ -1017,9 +1019,10 @@ Public Class mainTypingForm
     Private Sub submitExamAndSetData()
         My.MySettings.Default.userResponse = whereToType.Text
         My.MySettings.Default.backspaceCount = backspaceCount
+        ' min holds every elapsed minute (65 for 3900 seconds) and the result forms add hour * 60 to it, so hour is 0.
         My.MySettings.Default.min = Int(totalSecond / 60)
         My.MySettings.Default.sec = totalSecond Mod 60
-        My.MySettings.Default.hour = Int(totalSecond / 3600)
+        My.MySettings.Default.hour = 0
         If My.MySettings.Default.chooseYourExam = ExamName.Highcourt_AG3 Or My.MySettings.Default.chooseYourExam = ExamName.Highcourt_JJA Then
             openForm(mpHighcourtResult)
             Me.Close()

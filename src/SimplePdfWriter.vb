@@ -469,11 +469,11 @@ Public Class SimplePdfWriter
             ' The count is objectCount+1 because free object 0 is listed first.
             WriteAscii(output, "0 " & (objectCount + 1).ToString() & vbCrLf)
             ' Each xref entry must be exactly 20 bytes: 10 digits, space, 5 digits, space, a
-            ' letter, space and CRLF.
-            WriteAscii(output, "0000000000 65535 f " & vbCrLf)
+            ' letter and CRLF.
+            WriteAscii(output, "0000000000 65535 f" & vbCrLf)
 
             For i As Integer = 0 To objectCount - 1
-                WriteAscii(output, objectOffsets(i).ToString("0000000000") & " 00000 n " & vbCrLf)
+                WriteAscii(output, objectOffsets(i).ToString("0000000000") & " 00000 n" & vbCrLf)
             Next
 
             WriteAscii(output, "trailer" & vbCrLf)

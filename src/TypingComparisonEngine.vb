@@ -1530,16 +1530,16 @@ Public Class TypingComparisonEngine
 
         If needsFormatting Then
             control.SelectAll()
-            Using selectedFont As Font = control.SelectionFont
-                If selectedFont IsNot Nothing AndAlso
-                   selectedFont.Name = control.Font.Name AndAlso
-                   selectedFont.Style = control.Font.Style AndAlso
-                   Math.Abs(selectedFont.SizeInPoints - control.Font.SizeInPoints) < 0.001 AndAlso
-                   control.SelectionColor.ToArgb() = control.ForeColor.ToArgb() AndAlso
-                   control.SelectionBackColor.ToArgb() = control.BackColor.ToArgb() Then
-                    Exit Sub
-                End If
-            End Using
+            ' Not disposed: under Mono SelectionFont is the box's own Font, which the Rtf below still uses.
+            Dim selectedFont As Font = control.SelectionFont
+            If selectedFont IsNot Nothing AndAlso
+               selectedFont.Name = control.Font.Name AndAlso
+               selectedFont.Style = control.Font.Style AndAlso
+               Math.Abs(selectedFont.SizeInPoints - control.Font.SizeInPoints) < 0.001 AndAlso
+               control.SelectionColor.ToArgb() = control.ForeColor.ToArgb() AndAlso
+               control.SelectionBackColor.ToArgb() = control.BackColor.ToArgb() Then
+                Exit Sub
+            End If
         End If
 
         Dim colors As New List(Of Color)

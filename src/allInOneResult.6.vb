@@ -180,6 +180,7 @@ Partial Public Class allInOneResult
         mpPoliceTimeTaken.Text = My.Settings.min & " min " & My.Settings.sec & " sec"
         mpPoliceTotalTypedWord.Text = whereToType1.Text.Split(" ").Length
         mpPoliceTotalKeystrokeCount.Text = whereToType1.Text.Length
+        mpPoliceTotalKeystrokePerHour.Text = "(" & Math.Ceiling(whereToType1.Text.Length / (My.Settings.hour + My.Settings.min / 60.0 + My.Settings.sec / 3600.0)) & " per hour.)"
         mpPoliceSpacingMistake.Text = spacingMistake
         mpPolicePunctuationMistake.Text = punctuationMistake
         mpPoliceCapitalizationMistake.Text = capitalizationMistake

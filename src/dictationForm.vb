@@ -81,9 +81,10 @@ Public Class dictationForm
 
             MessageBox.Show("!! Time Over !!")
 
-            My.Settings.min = Int(totalSecond / 60) Mod 60
+            ' min holds every elapsed minute (65 for 3900 seconds), so hour is 0 and not counted twice.
+            My.Settings.min = Int(totalSecond / 60)
             My.Settings.sec = totalSecond Mod 60
-            My.Settings.hour = Int(totalSecond / 3600)
+            My.Settings.hour = 0
             My.Settings.userDictationContent = dictationContent.Text
 
 
@@ -137,9 +138,9 @@ Public Class dictationForm
 
     Private Sub submitDictation_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles submitDictation.Click
 
-        My.Settings.min = Int(totalSecond / 60) Mod 60
+        My.Settings.min = Int(totalSecond / 60)
         My.Settings.sec = totalSecond Mod 60
-        My.Settings.hour = Int(totalSecond / 3600)
+        My.Settings.hour = 0
         My.Settings.userDictationContent = dictationContent.Text
 
 

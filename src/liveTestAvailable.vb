@@ -119,6 +119,8 @@ Public Class liveTestAvailable
                             End If
                         End If
                     End If
+                    ' A test that got no row gives its slot back, so row i always clicks bean i.
+                    If DataGridView1.Rows.Count < count Then count = count - 1
                 Next
             Else MessageBox.Show("No live test is available right now. please try after sometime.")
 

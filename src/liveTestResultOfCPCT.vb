@@ -63,8 +63,8 @@ Public Class liveTestResultOfCPCT
     For row = 0 To DataGridView1.Rows.Count - 1 Step 1
       DataGridView1.Rows(row).Height = 38
     Next
-    ' Column 8 holds text such as "40 wpm.", so rows are ordered by string comparison.
-    DataGridView1.Sort(DataGridView1.Columns(8), System.ComponentModel.ListSortDirection.Descending)
+    ' Column 8 holds text such as "40 wpm.", so rows are ordered by the number it starts with.
+    DataGridView1.Sort(Comparer(Of DataGridViewRow).Create(Function(a, b) Val(b.Cells(8).Value).CompareTo(Val(a.Cells(8).Value))))
     ' Serial numbers are rewritten after sorting because the index given to Rows.Add follows
     ' dictionary order.
     For i = 0 To DataGridView1.Rows.Count - 1 Step 1
@@ -137,7 +137,7 @@ Public Class liveTestResultOfCPCT
       Next
     End If
     ' Rows are added again on each keystroke, so the sort and renumbering are repeated.
-    DataGridView1.Sort(DataGridView1.Columns(8), System.ComponentModel.ListSortDirection.Descending)
+    DataGridView1.Sort(Comparer(Of DataGridViewRow).Create(Function(a, b) Val(b.Cells(8).Value).CompareTo(Val(a.Cells(8).Value))))
     For i = 0 To DataGridView1.Rows.Count - 1 Step 1
       DataGridView1.Rows(i).Cells(0).Value = i + 1
     Next

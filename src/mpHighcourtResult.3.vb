@@ -143,6 +143,7 @@ Partial Public Class mpHighcourtResult
         jjaOmmitedWord.Text = ommit
         jjaExtraTypedWord.Text = extra
         jjaExtraSpace.Text = extrasp
+        jjaTotalMistakes.Text = sum
         jjaNegativeForIncorrect.Text = "- " & (sum * 0.5)
         jjaNegativeForBackspace.Text = "- " & (CDbl(backspaceCount.Text) * 0.1)
         Dim jjaMarks As Double = jjaTotalMarks - (sum * 0.5) - (CDbl(Me.backspaceCount.Text) * 0.1)

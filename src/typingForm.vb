@@ -357,10 +357,10 @@ Partial Public Class typingForm
 
             My.Settings.backspaceCount = backspaceCount
             ' Elapsed time is split from totalSecond. For 125 seconds this gives min 2 and sec 5;
-            ' hour is computed separately from the same total.
+            ' min holds every elapsed minute (65 for 3900 seconds), so hour is 0 and not counted twice.
             My.Settings.min = CInt(Int(totalSecond / 60))
             My.Settings.sec = totalSecond Mod 60
-            My.Settings.hour = CInt(Int(totalSecond / 3600))
+            My.Settings.hour = 0
             If My.Settings.chooseYourExam = "MP High Court" Then
 
                 UtilityMethods.openForm(My.Forms.mpHighcourtResult)
@@ -561,7 +561,7 @@ Partial Public Class typingForm
             My.Settings.backspaceCount = backspaceCount
             My.Settings.min = CInt(Int(totalSecond / 60))
             My.Settings.sec = totalSecond Mod 60
-            My.Settings.hour = CInt(Int(totalSecond / 3600))
+            My.Settings.hour = 0
             If My.Settings.chooseYourExam = "MP High Court" Then
 
                 UtilityMethods.openForm(My.Forms.mpHighcourtResult)

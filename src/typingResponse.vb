@@ -68,7 +68,7 @@ Public Class typingResponse
         content = Replace(content, Space(3), Space(1))
         content = Replace(content, Space(2), Space(1))
 
-        content.Trim()
+        content = content.Trim()
 
         paraContent = content
 

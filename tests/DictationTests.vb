@@ -5,61 +5,41 @@ Imports LorbeVia.DictationComparison
 Public Class DictationTests
     Inherits ProgramTest
 
-    ''' <summary>
-    ''' The settings a test sets or the dictation path writes, kept to be put back afterwards.
-    ''' </summary>
-    Private Shared Function Keep(ParamArray names As String()) As Dictionary(Of String, Object)
-        Return names.ToDictionary(Function(n) n, Function(n) Settings(n))
-    End Function
-
-    Private Shared Sub PutBack(kept As Dictionary(Of String, Object))
-        For Each setting In kept
-            Settings(setting.Key) = setting.Value
-        Next
-    End Sub
-
-    Private Shared ReadOnly DictationSettings As String() = {"chooseYourExam", "duration", "userName", "dictationGivenContent", "userDictationContent", "min", "sec", "hour", "inbuiltRemington"}
 
     <Fact>
     Public Sub DictationPracticeIsTypedSubmittedAndEvaluated()
-        Dim kept = Keep(DictationSettings)
-        Try
-            ' As the hub and dictationOption ("Audio length") leave them for a new user.
-            Settings.chooseYourExam = "Dictation"
-            Settings.duration = CStr(Settings.Properties("duration").DefaultValue)
-            Settings.userName = "Ravi"
-            Dim matter As String = File.ReadLines("Dictation/40 wpm/matter/Sample Dictation.txt").First()
-            Settings.dictationGivenContent = matter
+        ' As the hub and dictationOption ("Audio length") leave them for a new user.
+        Settings.chooseYourExam = "Dictation"
+        Settings.duration = CStr(Settings.Properties("duration").DefaultValue)
+        Settings.userName = "Ravi"
+        Dim matter As String = File.ReadLines("Dictation/40 wpm/matter/Sample Dictation.txt").First()
+        Settings.dictationGivenContent = matter
 
-            Dim typing As New dictationForm()
-            typing.Show()
-            ' "staff" typed wrong, "both" omitted, "many" added; the rest of the matter not typed.
-            typing.dictationContent.Text = "The staf selection examinations test the number of many words typed and the care taken over them."
-            ' As if 1 hour 1 minute 30 seconds had passed.
-            GetType(dictationForm).GetField("totalSecond", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(typing, 3690)
-            typing.submitDictation.PerformClick()
+        Dim typing As New dictationForm()
+        typing.Show()
+        ' "staff" typed wrong, "both" omitted, "many" added; the rest of the matter not typed.
+        typing.dictationContent.Text = "The staf selection examinations test the number of many words typed and the care taken over them."
+        ' As if 1 hour 1 minute 30 seconds had passed.
+        GetType(dictationForm).GetField("totalSecond", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(typing, 3690)
+        typing.submitDictation.PerformClick()
 
-            Dim sheet As dictaionEvaluationForm = Application.OpenForms.OfType(Of dictaionEvaluationForm)().Single()
-            Assert.True(typing.IsDisposed)
-            Dim notTyped As Integer = matter.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries).Length - 17
-            Assert.Equal({"15", "2", "1", CStr(notTyped)}, {sheet.correctWord.Text, sheet.incorrectWord.Text, sheet.ommitedWordOfTable.Text, sheet.notTypedWordOfTable.Text})
-            Assert.Equal(Math.Round(17 / 61.5, 2) & " wpm.", sheet.grossSpeed.Text)
-            Assert.Equal(Math.Round(15 / 61.5, 2) & " wpm.", sheet.netSpeed.Text)
-            Assert.Equal("70", sheet.dictationMaxMarks.Text)
-            Assert.Equal(CStr(70 - (2 + 1 + notTyped) * 0.5), sheet.dictationTotalMarks.Text)
-            CloseAllForms()
+        Dim sheet As dictaionEvaluationForm = Application.OpenForms.OfType(Of dictaionEvaluationForm)().Single()
+        Assert.True(typing.IsDisposed)
+        Dim notTyped As Integer = matter.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries).Length - 17
+        Assert.Equal({"15", "2", "1", CStr(notTyped)}, {sheet.correctWord.Text, sheet.incorrectWord.Text, sheet.ommitedWordOfTable.Text, sheet.notTypedWordOfTable.Text})
+        Assert.Equal(Math.Round(17 / 61.5, 2) & " wpm.", sheet.grossSpeed.Text)
+        Assert.Equal(Math.Round(15 / 61.5, 2) & " wpm.", sheet.netSpeed.Text)
+        Assert.Equal("70", sheet.dictationMaxMarks.Text)
+        Assert.Equal(CStr(70 - (2 + 1 + notTyped) * 0.5), sheet.dictationTotalMarks.Text)
+        CloseAllForms()
 
-            ' Submitted at once with nothing typed: every word is not typed, and there are no speeds to show.
-            typing = New dictationForm()
-            typing.Show()
-            typing.submitDictation.PerformClick()
-            sheet = Application.OpenForms.OfType(Of dictaionEvaluationForm)().Single()
-            Assert.Equal({"0", "0", "0", CStr(notTyped + 17)}, {sheet.correctWord.Text, sheet.incorrectWord.Text, sheet.ommitedWordOfTable.Text, sheet.notTypedWordOfTable.Text})
-            Assert.Equal("N/A - No attempt", sheet.accuracy.Text)
-        Finally
-            CloseAllForms()
-            PutBack(kept)
-        End Try
+        ' Submitted at once with nothing typed: every word is not typed, and there are no speeds to show.
+        typing = New dictationForm()
+        typing.Show()
+        typing.submitDictation.PerformClick()
+        sheet = Application.OpenForms.OfType(Of dictaionEvaluationForm)().Single()
+        Assert.Equal({"0", "0", "0", CStr(notTyped + 17)}, {sheet.correctWord.Text, sheet.incorrectWord.Text, sheet.ommitedWordOfTable.Text, sheet.notTypedWordOfTable.Text})
+        Assert.Equal("N/A - No attempt", sheet.accuracy.Text)
     End Sub
 
     <Fact>
@@ -88,7 +68,6 @@ Public Class DictationTests
     Public Sub LiveDictationDownloadsIsTypedAndItsResultIsUploaded()
         StartFirebaseStandIn()
         Dim firebase As New FirebaseHelper()
-        Dim kept = Keep(DictationSettings.Concat({"attemptedLiveTestName", "paragraphContent", "dictationPath", "dictationFileName", "liveTestLanguage", "liveTestDictationUrl", "liveTestDictationName", "userIdFromDateTime", "fullName", "fullAddress"}).ToArray())
         Dim results As String = Nothing
         Dim key As String = Nothing
         Try
@@ -123,16 +102,13 @@ Public Class DictationTests
             Assert.Equal({"Test Candidate, Indore", "0", "1", "0"}, {stored.fullName, CStr(stored.incorrectWords), CStr(stored.ommitedWords), CStr(stored.remainingWords)})
             Assert.True(File.Exists("Live_Test_Attempt/" & key & ".txt"))
         Finally
-            CloseAllForms()
             If results IsNot Nothing Then firebase.PutDataSync("liveTestResult/" & key, results)
-            PutBack(kept)
         End Try
     End Sub
 
     <Fact>
     Public Sub LiveDictationResultsStayBehindActivationAndListTheStoredResults()
         StartFirebaseStandIn()
-        Dim kept = Keep("attemptedLiveTestName", "paragraphContent")
         ' The program makes its result folder on start.
         Directory.CreateDirectory("Live_Test_Result")
         Try
@@ -154,9 +130,7 @@ Public Class DictationTests
             Assert.Equal(stored.Count, results.DataGridView1.Rows.Count)
             Assert.Equal({"1", best.Key, best.Value.fullName}, {CStr(results.DataGridView1.Rows(0).Cells(0).Value), CStr(results.DataGridView1.Rows(0).Cells(1).Value), CStr(results.DataGridView1.Rows(0).Cells(2).Value)})
         Finally
-            CloseAllForms()
             File.Delete("Live_Test_Result/" & Settings.attemptedLiveTestName & ".txt")
-            PutBack(kept)
         End Try
     End Sub
 End Class

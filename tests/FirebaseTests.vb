@@ -32,6 +32,5 @@ Public Class FirebaseTests
         Assert.Equal(reviews.Count, list.DataGridView1.Rows.Count)
         Dim sum As Integer = reviews.Values.Sum(Function(r) r.userInterface + r.paragraphContent + r.speedCalculationAndMarks)
         Assert.Equal(Math.Round(sum / (15 * reviews.Count) * 5.0, 1) & " out of 5 Star", list.overallRatingValue.Text)
-        CloseAllForms()
     End Sub
 End Class

@@ -35,19 +35,6 @@ Public Class HubTests
         End If
     End Sub
 
-    Private Shared Function SettingValues() As Dictionary(Of String, Object)
-        Return Settings.Properties.Cast(Of Configuration.SettingsProperty)().ToDictionary(Function(p) p.Name, Function(p) Settings(p.Name))
-    End Function
-
-    ''' <summary>
-    ''' Puts back the settings that changed since the values were taken.
-    ''' </summary>
-    Private Shared Sub RestoreSettings(values As Dictionary(Of String, Object))
-        For Each value In values
-            If Not Equals(Settings(value.Key), value.Value) Then Settings(value.Key) = value.Value
-        Next
-    End Sub
-
     Private Shared Sub CloseForms()
         Answered(AddressOf CloseAllForms)
     End Sub
@@ -69,7 +56,6 @@ Public Class HubTests
     <InlineData("disclamer", "DisclaimerForm")>
     Public Sub HubButtonOpensItsScreen(control As String, screen As String)
         StartFirebaseStandIn()
-        Dim values = SettingValues()
         Try
             Dim hub = OpenHub()
             Dim target = CType(GetType(examSelection).GetProperty(control, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(hub), Control)
@@ -79,7 +65,6 @@ Public Class HubTests
                      End Sub)
         Finally
             CloseForms()
-            RestoreSettings(values)
         End Try
     End Sub
 
@@ -101,7 +86,6 @@ Public Class HubTests
 
     <Fact>
     Public Sub HubShowsTheMessageToUserOnlyWhenItsDialogIsSet()
-        Dim values = SettingValues()
         Try
             Settings.messageToUser = "Live test on Sunday at 10"
             Settings.showUserMessageDialog = True
@@ -116,13 +100,11 @@ Public Class HubTests
             Assert.False(PumpUntil(Function() Application.OpenForms("MessageToUserForm") IsNot Nothing, 1000))
         Finally
             CloseForms()
-            RestoreSettings(values)
         End Try
     End Sub
 
     <Fact>
     Public Sub SavedSettingsAreReadBackAfterARestart()
-        Dim values = SettingValues()
         Try
             OpenHub().settingsButton.PerformClick()
             Dim form = CType(Application.OpenForms("setting"), setting)
@@ -152,7 +134,6 @@ Public Class HubTests
             Assert.Equal(0, Settings.wordLimit)
         Finally
             CloseForms()
-            RestoreSettings(values)
             Settings.Save()
         End Try
     End Sub
@@ -226,7 +207,6 @@ Public Class HubTests
 
     <Fact>
     Public Sub ActivateRefusesAnEmptyAndAMadeUpKeyAndTheHubStaysNotActivated()
-        Dim values = SettingValues()
         Try
             If Settings.systemId = "" Then Settings.systemId = "70E4A7BF8F2B"
             Dim activated = Settings.activated
@@ -247,7 +227,6 @@ Public Class HubTests
             Assert.Contains(Settings.systemId, hub.systemIdLbl.Text)
         Finally
             CloseForms()
-            RestoreSettings(values)
         End Try
     End Sub
 

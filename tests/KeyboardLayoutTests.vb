@@ -13,31 +13,23 @@ Public Class KeyboardLayoutTests
     <InlineData(GetType(RemingtonKeyboardLayout), "Hindi")>
     Public Sub ClosingSavesTheLessonAndTypedTextAndReopeningBringsThemBack(layout As Type, area As String)
         Dim names As String() = SettingNames(area)
-        Dim before = names.ToDictionary(Function(n) n, Function(n) Settings(n))
-        Try
-            ' All three shipped lessons unlocked: unactivated, a form turns any other choice back to
-            ' the first lesson while some lesson is still locked.
-            Settings(names(0)) = 3
-            Settings(names(1)) = 0
-            Settings(names(2)) = ""
-            Dim form As Form = Open(layout)
-            ClosingMessageBoxes(Sub() Find(Of ComboBox)(form, "lessonCB").SelectedIndex = 1)
-            ClosingMessageBoxes(Sub() TypeKeys(Find(Of RichTextBox)(form, "userContent"), "An "))
-            Dim typed As String = Find(Of RichTextBox)(form, "userContent").Text
-            Assert.NotEqual("", typed)
-            form.Close()
-            Assert.Equal(1, CInt(Settings(names(1))))
-            Assert.Equal(typed, CStr(Settings(names(2))))
+        ' All three shipped lessons unlocked: unactivated, a form turns any other choice back to
+        ' the first lesson while some lesson is still locked.
+        Settings(names(0)) = 3
+        Settings(names(1)) = 0
+        Settings(names(2)) = ""
+        Dim form As Form = Open(layout)
+        ClosingMessageBoxes(Sub() Find(Of ComboBox)(form, "lessonCB").SelectedIndex = 1)
+        ClosingMessageBoxes(Sub() TypeKeys(Find(Of RichTextBox)(form, "userContent"), "An "))
+        Dim typed As String = Find(Of RichTextBox)(form, "userContent").Text
+        Assert.NotEqual("", typed)
+        form.Close()
+        Assert.Equal(1, CInt(Settings(names(1))))
+        Assert.Equal(typed, CStr(Settings(names(2))))
 
-            form = Open(layout)
-            Assert.Equal(1, Find(Of ComboBox)(form, "lessonCB").SelectedIndex)
-            Assert.Equal(typed, Find(Of RichTextBox)(form, "userContent").Text)
-        Finally
-            CloseAllForms()
-            For Each n As String In names
-                Settings(n) = before(n)
-            Next
-        End Try
+        form = Open(layout)
+        Assert.Equal(1, Find(Of ComboBox)(form, "lessonCB").SelectedIndex)
+        Assert.Equal(typed, Find(Of RichTextBox)(form, "userContent").Text)
     End Sub
 
     <Theory>
@@ -46,24 +38,16 @@ Public Class KeyboardLayoutTests
     <InlineData(GetType(RemingtonKeyboardLayout), "Hindi")>
     Public Sub FinishingALessonUnlocksTheNextAndNeverLocksOneAgain(layout As Type, area As String)
         Dim names As String() = SettingNames(area)
-        Dim before = names.ToDictionary(Function(n) n, Function(n) Settings(n))
-        Try
-            For Each unlocked As Integer In {0, 2}
-                Settings(names(0)) = unlocked
-                Settings(names(1)) = 0
-                Settings(names(2)) = ""
-                Dim form As Form = Open(layout)
-                Dim shown As List(Of String) = ClosingMessageBoxes(Sub() TypeKeys(Find(Of RichTextBox)(form, "userContent"), Find(Of RichTextBox)(form, "paraContent").Text & " "))
-                Assert.Contains(shown, Function(m) m.Contains("Next Lesson is unlocked"))
-                Assert.Equal(Math.Max(unlocked, 1), CInt(Settings(names(0))))
-                form.Close()
-            Next
-        Finally
-            CloseAllForms()
-            For Each n As String In names
-                Settings(n) = before(n)
-            Next
-        End Try
+        For Each unlocked As Integer In {0, 2}
+            Settings(names(0)) = unlocked
+            Settings(names(1)) = 0
+            Settings(names(2)) = ""
+            Dim form As Form = Open(layout)
+            Dim shown As List(Of String) = ClosingMessageBoxes(Sub() TypeKeys(Find(Of RichTextBox)(form, "userContent"), Find(Of RichTextBox)(form, "paraContent").Text & " "))
+            Assert.Contains(shown, Function(m) m.Contains("Next Lesson is unlocked"))
+            Assert.Equal(Math.Max(unlocked, 1), CInt(Settings(names(0))))
+            form.Close()
+        Next
     End Sub
 
     Private Shared Function SettingNames(area As String) As String()

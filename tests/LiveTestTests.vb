@@ -39,7 +39,6 @@ Public Class LiveTestTests
                 Assert.Equal({"You have already attempted this test."}, boxes.Texts)
             End Using
         Finally
-            CloseAllForms()
             File.Delete("Live_Test_Attempt/18-12-2026.txt")
         End Try
     End Sub
@@ -53,7 +52,6 @@ Public Class LiveTestTests
             ClickCell(list.DataGridView1, "showResult", keyRow(list, "18-12-2026"))
             Assert.Equal("Not Activated!! You can see the result only after the activation of application.", boxes.Texts.Last())
         End Using
-        CloseAllForms()
     End Sub
 
     <Theory>
@@ -78,7 +76,6 @@ Public Class LiveTestTests
             Assert.Equal({"u2", "u1"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)).ToArray())
             Assert.Equal({1, 2}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CInt(r.Cells(0).Value)).ToArray())
         Finally
-            CloseAllForms()
             File.Delete("Live_Test_Result/16-12-2026.txt")
         End Try
     End Sub
@@ -103,6 +100,5 @@ Public Class LiveTestTests
             feedback.Show()
             Assert.Equal({"Not connected with internet", "Not connected with internet", "No internet connection."}, boxes.Texts)
         End Using
-        CloseAllForms()
     End Sub
 End Class

@@ -9,11 +9,27 @@ Imports System.Threading
 ''' </summary>
 <Collection("program")>
 Public MustInherit Class ProgramTest
+    Implements IDisposable
+
     Protected Shared ReadOnly RunFolder As String = Path.Combine(Path.GetTempPath(), "lorbevia-tests")
 
     Shared Sub New()
         Directory.CreateDirectory(RunFolder)
         Environment.SetEnvironmentVariable("ProgramData", RunFolder)
+    End Sub
+
+    Private ReadOnly settingsBefore As Dictionary(Of String, Object) = Settings.Properties.Cast(Of Configuration.SettingsProperty)().ToDictionary(Function(p) p.Name, Function(p) Settings(p.Name))
+
+    ''' <summary>
+    ''' After each test: closes the forms it left open and puts back every setting it changed.
+    ''' </summary>
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        Using boxes As New MessageBoxes()
+            CloseAllForms()
+        End Using
+        For Each value In settingsBefore
+            If Not Equals(Settings(value.Key), value.Value) Then Settings(value.Key) = value.Value
+        Next
     End Sub
 
     Friend Shared ReadOnly Property Settings As LorbeVia.My.MySettings
@@ -99,9 +115,8 @@ End Class
 
 Public Class ProgramRunEnd
     Inherits ProgramTest
-    Implements IDisposable
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         StopFirebaseStandIn()
     End Sub
 End Class

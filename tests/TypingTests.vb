@@ -59,130 +59,105 @@ Public Class TypingTests
     <Fact>
     Public Sub SscTestShowsItsFiguresOnTheSscTabAndTheRrbFormulaOnItsTab()
         Using boxes As New MessageBoxes()
-            Try
-                Dim form As mainTypingForm = StartFromHub(Sub(hub) hub.sscButton.PerformClick())
-                Assert.Equal(Given, form.whatToType.Text)
-                Assert.Contains("Software not activated. only one paragraph will open.", boxes.Texts)
-                PressBackspace(form)
-                TypeAndSubmit(form, Typed, 120, boxes)
+            Dim form As mainTypingForm = StartFromHub(Sub(hub) hub.sscButton.PerformClick())
+            Assert.Equal(Given, form.whatToType.Text)
+            Assert.Contains("Software not activated. only one paragraph will open.", boxes.Texts)
+            PressBackspace(form)
+            TypeAndSubmit(form, Typed, 120, boxes)
 
-                Dim result As allInOneResult = OpenForm(Of allInOneResult)("allInOneResult")
-                Assert.Equal(1, result.TabControl1.SelectedIndex)
-                Assert.Equal("0 hr 2 min 0 sec", result.ssc_timeTaken.Text)
-                Assert.Equal({"1", "1", "1", "3", "0"}, {result.ssc_wrongTypedMistake.Text, result.ssc_ommitedWordMistake.Text, result.ssc_extraWordAdditionMistake.Text, result.ssc_totalFullMistakeCount.Text, result.ssc_totalHalfMistakeCount.Text})
-                Assert.Equal("3.00", result.ssc_totalMistakeKSCount.Text)
-                Assert.Equal("13.80", result.ssc_effectiveKSCount.Text)
-                Assert.Equal("75.00%", result.ssc_accuracy.Text)
-                Assert.Equal("8.40 WPM", result.ssc_grossSpeed.Text)
-                Assert.Equal("6.90 WPM", result.ssc_netSpeed.Text)
-                Assert.Equal("10", result.TableLayoutPanel4.Controls("sscCorrect").Text)
-                ' RRB: 5 % of 12 words allowed, (12 - 2.4 x 10) / 2 minutes.
-                Assert.Equal({"3", "0.6", "2.4", "6", "-6", "Fail"}, {result.rrb_TotalMistake.Text, result.rrb_allowedMistake.Text, result.rrb_mistakeConsiderForEvaluation.Text, result.rrb_grossSpeed.Text, result.rrb_netSpeed.Text, result.rrbFinalResult.Text})
-                Assert.Equal("1", result.backspaceCount.Text)
-            Finally
-                CloseAllForms()
-                Settings.Reload()
-            End Try
+            Dim result As allInOneResult = OpenForm(Of allInOneResult)("allInOneResult")
+            Assert.Equal(1, result.TabControl1.SelectedIndex)
+            Assert.Equal("0 hr 2 min 0 sec", result.ssc_timeTaken.Text)
+            Assert.Equal({"1", "1", "1", "3", "0"}, {result.ssc_wrongTypedMistake.Text, result.ssc_ommitedWordMistake.Text, result.ssc_extraWordAdditionMistake.Text, result.ssc_totalFullMistakeCount.Text, result.ssc_totalHalfMistakeCount.Text})
+            Assert.Equal("3.00", result.ssc_totalMistakeKSCount.Text)
+            Assert.Equal("13.80", result.ssc_effectiveKSCount.Text)
+            Assert.Equal("75.00%", result.ssc_accuracy.Text)
+            Assert.Equal("8.40 WPM", result.ssc_grossSpeed.Text)
+            Assert.Equal("6.90 WPM", result.ssc_netSpeed.Text)
+            Assert.Equal("10", result.TableLayoutPanel4.Controls("sscCorrect").Text)
+            ' RRB: 5 % of 12 words allowed, (12 - 2.4 x 10) / 2 minutes.
+            Assert.Equal({"3", "0.6", "2.4", "6", "-6", "Fail"}, {result.rrb_TotalMistake.Text, result.rrb_allowedMistake.Text, result.rrb_mistakeConsiderForEvaluation.Text, result.rrb_grossSpeed.Text, result.rrb_netSpeed.Text, result.rrbFinalResult.Text})
+            Assert.Equal("1", result.backspaceCount.Text)
         End Using
     End Sub
 
     <Fact>
     Public Sub BackspacesOfAnEarlierParagraphAreNotCountedInTheNextOne()
         Using boxes As New MessageBoxes()
-            Try
-                Dim form As mainTypingForm = StartFromHub(Sub(hub) hub.englishTestPracticeBtn.PerformClick())
-                For Each ch As Char In "An allegedly "
-                    form.whereToType.AppendText(ch)
-                Next
-                PressBackspace(form)
-                PressBackspace(form)
-                form.nextButton.PerformClick()
-                Assert.Equal("", form.whereToType.Text)
-                Assert.Equal("Backspace Count : 0", form.bc.Text)
-                PressBackspace(form)
-                TypeAndSubmit(form, Typed, 120, boxes)
+            Dim form As mainTypingForm = StartFromHub(Sub(hub) hub.englishTestPracticeBtn.PerformClick())
+            For Each ch As Char In "An allegedly "
+                form.whereToType.AppendText(ch)
+            Next
+            PressBackspace(form)
+            PressBackspace(form)
+            form.nextButton.PerformClick()
+            Assert.Equal("", form.whereToType.Text)
+            Assert.Equal("Backspace Count : 0", form.bc.Text)
+            PressBackspace(form)
+            TypeAndSubmit(form, Typed, 120, boxes)
 
-                Dim result As allInOneResult = OpenForm(Of allInOneResult)("allInOneResult")
-                Assert.Equal(0, result.TabControl1.SelectedIndex)
-                Assert.Equal("1", result.backspaceCount.Text)
-                Assert.Equal({"10", "3", "6.5 wpm.", "5 wpm.", "76.92 %"}, {result.correctWord.Text, result.incorrectWord.Text, result.grossSpeed.Text, result.netSpeed.Text, result.accuracy.Text})
-            Finally
-                CloseAllForms()
-                Settings.Reload()
-            End Try
+            Dim result As allInOneResult = OpenForm(Of allInOneResult)("allInOneResult")
+            Assert.Equal(0, result.TabControl1.SelectedIndex)
+            Assert.Equal("1", result.backspaceCount.Text)
+            Assert.Equal({"10", "3", "6.5 wpm.", "5 wpm.", "76.92 %"}, {result.correctWord.Text, result.incorrectWord.Text, result.grossSpeed.Text, result.netSpeed.Text, result.accuracy.Text})
         End Using
     End Sub
 
     <Fact>
     Public Sub TimeFiguresOfA65MinuteTestCountItsMinutesOnce()
         Using boxes As New MessageBoxes()
-            Try
-                Dim language As New ComboBox()
-                language.Items.Add(ParagraphType.English)
-                language.SelectedIndex = 0
-                Dim time As New ComboBox()
-                time.Items.Add("65 Minute")
-                time.SelectedIndex = 0
-                UtilityMethods.setSelectedExamSettings(language, time, ExamName.SSC, ExamGroupName.AllIndia)
-                Dim form As mainTypingForm = OpenForm(Of mainTypingForm)("mainTypingForm")
-                form.whereToType.Text = Given
-                ' 65 minutes run down; the next tick finds 00 : 00 and submits.
-                Tick(form, 65 * 60 + 1)
-                Assert.Contains("!! Time Over !!", boxes.Texts)
+            Dim language As New ComboBox()
+            language.Items.Add(ParagraphType.English)
+            language.SelectedIndex = 0
+            Dim time As New ComboBox()
+            time.Items.Add("65 Minute")
+            time.SelectedIndex = 0
+            UtilityMethods.setSelectedExamSettings(language, time, ExamName.SSC, ExamGroupName.AllIndia)
+            Dim form As mainTypingForm = OpenForm(Of mainTypingForm)("mainTypingForm")
+            form.whereToType.Text = Given
+            ' 65 minutes run down; the next tick finds 00 : 00 and submits.
+            Tick(form, 65 * 60 + 1)
+            Assert.Contains("!! Time Over !!", boxes.Texts)
 
-                ' 12 words, 83 characters (16.6 standard words) in 65 minutes.
-                Dim result As allInOneResult = OpenForm(Of allInOneResult)("allInOneResult")
-                Assert.Equal({"65 min 0 sec", "0 hr 65 min 0 sec"}, {result.timeTaken.Text, result.ssc_timeTaken.Text})
-                Assert.Equal({"0.18 wpm.", "2 keystroke per min.", "77 keystroke per hour."}, {result.grossSpeed.Text, result.grossKsPerMin.Text, result.grossKsPerHour.Text})
-                Assert.Equal({"0.26 WPM", "(77 per hour.)", "(77 per hour.)"}, {result.ssc_grossSpeed.Text, result.rrb_keystrokeCountPerHour.Text, result.mpPoliceTotalKeystrokePerHour.Text})
-            Finally
-                CloseAllForms()
-                Settings.Reload()
-            End Try
+            ' 12 words, 83 characters (16.6 standard words) in 65 minutes.
+            Dim result As allInOneResult = OpenForm(Of allInOneResult)("allInOneResult")
+            Assert.Equal({"65 min 0 sec", "0 hr 65 min 0 sec"}, {result.timeTaken.Text, result.ssc_timeTaken.Text})
+            Assert.Equal({"0.18 wpm.", "2 keystroke per min.", "77 keystroke per hour."}, {result.grossSpeed.Text, result.grossKsPerMin.Text, result.grossKsPerHour.Text})
+            Assert.Equal({"0.26 WPM", "(77 per hour.)", "(77 per hour.)"}, {result.ssc_grossSpeed.Text, result.rrb_keystrokeCountPerHour.Text, result.mpPoliceTotalKeystrokePerHour.Text})
         End Using
     End Sub
 
     <Fact>
     Public Sub HighcourtTestShowsTheAg3AndJjaSheets()
         Using boxes As New MessageBoxes()
-            Try
-                Dim form As mainTypingForm = StartFromHub(Sub(hub) hub.mpHighcourtButton.PerformClick())
-                Dim court As String = form.whatToType.Text.Trim()
-                Assert.StartsWith("It is a long established fact", court)
-                PressBackspace(form)
-                PressBackspace(form)
-                TypeAndSubmit(form, court.Replace("long established fact", "long establised fact").Replace(" that a reader ", " that reader ").Replace(" distracted by", " very distracted by"), 120, boxes)
+            Dim form As mainTypingForm = StartFromHub(Sub(hub) hub.mpHighcourtButton.PerformClick())
+            Dim court As String = form.whatToType.Text.Trim()
+            Assert.StartsWith("It is a long established fact", court)
+            PressBackspace(form)
+            PressBackspace(form)
+            TypeAndSubmit(form, court.Replace("long established fact", "long establised fact").Replace(" that a reader ", " that reader ").Replace(" distracted by", " very distracted by"), 120, boxes)
 
-                Dim result As mpHighcourtResult = OpenForm(Of mpHighcourtResult)("mpHighcourtResult")
-                Assert.Equal(0, result.tabControl.SelectedIndex)
-                Assert.Equal({"96", "94", "1", "1", "1"}, {result.totalWords.Text, result.correctWord.Text, result.incorrectWord.Text, result.ommitedWords.Text, result.extraTypedWords.Text})
-                Assert.Equal({"47.5 wpm.", "47 wpm.", "98.95 %", "2 min 0 sec."}, {result.grossSpeed.Text, result.netSpeed.Text, result.accuracy.Text, result.timeTaken.Text})
-                ' 3 mistakes at 0.5 and 2 backspaces at 0.1: 50 - 1.5 - 0.2 and 40 - 1.5 - 0.2.
-                Assert.Equal({"3", "- 1.5", "- 0.2", "48.3"}, {result.ag3TotalMistakes.Text, result.ag3NegativeForIncorrect.Text, result.ag3NegativeForBackspace.Text, result.ag3TotalMarks.Text})
-                Assert.Equal({"3", "- 1.5", "- 0.2", "38.3"}, {result.jjaTotalMistakes.Text, result.jjaNegativeForIncorrect.Text, result.jjaNegativeForBackspace.Text, result.jjaTotalMarks.Text})
-                Assert.Contains("Software not activated.", boxes.Texts)
-            Finally
-                CloseAllForms()
-                Settings.Reload()
-            End Try
+            Dim result As mpHighcourtResult = OpenForm(Of mpHighcourtResult)("mpHighcourtResult")
+            Assert.Equal(0, result.tabControl.SelectedIndex)
+            Assert.Equal({"96", "94", "1", "1", "1"}, {result.totalWords.Text, result.correctWord.Text, result.incorrectWord.Text, result.ommitedWords.Text, result.extraTypedWords.Text})
+            Assert.Equal({"47.5 wpm.", "47 wpm.", "98.95 %", "2 min 0 sec."}, {result.grossSpeed.Text, result.netSpeed.Text, result.accuracy.Text, result.timeTaken.Text})
+            ' 3 mistakes at 0.5 and 2 backspaces at 0.1: 50 - 1.5 - 0.2 and 40 - 1.5 - 0.2.
+            Assert.Equal({"3", "- 1.5", "- 0.2", "48.3"}, {result.ag3TotalMistakes.Text, result.ag3NegativeForIncorrect.Text, result.ag3NegativeForBackspace.Text, result.ag3TotalMarks.Text})
+            Assert.Equal({"3", "- 1.5", "- 0.2", "38.3"}, {result.jjaTotalMistakes.Text, result.jjaNegativeForIncorrect.Text, result.jjaNegativeForBackspace.Text, result.jjaTotalMarks.Text})
+            Assert.Contains("Software not activated.", boxes.Texts)
         End Using
     End Sub
 
     <Fact>
     Public Sub UpPoliceTestShowsWordAndKeystrokeSpeeds()
         Using boxes As New MessageBoxes()
-            Try
-                Dim form As mainTypingForm = StartFromHub(Sub(hub) hub.upPoliceBtn.PerformClick())
-                TypeAndSubmit(form, Typed, 120, boxes)
+            Dim form As mainTypingForm = StartFromHub(Sub(hub) hub.upPoliceBtn.PerformClick())
+            TypeAndSubmit(form, Typed, 120, boxes)
 
-                Dim result As upResults = OpenForm(Of upResults)("upResults")
-                Assert.Equal({"10", "3", "12", "84", "2 min 0 sec"}, {result.correctWord.Text, result.incorrectWord.Text, result.totalTypedWords.Text, result.keystrokeCount.Text, result.timeTaken.Text})
-                Assert.Equal({"6.5 wpm.", "5 wpm.", "76.92 %", "8.4 wpm.", "6.9 wpm."}, {result.grossSpeed.Text, result.netSpeed.Text, result.accuracy.Text, result.grossSpeedFiveChar.Text, result.netSpeedFiveChar.Text})
-                Assert.Equal({"42 keystroke per min.", "2520 keystroke per hour.", "35 keystroke per min.", "2070 keystroke per hour."}, {result.grossKsPerMin.Text, result.grossKsPerHour.Text, result.netKsPerMin.Text, result.netKsPerHour.Text})
-            Finally
-                CloseAllForms()
-                Settings.Reload()
-            End Try
+            Dim result As upResults = OpenForm(Of upResults)("upResults")
+            Assert.Equal({"10", "3", "12", "84", "2 min 0 sec"}, {result.correctWord.Text, result.incorrectWord.Text, result.totalTypedWords.Text, result.keystrokeCount.Text, result.timeTaken.Text})
+            Assert.Equal({"6.5 wpm.", "5 wpm.", "76.92 %", "8.4 wpm.", "6.9 wpm."}, {result.grossSpeed.Text, result.netSpeed.Text, result.accuracy.Text, result.grossSpeedFiveChar.Text, result.netSpeedFiveChar.Text})
+            Assert.Equal({"42 keystroke per min.", "2520 keystroke per hour.", "35 keystroke per min.", "2070 keystroke per hour."}, {result.grossKsPerMin.Text, result.grossKsPerHour.Text, result.netKsPerMin.Text, result.netKsPerHour.Text})
         End Using
     End Sub
 
@@ -206,7 +181,6 @@ Public Class TypingTests
             Finally
                 If hub IsNot Nothing Then hub.languageCB_MP.SelectedIndex = 0
                 CloseAllForms()
-                Settings.Reload()
             End Try
         End Using
     End Sub
@@ -227,30 +201,20 @@ Public Class TypingTests
     <Fact>
     Public Sub SscSheetCountsMistakesInKeystrokes()
         StoreFinishedTest()
-        Try
-            Dim result As New sscTypingResult()
-            result.Show()
-            ' Full mistake keystrokes: tidal 5 + hit 3 + very 4 = 12; 84 - 12 = 72 effective.
-            Assert.Equal({"12", "12", "72", "14.29 %", "85.71 %"}, {result.totalFullMistakeCount_KS.Text, result.totalMistakeCount_KS.Text, result.totalEffectiveKeystrokeCount.Text, result.mistakePercentage.Text, result.accuracyPercentage.Text})
-            Assert.Equal({"8.4 wpm.", "7.2 wpm.", "2520", "16.8", "Not Qualified"}, {result.grossSpeed.Text, result.netSpeed.Text, result.keyStrokePerHour.Text, result.totalTypedWord.Text, result.qualified.Text})
-        Finally
-            CloseAllForms()
-            Settings.Reload()
-        End Try
+        Dim result As New sscTypingResult()
+        result.Show()
+        ' Full mistake keystrokes: tidal 5 + hit 3 + very 4 = 12; 84 - 12 = 72 effective.
+        Assert.Equal({"12", "12", "72", "14.29 %", "85.71 %"}, {result.totalFullMistakeCount_KS.Text, result.totalMistakeCount_KS.Text, result.totalEffectiveKeystrokeCount.Text, result.mistakePercentage.Text, result.accuracyPercentage.Text})
+        Assert.Equal({"8.4 wpm.", "7.2 wpm.", "2520", "16.8", "Not Qualified"}, {result.grossSpeed.Text, result.netSpeed.Text, result.keyStrokePerHour.Text, result.totalTypedWord.Text, result.qualified.Text})
     End Sub
 
     <Fact>
     Public Sub RrbNtpcSheetAllowsFivePercentOfTheTypedWords()
         StoreFinishedTest()
-        Try
-            Dim result As New rrbNtpcTypingResponse()
-            result.Show()
-            ' 84 / 5 = 16.8 words, 0.84 allowed, 3 - 0.84 = 2.16 counted at 10 words each.
-            Assert.Equal({"16.8", "3", "0.84", "2.16", "8.4 wpm.", "-2.4 wpm.", "Not Qualified"}, {result.totalTypedWord.Text, result.totalMistakes.Text, result.allowedMistakes.Text, result.mistakesConsiderForEvaluation.Text, result.grossSpeed.Text, result.netSpeed.Text, result.qualified.Text})
-        Finally
-            CloseAllForms()
-            Settings.Reload()
-        End Try
+        Dim result As New rrbNtpcTypingResponse()
+        result.Show()
+        ' 84 / 5 = 16.8 words, 0.84 allowed, 3 - 0.84 = 2.16 counted at 10 words each.
+        Assert.Equal({"16.8", "3", "0.84", "2.16", "8.4 wpm.", "-2.4 wpm.", "Not Qualified"}, {result.totalTypedWord.Text, result.totalMistakes.Text, result.allowedMistakes.Text, result.mistakesConsiderForEvaluation.Text, result.grossSpeed.Text, result.netSpeed.Text, result.qualified.Text})
     End Sub
 
     <Fact>

@@ -11,6 +11,32 @@ Public Class FirebaseTests
     End Sub
 
     <Fact>
+    Public Sub UserDetailsAreStoredUnderTheNewUserIdAndAnEmptyNameIsRefused()
+        StartFirebaseStandIn()
+        Settings.userIdFromDateTime = ""
+        Dim form As New userDetailsForm()
+        form.Show()
+        Using boxes As New MessageBoxes()
+            form.submitButton.PerformClick()
+            Assert.Equal({"Any field can't be left blank."}, boxes.Texts)
+        End Using
+        Assert.Equal("", Settings.userIdFromDateTime)
+
+        form.fullNameTxtBox.Text = "Ravi Kumar"
+        form.mobileNoTxtBox.Text = "9876543210"
+        form.emailIdTxtBox.Text = "ravi@example.com"
+        form.fullAddressTxtBox.Text = "Bhopal, MP"
+        form.mpCpctChkBox.Checked = True
+        Using boxes As New MessageBoxes()
+            form.submitButton.PerformClick()
+            Assert.Contains("Thankyou!! Enjoy with exam ready application.", boxes.Texts)
+        End Using
+        Dim stored As UserDetailsBean = JsonHelper.FromJson(Of UserDetailsBean)(New FirebaseHelper().GetDataSync("Users/" & Settings.userIdFromDateTime))
+        Assert.Equal({"Ravi Kumar", "9876543210", "ravi@example.com", "Bhopal, MP", "MP CPCT"}, {stored.fullName, stored.mobile, stored.email, stored.address, stored.examsYouArePreparing})
+        Assert.NotNull(Application.OpenForms("examSelection"))
+    End Sub
+
+    <Fact>
     Public Sub FeedbackIsStoredAndListedWithTheRating()
         StartFirebaseStandIn()
         Settings.userIdFromDateTime = "18122610000000"

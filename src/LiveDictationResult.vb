@@ -66,27 +66,11 @@ Public Class LiveDictationResult
     ''' </summary>
     Public Sub setDataGridViewWidth()
         dataGridViewWidth = DataGridView1.Width
-        Dim c0 As DataGridViewColumn = DataGridView1.Columns(0)
-        c0.Width = (dataGridViewWidth * 6) / 100
-        c0.Frozen = True
-        Dim c1 As DataGridViewColumn = DataGridView1.Columns(1)
-        c1.Width = (dataGridViewWidth * 14) / 100
-        c1.Frozen = False
-        Dim c2 As DataGridViewColumn = DataGridView1.Columns(2)
-        c2.Width = (dataGridViewWidth * 30) / 100
-        c2.Frozen = False
-        Dim c3 As DataGridViewColumn = DataGridView1.Columns(3)
-        c3.Width = (dataGridViewWidth * 12) / 100
-        c3.Frozen = False
-        Dim c4 As DataGridViewColumn = DataGridView1.Columns(4)
-        c4.Width = (dataGridViewWidth * 12) / 100
-        c4.Frozen = False
-        Dim c5 As DataGridViewColumn = DataGridView1.Columns(5)
-        c5.Width = (dataGridViewWidth * 12) / 100
-        c5.Frozen = False
-        Dim c6 As DataGridViewColumn = DataGridView1.Columns(6)
-        c6.Width = (dataGridViewWidth * 12) / 100
-        c6.Frozen = False
+        Dim percentages() As Integer = {6, 14, 30, 12, 12, 12, 12}
+        For i As Integer = 0 To percentages.Length - 1
+            DataGridView1.Columns(i).Width = (dataGridViewWidth * percentages(i)) / 100
+            DataGridView1.Columns(i).Frozen = (i = 0)
+        Next
     End Sub
 
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged

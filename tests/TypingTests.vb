@@ -221,6 +221,7 @@ Public Class TypingTests
     Public Sub EngineSortsEachMistakeIntoItsClass()
         Dim cases As New List(Of Tuple(Of String, String, String, MistakeType)) From {
             Tuple.Create("one two three", "one too three", "English", MistakeType.WronglyTyped),
+            Tuple.Create("hit Japan now", "hit Japn now", "English", MistakeType.WronglyTyped),
             Tuple.Create("one two three", "one three", "English", MistakeType.OmittedWord),
             Tuple.Create("one two three", "one two four three", "English", MistakeType.ExtraWord),
             Tuple.Create("one in to three", "one into three", "English", MistakeType.SpacingType1),

@@ -37,7 +37,7 @@ Public Class dictaionEvaluationForm
         userResponse.Font = New Font(My.Settings.fontName, My.Settings.englishFontSize, FontStyle.Regular)
 
         'Set given content and user response in form
-        givenContent.Text = removeSpacesAndLineBreaks(My.Settings.dictationGivenContent).Trim()
+        givenContent.Text = Trim(removeSpacesAndLineBreaks(My.Settings.dictationGivenContent))
         userResponse.Text = My.Settings.userDictationContent
 
         ' Both boxes are rebuilt and coloured by the checker: wrong words red, omitted words on red,

@@ -72,60 +72,56 @@ Public Class dictationOption
         My.Settings.ParaType = "Hindi"
 
 
-        If durationCB.SelectedItem = "Audio length" Then
+        ' A path that points to the audio file.
+        Dim path As Object = Application.StartupPath & "/Dictation/" & dictationSpeedCB.SelectedItem & "/"
 
-            ' A path that points to the audio file.
-            Dim path As Object = Application.StartupPath & "/Dictation/" & dictationSpeedCB.SelectedItem & "/"
+        Dim fileName As Object = selectDictationCB.SelectedItem & ".mp3"
 
-            Dim fileName As Object = selectDictationCB.SelectedItem & ".mp3"
+        ' Setting this path and filename which we can directly use in the dictation form
 
-            ' Setting this path and filename which we can directly use in the dictation form
+        My.Settings.dictationPath = path
+        My.Settings.dictationFileName = fileName
 
-            My.Settings.dictationPath = path
-            My.Settings.dictationFileName = fileName
+        ' The above line will provide us the path where audio file is stored.
+        ' Now we need a txt file to retrieve the dictation matter which is stored in the txt file.
 
-            ' The above line will provide us the path where audio file is stored.
-            ' Now we need a txt file to retrieve the dictation matter which is stored in the txt file.
+        Dim cryptData As String = ""
 
-            Dim cryptData As String = ""
+        ' This will give us the txt file that is located in path whose name is same as the audio file.
+        Dim mattetTxtFileName As String = My.Settings.dictationFileName.Substring(0, My.Settings.dictationFileName.Length - 4)
 
-            ' This will give us the txt file that is located in path whose name is same as the audio file.
-            Dim mattetTxtFileName As String = My.Settings.dictationFileName.Substring(0, My.Settings.dictationFileName.Length - 4)
+        Dim dictationStorePath As String = My.Settings.dictationPath
 
-            Dim dictationStorePath As String = My.Settings.dictationPath
-
-            Dim mattetFullPath As String = dictationStorePath & "/matter/" & mattetTxtFileName & ".txt"
-            If My.Computer.FileSystem.FileExists(mattetFullPath) Then
-                Dim reader As StreamReader = Nothing
-                Try
-                    reader = New StreamReader(mattetFullPath)
-                    ' Only the first line is read, so the whole passage must sit on one line.
-                    cryptData = reader.ReadLine
-                Finally
-                    If reader IsNot Nothing Then reader.Close()
-                End Try
-            Else
-                ' The test still opens, with cryptData left empty.
-                MessageBox.Show("Dictation paragraph is not present.")
-            End If
-
-
-            Dim data As String = ""
+        Dim mattetFullPath As String = dictationStorePath & "/matter/" & mattetTxtFileName & ".txt"
+        If My.Computer.FileSystem.FileExists(mattetFullPath) Then
+            Dim reader As StreamReader = Nothing
             Try
-                ' Any decryption failure, such as text that is not Base64, falls back to the line
-                ' as read, so plain-text matter files also work.
-                data = passwordDecrypt("", cryptData, "key")
-            Catch ex As Exception
-                data = cryptData
+                reader = New StreamReader(mattetFullPath)
+                ' Only the first line is read, so the whole passage must sit on one line.
+                cryptData = reader.ReadLine
+            Finally
+                If reader IsNot Nothing Then reader.Close()
             End Try
-
-            My.Settings.dictationGivenContent = data
-
-
         Else
+            ' The test still opens, with cryptData left empty.
+            MessageBox.Show("Dictation paragraph is not present.")
+        End If
 
-            ' Only fixed durations are stored here; the audio-length branch leaves
-            ' My.Settings.duration unchanged and sets the path, file name and passage instead.
+
+        Dim data As String = ""
+        Try
+            ' Any decryption failure, such as text that is not Base64, falls back to the line
+            ' as read, so plain-text matter files also work.
+            data = passwordDecrypt("", cryptData, "key")
+        Catch ex As Exception
+            data = cryptData
+        End Try
+
+        My.Settings.dictationGivenContent = data
+
+        If durationCB.SelectedItem <> "Audio length" Then
+
+            ' Only fixed durations are stored here; "Audio length" leaves My.Settings.duration unchanged.
             My.Settings.duration = durationCB.SelectedItem
 
         End If

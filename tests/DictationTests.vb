@@ -8,15 +8,24 @@ Public Class DictationTests
 
     <Fact>
     Public Sub DictationPracticeIsTypedSubmittedAndEvaluated()
-        ' As the hub and dictationOption ("Audio length") leave them for a new user.
-        Settings.chooseYourExam = "Dictation"
-        Settings.duration = CStr(Settings.Properties("duration").DefaultValue)
-        Settings.userName = "Ravi"
         Dim matter As String = File.ReadLines("Dictation/40 wpm/matter/Sample Dictation.txt").First()
+        ' The hub's message dialog is left out here.
+        Settings.showUserMessageDialog = False
+        Dim hub As New examSelection()
+        hub.Show()
+        hub.otherExamDictationBtn.PerformClick()
+        ' 40 wpm and its first dictation are chosen on opening; a fixed duration loads it too.
+        Dim options As dictationOption = Application.OpenForms.OfType(Of dictationOption)().Single()
+        options.username.Text = "Ravi"
+        options.durationCB.SelectedItem = "8 Minute"
+        Using boxes As New MessageBoxes()
+            options.startTest.PerformClick()
+        End Using
+        Dim typing As dictationForm = Application.OpenForms.OfType(Of dictationForm)().Single()
+        Assert.Equal({Application.StartupPath & "/Dictation/40 wpm/", "Sample Dictation.mp3", "8 Minute", "07 : 59"}, {Settings.dictationPath, Settings.dictationFileName, Settings.duration, typing.timerText.Text})
+        ' The program reads the matter from its own folder, which under the test host is the host's
+        ' folder, without dictations; the matter is given here as it is read there.
         Settings.dictationGivenContent = matter
-
-        Dim typing As New dictationForm()
-        typing.Show()
         ' "staff" typed wrong, "both" omitted, "many" added; the rest of the matter not typed.
         typing.dictationContent.Text = "The staf selection examinations test the number of many words typed and the care taken over them."
         ' As if 1 hour 1 minute 30 seconds had passed.
@@ -40,6 +49,20 @@ Public Class DictationTests
         sheet = Application.OpenForms.OfType(Of dictaionEvaluationForm)().Single()
         Assert.Equal({"0", "0", "0", CStr(notTyped + 17)}, {sheet.correctWord.Text, sheet.incorrectWord.Text, sheet.ommitedWordOfTable.Text, sheet.notTypedWordOfTable.Text})
         Assert.Equal("N/A - No attempt", sheet.accuracy.Text)
+
+        ' Repeated at a speed with no dictations: the test opens without matter and all that is
+        ' typed is extra.
+        sheet.repeatTestBtn.PerformClick()
+        Using boxes As New MessageBoxes()
+            options = Application.OpenForms.OfType(Of dictationOption)().Single()
+            options.dictationSpeedCB.SelectedItem = "35 wpm"
+            options.startTest.PerformClick()
+        End Using
+        typing = Application.OpenForms.OfType(Of dictationForm)().Single()
+        typing.dictationContent.Text = "two words"
+        typing.submitDictation.PerformClick()
+        sheet = Application.OpenForms.OfType(Of dictaionEvaluationForm)().Single()
+        Assert.Equal({"", "0", "2"}, {sheet.givenContent.Text, sheet.correctWord.Text, sheet.incorrectWord.Text})
     End Sub
 
     <Fact>

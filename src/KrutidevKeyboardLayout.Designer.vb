@@ -205,9 +205,9 @@ Partial Class KrutidevKeyboardLayout
         'TableLayoutPanel12
         '
         Me.TableLayoutPanel12.ColumnCount = 3
-        Me.TableLayoutPanel12.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 49.0!))
-        Me.TableLayoutPanel12.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 31.0!))
-        Me.TableLayoutPanel12.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
+        Me.TableLayoutPanel12.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel12.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 340.0!))
+        Me.TableLayoutPanel12.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 270.0!))
         Me.TableLayoutPanel12.Controls.Add(Me.Panel1, 0, 0)
         Me.TableLayoutPanel12.Controls.Add(Me.Panel3, 1, 0)
         Me.TableLayoutPanel12.Controls.Add(Me.Panel4, 2, 0)
@@ -234,7 +234,7 @@ Partial Class KrutidevKeyboardLayout
         Me.Panel1.Location = New System.Drawing.Point(0, 0)
         Me.Panel1.Margin = New System.Windows.Forms.Padding(0)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(658, 30)
+        Me.Panel1.Size = New System.Drawing.Size(734, 30)
         Me.Panel1.TabIndex = 0
         '
         'Label1
@@ -318,16 +318,16 @@ Partial Class KrutidevKeyboardLayout
         Me.Panel3.Controls.Add(Me.speedWPMLbl)
         Me.Panel3.Controls.Add(Me.timerLbl)
         Me.Panel3.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Panel3.Location = New System.Drawing.Point(658, 0)
+        Me.Panel3.Location = New System.Drawing.Point(734, 0)
         Me.Panel3.Margin = New System.Windows.Forms.Padding(0)
         Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(416, 30)
+        Me.Panel3.Size = New System.Drawing.Size(340, 30)
         Me.Panel3.TabIndex = 1
         '
         'timerLbl
         '
         Me.timerLbl.AutoSize = True
-        Me.timerLbl.Location = New System.Drawing.Point(3, 8)
+        Me.timerLbl.Location = New System.Drawing.Point(62, 8)
         Me.timerLbl.Name = "timerLbl"
         Me.timerLbl.Size = New System.Drawing.Size(65, 13)
         Me.timerLbl.TabIndex = 0
@@ -336,7 +336,7 @@ Partial Class KrutidevKeyboardLayout
         'speedWPMLbl
         '
         Me.speedWPMLbl.AutoSize = True
-        Me.speedWPMLbl.Location = New System.Drawing.Point(75, 8)
+        Me.speedWPMLbl.Location = New System.Drawing.Point(148, 1)
         Me.speedWPMLbl.Name = "speedWPMLbl"
         Me.speedWPMLbl.Size = New System.Drawing.Size(76, 13)
         Me.speedWPMLbl.TabIndex = 1
@@ -345,7 +345,7 @@ Partial Class KrutidevKeyboardLayout
         'Label7
         '
         Me.Label7.AutoSize = True
-        Me.Label7.Location = New System.Drawing.Point(172, 8)
+        Me.Label7.Location = New System.Drawing.Point(136, 8)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(9, 13)
         Me.Label7.TabIndex = 2
@@ -354,7 +354,7 @@ Partial Class KrutidevKeyboardLayout
         'speedCPMLbl
         '
         Me.speedCPMLbl.AutoSize = True
-        Me.speedCPMLbl.Location = New System.Drawing.Point(184, 8)
+        Me.speedCPMLbl.Location = New System.Drawing.Point(148, 15)
         Me.speedCPMLbl.Name = "speedCPMLbl"
         Me.speedCPMLbl.Size = New System.Drawing.Size(74, 13)
         Me.speedCPMLbl.TabIndex = 3
@@ -363,7 +363,7 @@ Partial Class KrutidevKeyboardLayout
         'ksphLbl
         '
         Me.ksphLbl.AutoSize = True
-        Me.ksphLbl.Location = New System.Drawing.Point(282, 8)
+        Me.ksphLbl.Location = New System.Drawing.Point(230, 8)
         Me.ksphLbl.Name = "ksphLbl"
         Me.ksphLbl.Size = New System.Drawing.Size(50, 13)
         Me.ksphLbl.TabIndex = 4
@@ -371,7 +371,7 @@ Partial Class KrutidevKeyboardLayout
         '
         'pausePlayBtn
         '
-        Me.pausePlayBtn.Location = New System.Drawing.Point(358, 3)
+        Me.pausePlayBtn.Location = New System.Drawing.Point(3, 3)
         Me.pausePlayBtn.Name = "pausePlayBtn"
         Me.pausePlayBtn.Size = New System.Drawing.Size(50, 24)
         Me.pausePlayBtn.TabIndex = 5

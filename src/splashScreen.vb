@@ -13,7 +13,9 @@ Public Class splashScreen
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        If Not My.Application.StartupTasksCompleted Then Return
+        ' A modal dialog (the update form's message) disables the splash, and a disabled form
+        ' ignores Close under Mono, so the splash waits until it is enabled again.
+        If Not My.Application.StartupTasksCompleted OrElse Not Enabled Then Return
         Timer1.Enabled = False
         If StringHelper.IsNullOrWhiteSpace(My.Settings.userIdFromDateTime) Then
             UtilityMethods.openForm(My.Forms.userDetailsForm)

@@ -56,51 +56,39 @@ Public Class HubTests
     <InlineData("disclamer", "DisclaimerForm")>
     Public Sub HubButtonOpensItsScreen(control As String, screen As String)
         StartFirebaseStandIn()
-        Try
-            Dim hub = OpenHub()
-            Dim target = CType(GetType(examSelection).GetProperty(control, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(hub), Control)
-            Answered(Sub()
-                         ClickOn(target)
-                         Assert.True(PumpUntil(Function() Application.OpenForms(screen) IsNot Nothing))
-                     End Sub)
-        Finally
-            CloseForms()
-        End Try
+        Dim hub = OpenHub()
+        Dim target = CType(GetType(examSelection).GetProperty(control, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(hub), Control)
+        Answered(Sub()
+                     ClickOn(target)
+                     Assert.True(PumpUntil(Function() Application.OpenForms(screen) IsNot Nothing))
+                 End Sub)
     End Sub
 
     <Fact>
     Public Sub LiveTestButtonOpensTheLiveTestListEvenWhenTheBrowserFails()
         StartFirebaseStandIn()
-        Try
-            Dim hub = OpenHub()
-            Dim messages = Answered(Sub()
-                                        hub.liveTestBtn.PerformClick()
-                                        Assert.True(PumpUntil(Function() Application.OpenForms("liveTestAvailable") IsNot Nothing))
-                                    End Sub)
-            Assert.NotEmpty(CType(Application.OpenForms("liveTestAvailable"), liveTestAvailable).DataGridView1.Rows)
-            Assert.All(messages, Sub(m) Assert.StartsWith("Unable to open live typing test", m))
-        Finally
-            CloseForms()
-        End Try
+        Dim hub = OpenHub()
+        Dim messages = Answered(Sub()
+                                    hub.liveTestBtn.PerformClick()
+                                    Assert.True(PumpUntil(Function() Application.OpenForms("liveTestAvailable") IsNot Nothing))
+                                End Sub)
+        Assert.NotEmpty(CType(Application.OpenForms("liveTestAvailable"), liveTestAvailable).DataGridView1.Rows)
+        Assert.All(messages, Sub(m) Assert.StartsWith("Unable to open live typing test", m))
     End Sub
 
     <Fact>
     Public Sub HubShowsTheMessageToUserOnlyWhenItsDialogIsSet()
-        Try
-            Settings.messageToUser = "Live test on Sunday at 10"
-            Settings.showUserMessageDialog = True
-            Dim hub = OpenHub()
-            Assert.True(PumpUntil(Function() Application.OpenForms("MessageToUserForm") IsNot Nothing))
-            Assert.Equal("Live test on Sunday at 10", CType(Application.OpenForms("MessageToUserForm"), MessageToUserForm).messageLabel.Text)
-            Assert.Equal("Live test on Sunday at 10", hub.marqueeLbl.Text)
-            CloseForms()
+        Settings.messageToUser = "Live test on Sunday at 10"
+        Settings.showUserMessageDialog = True
+        Dim hub = OpenHub()
+        Assert.True(PumpUntil(Function() Application.OpenForms("MessageToUserForm") IsNot Nothing))
+        Assert.Equal("Live test on Sunday at 10", CType(Application.OpenForms("MessageToUserForm"), MessageToUserForm).messageLabel.Text)
+        Assert.Equal("Live test on Sunday at 10", hub.marqueeLbl.Text)
+        CloseForms()
 
-            Settings.showUserMessageDialog = False
-            OpenHub()
-            Assert.False(PumpUntil(Function() Application.OpenForms("MessageToUserForm") IsNot Nothing, 1000))
-        Finally
-            CloseForms()
-        End Try
+        Settings.showUserMessageDialog = False
+        OpenHub()
+        Assert.False(PumpUntil(Function() Application.OpenForms("MessageToUserForm") IsNot Nothing, 1000))
     End Sub
 
     <Fact>
@@ -145,122 +133,114 @@ Public Class HubTests
         Return form.dynamicControlSection_TLP.Controls.OfType(Of TableLayoutPanel)().Single(Function(p) p.Tag IsNot Nothing).Controls.OfType(Of TableLayoutPanel)().Single(Function(p) CStr(p.Tag) = exam)
     End Function
 
+    ''' <summary>
+    ''' Runs the action, then closes its forms and puts the exam settings file back as it was.
+    ''' </summary>
+    Private Shared Sub KeepingExamSettings(action As Action)
+        Dim file As Byte() = If(IO.File.Exists("examSettings.txt"), IO.File.ReadAllBytes("examSettings.txt"), Nothing)
+        Try
+            action()
+        Finally
+            CloseForms()
+            If file Is Nothing Then IO.File.Delete("examSettings.txt") Else IO.File.WriteAllBytes("examSettings.txt", file)
+            UtilityMethods.setExamSelectionGroupBeanObject(Nothing)
+        End Try
+    End Sub
+
     Private Shared Function SavedExam(group As String, exam As String) As ExamSelectionBean
         Return UtilityMethods.createOrReadFileAndSaveExamSetting()(group).exams.Single(Function(x) x.examName = exam)
     End Function
 
     <Fact>
     Public Sub MoreSettingsSavesAnExamToTheSettingsFileAndResetRestoresTheGroup()
-        Dim file As Byte() = If(IO.File.Exists("examSettings.txt"), IO.File.ReadAllBytes("examSettings.txt"), Nothing)
-        Try
-            OpenHub().moreSetting_allIndia.PerformClick()
-            Dim form = CType(Application.OpenForms("moreSettingsForm"), moreSettingsForm)
-            Dim groupGrid = ExamGrid(form, ExamName.RRB).Parent
-            Assert.Equal(ExamGroupName.AllIndia, groupGrid.Tag)
-            Assert.Equal(1, form.dynamicControlSection_TLP.GetPositionFromControl(groupGrid).Row)
-            Assert.Equal(New String() {ExamName.RRB, ExamName.SSC, ExamName.BSF, ExamName.AllInOne}, groupGrid.Controls.OfType(Of TableLayoutPanel)().Select(Function(p) CStr(p.Tag)).ToArray())
+        KeepingExamSettings(Sub()
+                                OpenHub().moreSetting_allIndia.PerformClick()
+                                Dim form = CType(Application.OpenForms("moreSettingsForm"), moreSettingsForm)
+                                Dim groupGrid = ExamGrid(form, ExamName.RRB).Parent
+                                Assert.Equal(ExamGroupName.AllIndia, groupGrid.Tag)
+                                Assert.Equal(1, form.dynamicControlSection_TLP.GetPositionFromControl(groupGrid).Row)
+                                Assert.Equal(New String() {ExamName.RRB, ExamName.SSC, ExamName.BSF, ExamName.AllInOne}, groupGrid.Controls.OfType(Of TableLayoutPanel)().Select(Function(p) CStr(p.Tag)).ToArray())
 
-            Dim rrb = ExamGrid(form, ExamName.RRB)
-            rrb.Controls("wordLimit").Text = "250"
-            CType(rrb.Controls("wordHighlighter"), CheckBox).Checked = True
-            Assert.Equal({"Setting saved successfully"}, Answered(AddressOf CType(rrb.Controls(ExamName.RRB), Button).PerformClick))
-            Assert.Equal(250, SavedExam(ExamGroupName.AllIndia, ExamName.RRB).wordLimit)
-            Assert.True(SavedExam(ExamGroupName.AllIndia, ExamName.RRB).wordHighlighter)
+                                Dim rrb = ExamGrid(form, ExamName.RRB)
+                                rrb.Controls("wordLimit").Text = "250"
+                                CType(rrb.Controls("wordHighlighter"), CheckBox).Checked = True
+                                Assert.Equal({"Setting saved successfully"}, Answered(AddressOf CType(rrb.Controls(ExamName.RRB), Button).PerformClick))
+                                Assert.Equal(250, SavedExam(ExamGroupName.AllIndia, ExamName.RRB).wordLimit)
+                                Assert.True(SavedExam(ExamGroupName.AllIndia, ExamName.RRB).wordHighlighter)
 
-            Dim reset = form.dynamicControlSection_TLP.Controls.OfType(Of Button)().Single()
-            Assert.Equal({"Exam Settings Reset Successfully."}, Answered(AddressOf reset.PerformClick))
-            Assert.Equal(300, SavedExam(ExamGroupName.AllIndia, ExamName.RRB).wordLimit)
-            Assert.Equal("300", rrb.Controls("wordLimit").Text)
-        Finally
-            CloseForms()
-            If file Is Nothing Then IO.File.Delete("examSettings.txt") Else IO.File.WriteAllBytes("examSettings.txt", file)
-            UtilityMethods.setExamSelectionGroupBeanObject(Nothing)
-        End Try
+                                Dim reset = form.dynamicControlSection_TLP.Controls.OfType(Of Button)().Single()
+                                Assert.Equal({"Exam Settings Reset Successfully."}, Answered(AddressOf reset.PerformClick))
+                                Assert.Equal(300, SavedExam(ExamGroupName.AllIndia, ExamName.RRB).wordLimit)
+                                Assert.Equal("300", rrb.Controls("wordLimit").Text)
+                            End Sub)
     End Sub
 
     <Fact>
     Public Sub HubCombosAreSavedShownNextTimeAndKeepWhatMoreSettingsSaved()
-        Dim file As Byte() = If(IO.File.Exists("examSettings.txt"), IO.File.ReadAllBytes("examSettings.txt"), Nothing)
-        Try
-            Dim hub = OpenHub()
-            hub.moreSetting_allIndia.PerformClick()
-            Dim rrb = ExamGrid(CType(Application.OpenForms("moreSettingsForm"), moreSettingsForm), ExamName.RRB)
-            rrb.Controls("wordLimit").Text = "250"
-            Answered(AddressOf CType(rrb.Controls(ExamName.RRB), Button).PerformClick)
+        KeepingExamSettings(Sub()
+                                Dim hub = OpenHub()
+                                hub.moreSetting_allIndia.PerformClick()
+                                Dim rrb = ExamGrid(CType(Application.OpenForms("moreSettingsForm"), moreSettingsForm), ExamName.RRB)
+                                rrb.Controls("wordLimit").Text = "250"
+                                Answered(AddressOf CType(rrb.Controls(ExamName.RRB), Button).PerformClick)
 
-            hub.languageCB_allIndia.SelectedItem = ParagraphType.Hindi
-            hub.timeCB_allIndia.SelectedItem = "15 Minute"
-            Assert.Equal(ParagraphType.Hindi, UtilityMethods.createOrReadFileAndSaveExamSetting()(ExamGroupName.AllIndia).language)
-            Assert.Equal(15, UtilityMethods.createOrReadFileAndSaveExamSetting()(ExamGroupName.AllIndia).time)
-            Assert.Equal(250, SavedExam(ExamGroupName.AllIndia, ExamName.RRB).wordLimit)
-            CloseForms()
+                                hub.languageCB_allIndia.SelectedItem = ParagraphType.Hindi
+                                hub.timeCB_allIndia.SelectedItem = "15 Minute"
+                                Assert.Equal(ParagraphType.Hindi, UtilityMethods.createOrReadFileAndSaveExamSetting()(ExamGroupName.AllIndia).language)
+                                Assert.Equal(15, UtilityMethods.createOrReadFileAndSaveExamSetting()(ExamGroupName.AllIndia).time)
+                                Assert.Equal(250, SavedExam(ExamGroupName.AllIndia, ExamName.RRB).wordLimit)
+                                CloseForms()
 
-            hub = OpenHub()
-            Assert.Equal(ParagraphType.Hindi, hub.languageCB_allIndia.SelectedItem)
-            Assert.Equal("15 Minute", hub.timeCB_allIndia.SelectedItem)
-        Finally
-            CloseForms()
-            If file Is Nothing Then IO.File.Delete("examSettings.txt") Else IO.File.WriteAllBytes("examSettings.txt", file)
-            UtilityMethods.setExamSelectionGroupBeanObject(Nothing)
-        End Try
+                                hub = OpenHub()
+                                Assert.Equal(ParagraphType.Hindi, hub.languageCB_allIndia.SelectedItem)
+                                Assert.Equal("15 Minute", hub.timeCB_allIndia.SelectedItem)
+                            End Sub)
     End Sub
 
     <Fact>
     Public Sub ActivateRefusesAnEmptyAndAMadeUpKeyAndTheHubStaysNotActivated()
-        Try
-            If Settings.systemId = "" Then Settings.systemId = "70E4A7BF8F2B"
-            Dim activated = Settings.activated
-            Dim hub = OpenHub()
-            hub.activateSoftware.PerformClick()
-            Dim form = CType(Application.OpenForms("activationForm"), activationForm)
-            Assert.Equal({"Please enter complete key. Key length should be 16 characters."}, Answered(AddressOf form.activateButton.PerformClick))
+        If Settings.systemId = "" Then Settings.systemId = "70E4A7BF8F2B"
+        Dim activated = Settings.activated
+        Dim hub = OpenHub()
+        hub.activateSoftware.PerformClick()
+        Dim form = CType(Application.OpenForms("activationForm"), activationForm)
+        Assert.Equal({"Please enter complete key. Key length should be 16 characters."}, Answered(AddressOf form.activateButton.PerformClick))
 
-            form.TextBox1.Text = "1234"
-            form.TextBox2.Text = "5678"
-            form.TextBox3.Text = "9012"
-            form.TextBox4.Text = "3456"
-            Assert.Equal({"Incorrect Key."}, Answered(AddressOf form.activateButton.PerformClick))
-            Assert.False(Settings.isSoftwareActivated)
-            Assert.Equal(activated, Settings.activated)
-            Assert.False(form.IsDisposed)
-            Assert.Equal(Drawing.Color.Red, hub.systemIdLbl.ForeColor)
-            Assert.Contains(Settings.systemId, hub.systemIdLbl.Text)
-        Finally
-            CloseForms()
-        End Try
+        form.TextBox1.Text = "1234"
+        form.TextBox2.Text = "5678"
+        form.TextBox3.Text = "9012"
+        form.TextBox4.Text = "3456"
+        Assert.Equal({"Incorrect Key."}, Answered(AddressOf form.activateButton.PerformClick))
+        Assert.False(Settings.isSoftwareActivated)
+        Assert.Equal(activated, Settings.activated)
+        Assert.False(form.IsDisposed)
+        Assert.Equal(Drawing.Color.Red, hub.systemIdLbl.ForeColor)
+        Assert.Contains(Settings.systemId, hub.systemIdLbl.Text)
     End Sub
 
     <Fact>
     Public Sub HowToActivateShowsThePlansAndAQrCodeAndBuyNowDoesNotCrash()
-        Try
-            OpenHub().payNowButton.PerformClick()
-            Dim form = CType(Application.OpenForms("activateSoftwareForm"), activateSoftwareForm)
-            Assert.Equal(6, form.DataGridView1.Rows.Count)
-            Assert.NotNull(form.PictureBox1.Image)
-            Dim messages = Answered(Sub() GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.DataGridView1, {New DataGridViewCellEventArgs(3, 0)}))
-            Assert.All(messages, Sub(m) Assert.StartsWith("Unable to open payment page", m))
-            Assert.False(form.IsDisposed)
-        Finally
-            CloseForms()
-        End Try
+        OpenHub().payNowButton.PerformClick()
+        Dim form = CType(Application.OpenForms("activateSoftwareForm"), activateSoftwareForm)
+        Assert.Equal(6, form.DataGridView1.Rows.Count)
+        Assert.NotNull(form.PictureBox1.Image)
+        Dim messages = Answered(Sub() GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.DataGridView1, {New DataGridViewCellEventArgs(3, 0)}))
+        Assert.All(messages, Sub(m) Assert.StartsWith("Unable to open payment page", m))
+        Assert.False(form.IsDisposed)
     End Sub
 
     <Fact>
     Public Sub MoreSettingsButtonsOpenTheirScreensAsTheHubsDo()
-        Try
-            OpenHub().moreSetting_MP.PerformClick()
-            Dim form = CType(Application.OpenForms("moreSettingsForm"), moreSettingsForm)
-            Answered(Sub()
-                         form.helpButton.PerformClick()
-                         form.settingsButton.PerformClick()
-                         form.payNowButton.PerformClick()
-                         form.activateSoftware.PerformClick()
-                     End Sub)
-            For Each screen In {"helpForm", "setting", "activateSoftwareForm", "activationForm"}
-                Assert.NotNull(Application.OpenForms(screen))
-            Next
-        Finally
-            CloseForms()
-        End Try
+        OpenHub().moreSetting_MP.PerformClick()
+        Dim form = CType(Application.OpenForms("moreSettingsForm"), moreSettingsForm)
+        Answered(Sub()
+                     form.helpButton.PerformClick()
+                     form.settingsButton.PerformClick()
+                     form.payNowButton.PerformClick()
+                     form.activateSoftware.PerformClick()
+                 End Sub)
+        For Each screen In {"helpForm", "setting", "activateSoftwareForm", "activationForm"}
+            Assert.NotNull(Application.OpenForms(screen))
+        Next
     End Sub
 End Class

@@ -407,6 +407,11 @@ Namespace My
 
                 End Try
 
+                ' Mono saves a setting never assigned as an empty value, so each setting is given its own value once
+                For Each setting As System.Configuration.SettingsProperty In My.Settings.Properties
+                    My.Settings(setting.Name) = My.Settings(setting.Name)
+                Next
+
             Catch ex As System.Exception
                 System.Diagnostics.Debug.WriteLine("Startup error: " & ex.Message)
             End Try

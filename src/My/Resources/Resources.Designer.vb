@@ -1267,7 +1267,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Looks up a localized string similar to &lt;mangal_space&gt;.
+        '''  Looks up a localized string similar to ‌‌‌.
         '''</summary>
         Friend ReadOnly Property mangalSpace() As String
             Get
@@ -1392,7 +1392,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Looks up a localized string similar to &lt;Neeche_Bindi&gt;.
+        '''  Looks up a localized string similar to ़.
         '''</summary>
         Friend ReadOnly Property NeecheBindi() As String
             Get

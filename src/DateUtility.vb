@@ -27,9 +27,12 @@ Public Class DateUtility
             Try
                 request = WebRequest.Create("https://timeapi.io/api/Time/current/zone?timeZone=asia/kolkata")
                 request.Timeout = 3000
-                Dim response As WebResponse = request.GetResponse()
-                Dim reader As StreamReader = New StreamReader(response.GetResponseStream())
-                Dim onlineTimestring As String = reader.ReadToEnd()
+                Dim onlineTimestring As String
+                Using response As WebResponse = request.GetResponse()
+                    Using reader As StreamReader = New StreamReader(response.GetResponseStream())
+                        onlineTimestring = reader.ReadToEnd()
+                    End Using
+                End Using
                 Dim data__1 = JsonHelper.FromJson(Of OnlineDateBean)(onlineTimestring)
                 Dim dat = data__1.datetime
                 ' Expects "yyyy-MM-ddTHH:mm:ss.fraction". A value with no "." throws here and
@@ -55,9 +58,12 @@ Public Class DateUtility
                 Try
                     request = WebRequest.Create("http://worldtimeapi.org/api/timezone/Asia/Kolkata")
                     request.Timeout = 3000
-                    Dim response As WebResponse = request.GetResponse()
-                    Dim reader As StreamReader = New StreamReader(response.GetResponseStream())
-                    Dim onlineTimestring As String = reader.ReadToEnd()
+                    Dim onlineTimestring As String
+                    Using response As WebResponse = request.GetResponse()
+                        Using reader As StreamReader = New StreamReader(response.GetResponseStream())
+                            onlineTimestring = reader.ReadToEnd()
+                        End Using
+                    End Using
                     Dim data__1 = JsonHelper.FromJson(Of OnlineDateBean)(onlineTimestring)
                     Dim dat = data__1.datetime
                     day = (dat.Split("T")(0)).Split("-")(2)
@@ -159,7 +165,7 @@ Public Class DateUtility
         Dim dateString As String() = datee.Split("-")
         If (dateString.Length = 3) Then
             If (dateString(1) = 12) Then
-                d = dateString(0) - 1
+                d = If(dateString(0) = 1, 1, dateString(0) - 1)
                 m = 1
                 y = dateString(2) + 1
             Else

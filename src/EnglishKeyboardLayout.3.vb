@@ -46,13 +46,13 @@ Partial Public Class EnglishKeyboardLayout
         lessonCB.Items.Clear()
 
         While (count < englishLessonFiles.Length)
-            paragraphName = englishLessonFiles(count).Substring(englishPracticeDirectoryLength, englishLessonFiles(count).Length - englishPracticeDirectoryLength - 4)
-
             ' Only .txt files become lessons.
             If (englishLessonFiles(count).EndsWith(".txt") = False) Then
                 count += 1
                 Continue While
             End If
+
+            paragraphName = englishLessonFiles(count).Substring(englishPracticeDirectoryLength, englishLessonFiles(count).Length - englishPracticeDirectoryLength - 4)
 
             lessonCB.Items.Add(paragraphName)
 
@@ -125,11 +125,10 @@ Partial Public Class EnglishKeyboardLayout
             tabBtn.BackColor = Color.Green
         ElseIf e.KeyCode = Keys.CapsLock Then
             capsBtn.BackColor = Color.Green
-        ElseIf e.KeyCode = Keys.LControlKey Then
+        ElseIf e.KeyCode = Keys.ControlKey Then
             leftCtrlBtn.BackColor = Color.Green
-        ElseIf e.KeyCode = Keys.RControlKey Then
             rightCtrlBtn.BackColor = Color.Green
-        ElseIf e.KeyCode = Keys.Alt Then
+        ElseIf e.KeyCode = Keys.Menu Then
             leftAltBtn.BackColor = Color.Green
         ElseIf e.KeyCode = Keys.Enter Then
             enterBtn.BackColor = Color.Red
@@ -148,7 +147,7 @@ Partial Public Class EnglishKeyboardLayout
 
 
         If highlighterCB.SelectedIndex = 0 Then
-            If userContent.Text.Length < paraContent.Text.Length Then
+            If userContent.Text.Length < paraContent.Text.Length AndAlso e.KeyChar <> ControlChars.Back Then
                 ' KeyPress fires before the character is inserted, so the current text length is
                 ' the index of the character being typed. Once the whole lesson is typed, keys are
                 ' no longer checked.
@@ -193,7 +192,7 @@ Partial Public Class EnglishKeyboardLayout
 
                 ' When the typed word is already as long as the lesson word, the key, including
                 ' the separating space, is not checked.
-                If currentWordTypedUntilNowLength < currentSelectedIndex.Length Then
+                If currentWordTypedUntilNowLength < currentSelectedIndex.Length AndAlso e.KeyChar <> ControlChars.Back Then
 
                     If currentSelectedIndex(currentWordTypedUntilNowLength) <> e.KeyChar Then
 
@@ -248,11 +247,10 @@ Partial Public Class EnglishKeyboardLayout
             tabBtn.BackColor = Color.Transparent
         ElseIf e.KeyCode = Keys.CapsLock Then
             capsBtn.BackColor = Color.Transparent
-        ElseIf e.KeyCode = Keys.LControlKey Then
+        ElseIf e.KeyCode = Keys.ControlKey Then
             leftCtrlBtn.BackColor = Color.Transparent
-        ElseIf e.KeyCode = Keys.RControlKey Then
             rightCtrlBtn.BackColor = Color.Transparent
-        ElseIf e.KeyCode = Keys.Alt Then
+        ElseIf e.KeyCode = Keys.Menu Then
             leftAltBtn.BackColor = Color.Transparent
         ElseIf e.KeyCode = Keys.Enter Then
             enterBtn.BackColor = Color.Transparent
@@ -308,8 +306,12 @@ Partial Public Class EnglishKeyboardLayout
             infoLbl.BackColor = Color.Transparent
             infoLbl.Visible = False
 
+            Dim oldLeftImage As Image = leftHand.BackgroundImage
+            Dim oldRightImage As Image = rightHand.BackgroundImage
             leftHand.BackgroundImage = Image.FromFile("Other Files/left.jpg")
             rightHand.BackgroundImage = Image.FromFile("Other Files/right.jpg")
+            If oldLeftImage IsNot Nothing Then oldLeftImage.Dispose()
+            If oldRightImage IsNot Nothing Then oldRightImage.Dispose()
         Else
             ' Turning highlighting on also shows the on-screen keyboard.
             showKeyboard.Checked = True

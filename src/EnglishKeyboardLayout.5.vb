@@ -29,8 +29,12 @@ Partial Public Class EnglishKeyboardLayout
             ' index, 5 thumb. No suffix means the neutral hand. Paths are relative to the current
             ' working directory, so "Other Files" must sit under it, or Image.FromFile throws
             ' FileNotFoundException here.
+            Dim oldLeftImage As Image = leftHand.BackgroundImage
+            Dim oldRightImage As Image = rightHand.BackgroundImage
             leftHand.BackgroundImage = Image.FromFile("Other Files/left.jpg")
             rightHand.BackgroundImage = Image.FromFile("Other Files/right.jpg")
+            If oldLeftImage IsNot Nothing Then oldLeftImage.Dispose()
+            If oldRightImage IsNot Nothing Then oldRightImage.Dispose()
 
             ' This is captured before any branch writes the label; the wrong-keystroke path below
             ' puts it back.

@@ -11,6 +11,10 @@ Public NotInheritable Class JsonHelper
     Private Sub New()
     End Sub
 
+    ' Objects currently being written on this thread, so a reference back to one of them is not
+    ' followed again.
+    <ThreadStatic> Private Shared _inProgress As List(Of Object)
+
     ''' <summary>
     ''' Any exception during serialization also yields "null", so a failed write cannot be told
     ''' apart from a null input.
@@ -113,6 +117,11 @@ Public NotInheritable Class JsonHelper
             Return SerializeSimple(value)
         End If
 
+        ' Enums are written as their underlying number
+        If type.IsEnum Then
+            Return SerializeSimple(Convert.ChangeType(value, [Enum].GetUnderlyingType(type), CultureInfo.InvariantCulture))
+        End If
+
         ' Handle arrays
         If type.IsArray Then
             Return SerializeArray(CType(value, Array))
@@ -194,7 +203,7 @@ Public NotInheritable Class JsonHelper
         End If
 
         If type Is GetType(DateTime) Then
-            Dim dt As DateTime = CDate(value)
+            Dim dt As DateTime = CDate(value).ToUniversalTime()
             Return """" & dt.ToString("yyyy-MM-ddTHH:mm:ss.fffZ", CultureInfo.InvariantCulture) & """"
         End If
 
@@ -313,9 +322,16 @@ Public NotInheritable Class JsonHelper
         Dim type As Type = obj.GetType()
 
         ' Skip System types
-        If type.Namespace IsNot Nothing AndAlso type.Namespace.StartsWith("System.") Then
+        If type.Namespace IsNot Nothing AndAlso (type.Namespace = "System" OrElse type.Namespace.StartsWith("System.")) Then
             Return """" & EscapeString(obj.ToString()) & """"
         End If
+
+        ' An object already being written higher up is written as null
+        If _inProgress Is Nothing Then _inProgress = New List(Of Object)()
+        For Each seen As Object In _inProgress
+            If seen Is obj Then Return "null"
+        Next
+        _inProgress.Add(obj)
 
         Dim sb As New StringBuilder()
         sb.Append("{")
@@ -365,6 +381,8 @@ Public NotInheritable Class JsonHelper
                 ' Skip any field that causes an error
             End Try
         Next
+
+        _inProgress.RemoveAt(_inProgress.Count - 1)
 
         sb.Append("}")
         Return sb.ToString()
@@ -524,6 +542,18 @@ Public NotInheritable Class JsonHelper
     Private Shared Function ConvertValue(value As Object, targetType As Type) As Object
         If value Is Nothing OrElse value Is DBNull.Value Then
             Return Nothing
+        End If
+
+        ' Nullable targets use the conversion of their underlying type
+        If Nullable.GetUnderlyingType(targetType) IsNot Nothing Then
+            targetType = Nullable.GetUnderlyingType(targetType)
+        End If
+
+        If targetType.IsEnum Then
+            If TypeOf value Is String Then
+                Return [Enum].Parse(targetType, CStr(value), True)
+            End If
+            Return [Enum].ToObject(targetType, value)
         End If
 
         ' Handle basic conversions

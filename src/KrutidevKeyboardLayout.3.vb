@@ -35,11 +35,11 @@ Partial Public Class KrutidevKeyboardLayout
         While (i < fileNames.Length)
             ' The name drops the folder prefix with its separator and the last four characters
             ' (".txt"), e.g. "English Practice\Lesson 1.txt" starts at 17 and gives "Lesson 1".
-            lessonName = fileNames(i).Substring(lenghtOfFolderName, fileNames(i).Length - lenghtOfFolderName - 4)
             If Not fileNames(i).EndsWith(".txt") Then
                 i += 1
                 Continue While
             End If
+            lessonName = fileNames(i).Substring(lenghtOfFolderName, fileNames(i).Length - lenghtOfFolderName - 4)
             lessonCB.Items.Add(lessonName)
             i += 1
         End While
@@ -90,11 +90,10 @@ Partial Public Class KrutidevKeyboardLayout
             tabBtn.BackColor = Color.Green
         ElseIf e.KeyCode = Keys.CapsLock Then
             capsBtn.BackColor = Color.Green
-        ElseIf e.KeyCode = Keys.LControlKey Then
+        ElseIf e.KeyCode = Keys.ControlKey Then
             leftCtrlBtn.BackColor = Color.Green
-        ElseIf e.KeyCode = Keys.RControlKey Then
             rightCtrlBtn.BackColor = Color.Green
-        ElseIf e.KeyCode = Keys.Alt Then
+        ElseIf e.KeyCode = Keys.Menu Then
             leftAltBtn.BackColor = Color.Green
         ElseIf e.KeyCode = Keys.Enter Then
             enterBtn.BackColor = Color.Red
@@ -111,7 +110,7 @@ Partial Public Class KrutidevKeyboardLayout
 
     Private Sub userContent_KeyPress(sender As Object, e As KeyPressEventArgs) Handles userContent.KeyPress
         If (highlighterCB.SelectedIndex = 0) Then
-            If userContent.Text.Length < paraContent.Text.Length Then
+            If userContent.Text.Length < paraContent.Text.Length AndAlso e.KeyChar <> ControlChars.Back Then
                 ' The length check above keeps this index inside the paragraph; once the user text
                 ' is as long as the paragraph, nothing is checked.
                 If (e.KeyChar = paraContent.Text(userContent.Text.Length)) Then
@@ -147,14 +146,18 @@ Partial Public Class KrutidevKeyboardLayout
         ElseIf highlighterCB.SelectedIndex = 1 Then
             ' The current word's index is the number of spaces typed, e.g. "ab c" splits into 2
             ' parts, which selects paragraph word 1.
-            Dim wordInParagraph As String = paraContent.Text.Split(" ")(userContent.Text.Split(" ").Length - 1)
+            Dim paragraphWords() As String = paraContent.Text.Split(" ")
+            If userContent.Text.Split(" ").Length > paragraphWords.Length Then
+                Exit Sub
+            End If
+            Dim wordInParagraph As String = paragraphWords(userContent.Text.Split(" ").Length - 1)
             Dim wordInUserContent() As String = userContent.Text.Split(" ")
             ' This is the count of characters typed in the current word, which is also the offset
             ' of the expected character in the paragraph word.
             Dim charCountOfWordInUserContent As Integer = wordInUserContent(wordInUserContent.Length - 1).Length
             ' Keys past the end of the paragraph word, including the separating space, are not
             ' checked.
-            If charCountOfWordInUserContent < wordInParagraph.Length Then
+            If charCountOfWordInUserContent < wordInParagraph.Length AndAlso e.KeyChar <> ControlChars.Back Then
                 If Not (wordInParagraph(charCountOfWordInUserContent) = e.KeyChar) Then
                     correctCharacterTyped = False
 
@@ -203,11 +206,10 @@ Partial Public Class KrutidevKeyboardLayout
             tabBtn.BackColor = Color.Transparent
         ElseIf e.KeyCode = Keys.CapsLock Then
             capsBtn.BackColor = Color.Transparent
-        ElseIf e.KeyCode = Keys.LControlKey Then
+        ElseIf e.KeyCode = Keys.ControlKey Then
             leftCtrlBtn.BackColor = Color.Transparent
-        ElseIf e.KeyCode = Keys.RControlKey Then
             rightCtrlBtn.BackColor = Color.Transparent
-        ElseIf e.KeyCode = Keys.Alt Then
+        ElseIf e.KeyCode = Keys.Menu Then
             leftAltBtn.BackColor = Color.Transparent
         ElseIf e.KeyCode = Keys.Enter Then
             enterBtn.BackColor = Color.Transparent

@@ -125,7 +125,7 @@ Partial Public Class EnglishKeyboardLayout
         'highlight the previously typed character depending upon the range of characters to be highlighted.
         'if the userContent.Text.Length < paraContent.Text.Length, then only highlight the target character and if
         'userContent.Test.Length > paraContent.Test.Length i-e the userContents characters have alrlread finished, then do nothing.
-        If userContent.Text.Length - 1 >= 1 And userContent.Text.Length + 1 <= paraContent.Text.Length Then
+        If userContent.Text.Length - 1 >= 1 And userContent.Text.Length <= paraContent.Text.Length Then
 
             'highlight and unhighligt the characters accordingly
             paraContent.Select(userContent.Text.Length - 1, 1)
@@ -192,7 +192,8 @@ Partial Public Class EnglishKeyboardLayout
             paraContent.Select(1, 1)
             paraContent.SelectionBackColor = Color.Transparent
 
-        ElseIf userContent.Text.Length >= paraContent.Text.Length Then
+        End If
+        If userContent.Text.Length >= paraContent.Text.Length Then
             'userconent.Text.length >= paraContent.Text.length, this part is executed when the target character is greater than the
             'length of paraCOntent which is equivalent to userContent.Text.Length - 1
             If lessonCB.SelectedIndex >= My.Settings.englishLearningUnlockCount Then
@@ -339,6 +340,7 @@ Partial Public Class EnglishKeyboardLayout
             End If
         End If
 
+        Static lessonCompletedShown As Boolean
         ' A space typed after the last word makes the typed split one longer than the paragraph's.
         If userContent.Text.Split(" ").Length = paraContent.Text.Split(" ").Length + 1 And userContent.Text.EndsWith(" ") Then
             'typing of the last word
@@ -352,13 +354,21 @@ Partial Public Class EnglishKeyboardLayout
             If lessonCB.SelectedIndex >= My.Settings.englishLearningUnlockCount Then
                 My.Settings.englishLearningUnlockCount = lessonCB.SelectedIndex + 1
             End If
-            MessageBox.Show("Lesson Completed. Next Lesson is unlocked.")
+            If Not lessonCompletedShown Then
+                MessageBox.Show("Lesson Completed. Next Lesson is unlocked.")
+            End If
+            lessonCompletedShown = True
         ElseIf userContent.Text.Split(" ").Length > paraContent.Text.Split(" ").Length Then
             'executed when the lesson is nearing the end.
             If lessonCB.SelectedIndex >= My.Settings.englishLearningUnlockCount Then
                 My.Settings.englishLearningUnlockCount = lessonCB.SelectedIndex + 1
             End If
-            MessageBox.Show("Lesson Completed. Next Lesson is unlocked.")
+            If Not lessonCompletedShown Then
+                MessageBox.Show("Lesson Completed. Next Lesson is unlocked.")
+            End If
+            lessonCompletedShown = True
+        Else
+            lessonCompletedShown = False
         End If
     End Sub
 

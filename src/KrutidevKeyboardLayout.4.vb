@@ -97,9 +97,9 @@ Partial Public Class KrutidevKeyboardLayout
             findKeyboardButton(paraContent.Text.Chars(userContent.Text.Length), Color.Green)
         End If
 
-        ' This branch needs at least two typed characters and at least one lesson character still
-        ' untyped.
-        If userContent.Text.Length - 1 >= 1 And userContent.Text.Length + 1 <= paraContent.Text.Length Then
+        ' This branch needs at least two typed characters and no more typed characters than the
+        ' lesson has.
+        If userContent.Text.Length - 1 >= 1 And userContent.Text.Length <= paraContent.Text.Length Then
             paraContent.Select(userContent.Text.Length - 1, 1)
             If paraContent.Text.Chars(userContent.Text.Length - 1) = userContent.Text.Chars(userContent.Text.Length - 1) Then
                 paraContent.SelectionColor = Color.Green
@@ -161,7 +161,8 @@ Partial Public Class KrutidevKeyboardLayout
             paraContent.Select(1, 1)
             paraContent.SelectionBackColor = Color.Transparent
 
-        ElseIf userContent.Text.Length >= paraContent.Text.Length Then
+        End If
+        If userContent.Text.Length >= paraContent.Text.Length Then
             If lessonCB.SelectedIndex < My.Settings.krutidevLearningUnlockCount Then
 
             Else
@@ -311,6 +312,7 @@ Partial Public Class KrutidevKeyboardLayout
 
         End If
 
+        Static lessonCompletedShown As Boolean
         ' One more split part than the lesson has words, with a trailing space, means the last
         ' word was finished.
         If userContent.Text.Split(" ").Length = paraContent.Text.Split(" ").Length + 1 And userContent.Text.EndsWith(" ") Then
@@ -330,7 +332,10 @@ Partial Public Class KrutidevKeyboardLayout
             Else
                 My.Settings.krutidevLearningUnlockCount = lessonCB.SelectedIndex + 1
             End If
-            MessageBox.Show("Lesson Completed. Next Lesson is unlocked.")
+            If Not lessonCompletedShown Then
+                MessageBox.Show("Lesson Completed. Next Lesson is unlocked.")
+            End If
+            lessonCompletedShown = True
         ElseIf userContent.Text.Split(" ").Length > paraContent.Text.Split(" ").Length Then
 
             If lessonCB.SelectedIndex < My.Settings.krutidevLearningUnlockCount Then
@@ -340,7 +345,12 @@ Partial Public Class KrutidevKeyboardLayout
                 My.Settings.krutidevLearningUnlockCount = lessonCB.SelectedIndex + 1
 
             End If
-            MessageBox.Show("Lesson Completed. Next Lesson is unlocked.")
+            If Not lessonCompletedShown Then
+                MessageBox.Show("Lesson Completed. Next Lesson is unlocked.")
+            End If
+            lessonCompletedShown = True
+        Else
+            lessonCompletedShown = False
         End If
     End Sub
 

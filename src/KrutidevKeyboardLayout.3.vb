@@ -265,8 +265,8 @@ Partial Public Class KrutidevKeyboardLayout
             infoLbl.Visible = False
             ' With highlighting off, the hand pictures go back to the plain images, loaded
             ' relative to the working directory.
-            leftHand.BackgroundImage = Image.FromFile("Other Files/left.jpg")
-            rightHand.BackgroundImage = Image.FromFile("Other Files/right.jpg")
+            replaceHandImage(leftHand, Image.FromFile("Other Files/left.jpg"), neutralLeftHandImage)
+            replaceHandImage(rightHand, Image.FromFile("Other Files/right.jpg"), neutralRightHandImage)
         Else
             ' Highlights are drawn on the on-screen keys, so turning them on also shows the
             ' keyboard.

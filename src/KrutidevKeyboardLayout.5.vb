@@ -1,6 +1,10 @@
 Partial Public Class KrutidevKeyboardLayout
     Inherits System.Windows.Forms.Form
 
+    ' Neutral hand pictures, loaded once and reused by every call below.
+    Private neutralLeftHandImage As Image
+    Private neutralRightHandImage As Image
+
     ''' <summary>
     ''' Lights the on-screen key for one typed character str in the given color, plus a Shift key
     ''' when str is the shifted form, and shows the matching hand pictures and a hint in infoLbl.
@@ -27,8 +31,10 @@ Partial Public Class KrutidevKeyboardLayout
             ' its resting pose. Image.FromFile resolves these relative paths against the process's
             ' current directory. A missing or unreadable file throws here, outside any Try, and
             ' ends the method.
-            leftHand.BackgroundImage = Image.FromFile("Other Files/left.jpg")
-            rightHand.BackgroundImage = Image.FromFile("Other Files/right.jpg")
+            If neutralLeftHandImage Is Nothing Then neutralLeftHandImage = Image.FromFile("Other Files/left.jpg")
+            If neutralRightHandImage Is Nothing Then neutralRightHandImage = Image.FromFile("Other Files/right.jpg")
+            replaceHandImage(leftHand, neutralLeftHandImage, neutralLeftHandImage)
+            replaceHandImage(rightHand, neutralRightHandImage, neutralRightHandImage)
             Dim tempInfoText, tempLeftHandImagePath, tempRightHandImagePath As String
             ' The hint is captured before any branch overwrites it. The restore step at the end
             ' can then put back the text that was showing before this call.
@@ -809,8 +815,8 @@ Partial Public Class KrutidevKeyboardLayout
                 ' already set. If the left picture loads and the right fails, only the left one
                 ' changes.
                 Try
-                    leftHand.BackgroundImage = Image.FromFile(tempLeftHandImagePath)
-                    rightHand.BackgroundImage = Image.FromFile(tempRightHandImagePath)
+                    replaceHandImage(leftHand, Image.FromFile(tempLeftHandImagePath), neutralLeftHandImage)
+                    replaceHandImage(rightHand, Image.FromFile(tempRightHandImagePath), neutralRightHandImage)
                 Catch ex As Exception
 
                 End Try
@@ -818,6 +824,14 @@ Partial Public Class KrutidevKeyboardLayout
                 ' call keeps its own hint unless the flag is set to False again before it.
                 correctCharacterTyped = True
             End If
+        End If
+    End Sub
+
+    Private Sub replaceHandImage(ByVal hand As Control, ByVal newImage As Image, ByVal keep As Image)
+        Dim oldImage As Image = hand.BackgroundImage
+        hand.BackgroundImage = newImage
+        If oldImage IsNot Nothing AndAlso oldImage IsNot newImage AndAlso oldImage IsNot keep Then
+            oldImage.Dispose()
         End If
     End Sub
 

@@ -21,6 +21,7 @@ Public Class ParagraphFormatting
             Dim reader As New StreamReader(file)
             Dim paragraph As String = reader.ReadLine()
             reader.Close()
+            If paragraph Is Nothing Then Continue For
             passwordEncrypt(file, paragraph, "key")
         Next
 
@@ -128,10 +129,10 @@ Public Class ParagraphFormatting
 
         ' _s => s_ (छोट़ी ‍र err)
         While (Not (current = -1))
-            index = para.IndexOf(" " & s, current + 1)
+            index = para.IndexOf(" " & s, If(txt = "", 0, current + 1))
             current = index
             If (Not (index = -1)) Then
-                txt = para.Substring(0, index - 1) & para.Chars(index - 1) & s & para.Substring(index + 2, para.Length - (index + 2))
+                txt = para.Substring(0, index) & s & para.Substring(index + 2, para.Length - (index + 2))
             End If
             If txt <> "" Then
                 para = txt
@@ -345,7 +346,7 @@ Public Class ParagraphFormatting
             index = para.IndexOf(rightCurly + " " & k, current + 1)
             current = index
             If (Not (index = -1)) Then
-                txt = para.Substring(0, index - 1) & para.Chars(index - 1) & rightCurly & k & para.Substring(index + 5, para.Length - (index + 5))
+                txt = para.Substring(0, index - 1) & para.Chars(index - 1) & rightCurly & k & para.Substring(index + 3, para.Length - (index + 3))
             End If
             If txt <> "" Then
                 para = txt

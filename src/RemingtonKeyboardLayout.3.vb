@@ -39,12 +39,12 @@ Partial Public Class RemingtonKeyboardLayout
 
         While count < paths.Length
             Dim str As String = paths(count)
-            ' Strips the folder prefix and the 4-character ".txt", e.g. "Hindi
-            ' Practice\Remington\Lesson 1.txt" (37 chars) gives Substring(25, 8) = "Lesson 1".
-            Dim lessonChar As String = str.Substring(dirPathLength, (str.Length - dirPathLength - 4))
             ' EndsWith is case-sensitive here, so only lower-case ".txt" files become lessons;
             ' every other file is skipped.
             If str.EndsWith(".txt") Then
+                ' Strips the folder prefix and the 4-character ".txt", e.g. "Hindi
+                ' Practice\Remington\Lesson 1.txt" (37 chars) gives Substring(25, 8) = "Lesson 1".
+                Dim lessonChar As String = str.Substring(dirPathLength, (str.Length - dirPathLength - 4))
                 lessonCB.Items.Add(lessonChar)
                 count += 1
             Else
@@ -52,8 +52,10 @@ Partial Public Class RemingtonKeyboardLayout
             End If
 
         End While
-        ' The saved index must be less than the number of lessons found, or setting it throws.
-        lessonCB.SelectedIndex = My.Settings.saveHindiLearningParagraphIndex
+        ' The saved index is only applied when it is less than the number of lessons found.
+        If My.Settings.saveHindiLearningParagraphIndex < lessonCB.Items.Count Then
+            lessonCB.SelectedIndex = My.Settings.saveHindiLearningParagraphIndex
+        End If
         paraContent.ReadOnly = True
 
         findParaContentSpaceIndexArray()

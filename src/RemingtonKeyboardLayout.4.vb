@@ -111,7 +111,7 @@ Partial Public Class RemingtonKeyboardLayout
             userTypedLessonCount += 1
             paraContent.Select(firstSpaceIndex, secondSpaceIndex - firstSpaceIndex)
             paraContent.SelectionBackColor = Color.Transparent
-            firstSpaceIndex = paraContentSpaceIndexArray(totalNoOfWordsTyped - 1)
+            firstSpaceIndex = paraContentSpaceIndexArray(totalNoOfWordsTyped - totalNoOfWordsInPara - 1)
             secondSpaceIndex = paraContent.Text.IndexOf(" ", firstSpaceIndex + 1)
             paraContent.Select(firstSpaceIndex, secondSpaceIndex - firstSpaceIndex)
             paraContent.SelectionBackColor = Color.Yellow
@@ -121,15 +121,15 @@ Partial Public Class RemingtonKeyboardLayout
         ElseIf (totalNoOfWordsTyped > totalNoOfWordsInPara) Then
             paraContent.Select(firstSpaceIndex, secondSpaceIndex - firstSpaceIndex)
             paraContent.SelectionBackColor = Color.Transparent
-            firstSpaceIndex = paraContentSpaceIndexArray(totalNoOfWordsTyped - 1)
+            firstSpaceIndex = paraContentSpaceIndexArray(totalNoOfWordsTyped - totalNoOfWordsInPara - 1)
             secondSpaceIndex = paraContent.Text.IndexOf(" ", firstSpaceIndex + 1)
             paraContent.Select(firstSpaceIndex, secondSpaceIndex - firstSpaceIndex)
             paraContent.SelectionBackColor = Color.Yellow
             highlight = paraContent.Text.Split(" ")(totalNoOfWordsTyped - totalNoOfWordsInPara - 1)
             checkIfHighlightedWordIsNotEmpty_FindEnglishConvertedWordEtc(highlight)
         End If
-        ' Runs on every call made at a boundary, from either branch above.
-        If (totalNoOfWordsTyped = totalNoOfWordsInPara + 1) Then
+        ' Runs only when a repetition has just been finished and the mandatory count is reached.
+        If (totalNoOfWordsTyped = totalNoOfWordsInPara + 1) AndAlso userContent.Text.EndsWith(" ") AndAlso (userTypedLessonCount >= My.Settings.learningLessonMandatory) Then
             ' Raises the unlock count to one past the selected lesson; an earlier lesson leaves it.
             If lessonCB.SelectedIndex >= My.Settings.hindiLearningUnlockCount Then
                 My.Settings.hindiLearningUnlockCount = lessonCB.SelectedIndex + 1

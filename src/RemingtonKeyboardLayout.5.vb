@@ -41,11 +41,12 @@ Partial Public Class RemingtonKeyboardLayout
             tabBtn.BackColor = Color.Green
         ElseIf e.KeyCode = Keys.Capital Then
             capsBtn.BackColor = Color.Green
-        ElseIf e.KeyCode = Keys.LControlKey Then
+        ElseIf e.KeyCode = Keys.ControlKey Then
             leftCtrlBtn.BackColor = Color.Green
+            rightCtrlBtn.BackColor = Color.Green
         ElseIf e.KeyCode = Keys.RControlKey Then
             rightCtrlBtn.BackColor = Color.Green
-        ElseIf e.KeyCode = Keys.Alt Then
+        ElseIf e.KeyCode = Keys.Menu Then
             leftAltBtn.BackColor = Color.Green
         ElseIf e.KeyCode = Keys.Enter Then
             enterBtn.BackColor = Color.Red
@@ -96,7 +97,7 @@ Partial Public Class RemingtonKeyboardLayout
 
         ' Keys typed past the end of the highlighted word are not compared with a target and never
         ' count as mistakes.
-        If allTypedEnglishCharactersLength <= englishword.Length Then
+        If allTypedEnglishCharactersLength <= englishword.Length AndAlso CStr(e.KeyChar) <> vbBack Then
             ' targetCharacter was set by the previous key press as the key expected now.
             If Not targetCharacter = e.KeyChar Then
                 correctCharacterTyped = False
@@ -168,11 +169,12 @@ Partial Public Class RemingtonKeyboardLayout
             tabBtn.BackColor = Color.Transparent
         ElseIf e.KeyCode = Keys.Capital Then
             capsBtn.BackColor = Color.Transparent
-        ElseIf e.KeyCode = Keys.LControlKey Then
+        ElseIf e.KeyCode = Keys.ControlKey Then
             leftCtrlBtn.BackColor = Color.Transparent
+            rightCtrlBtn.BackColor = Color.Transparent
         ElseIf e.KeyCode = Keys.RControlKey Then
             rightCtrlBtn.BackColor = Color.Transparent
-        ElseIf e.KeyCode = Keys.Alt Then
+        ElseIf e.KeyCode = Keys.Menu Then
             leftAltBtn.BackColor = Color.Transparent
         ElseIf e.KeyCode = Keys.Enter Then
             enterBtn.BackColor = Color.Transparent
@@ -207,8 +209,8 @@ Partial Public Class RemingtonKeyboardLayout
             rightShiftBtn.BackColor = Color.Transparent
             infoLbl.BackColor = Color.Transparent  ''''''ise isliye liya ki wahaan miss hora tha jab unit load kroo
             infoLbl.Visible = False
-            leftHand.BackgroundImage = Image.FromFile("Other Files/left.jpg")
-            rightHand.BackgroundImage = Image.FromFile("Other Files/right.jpg")
+            setHandImage(leftHand, "Other Files/left.jpg")
+            setHandImage(rightHand, "Other Files/right.jpg")
         Else
             ' Highlighting needs the keyboard shown. CheckedChanged fires only on a real change,
             ' so the two handlers do not loop.
@@ -413,7 +415,7 @@ Partial Public Class RemingtonKeyboardLayout
         Dim tempIndex As Integer = 0
         Dim emptyArrayList As New ArrayList()
         While tempIndex <> -1
-            tempIndex = highlightedWord.IndexOf(charToCheck, tempIndex + 1)
+            tempIndex = highlightedWord.IndexOf(charToCheck, If(emptyArrayList.Count = 0, 0, tempIndex + 1))
             If tempIndex <> -1 Then
                 emptyArrayList.Add(tempIndex)
             Else
@@ -589,13 +591,13 @@ Partial Public Class RemingtonKeyboardLayout
             leftShiftBtn.BackColor = Color.Transparent
             rightShiftBtn.BackColor = Color.Transparent
             infoLbl.BackColor = Color.Transparent  ''''''ise isliye liya ki wahaan miss hora tha jab unit load kroo
-            leftHand.BackgroundImage = Image.FromFile("Other Files/left.jpg")
-            rightHand.BackgroundImage = Image.FromFile("Other Files/right.jpg")
+            setHandImage(leftHand, "Other Files/left.jpg")
+            setHandImage(rightHand, "Other Files/right.jpg")
             Dim stringInfoText = infoLbl.Text
             If str = " " Then    '     space 
                 spaceBtn.BackColor = highlightColor
                 oldBtn = spaceBtn
-                rightHand.BackgroundImage = Image.FromFile("Other Files/right5.jpg")
+                setHandImage(rightHand, "Other Files/right5.jpg")
                 ' Drops the 3-letter "Btn" suffix, so "spaceBtn" shows as "SPACE".
                 infoLbl.Text = "Use your right hand thumb to press " & oldBtn.Name.Substring(0, oldBtn.Name.Length - 3).ToUpper & " key."
 
@@ -609,13 +611,20 @@ Partial Public Class RemingtonKeyboardLayout
                 If tempBtn IsNot Nothing Then
                     tempBtn.BackColor = highlightColor
                     oldBtn = tempBtn
-                    leftHand.BackgroundImage = Image.FromFile(highlightButtonBeanFunctionOutput.leftHand)
-                    rightHand.BackgroundImage = Image.FromFile(highlightButtonBeanFunctionOutput.rightHand)
+                    setHandImage(leftHand, highlightButtonBeanFunctionOutput.leftHand)
+                    setHandImage(rightHand, highlightButtonBeanFunctionOutput.rightHand)
                     leftShiftBtn.BackColor = If(highlightButtonBeanFunctionOutput.leftShift, highlightColor, leftShiftBtn.BackColor)
                     rightShiftBtn.BackColor = If(highlightButtonBeanFunctionOutput.rightShift, highlightColor, rightShiftBtn.BackColor)
                     infoLbl.Text = highlightButtonBeanFunctionOutput.infoText
                 End If
             End If
+        End If
+    End Sub
+    Private Sub setHandImage(ByVal hand As Control, ByVal path As String)
+        Dim oldImage As Image = hand.BackgroundImage
+        hand.BackgroundImage = Image.FromFile(path)
+        If oldImage IsNot Nothing Then
+            oldImage.Dispose()
         End If
     End Sub
     ''''''''''''''''''''''''''''''      private sub highlightkeyboard  ''''''''''''''''''''''''''

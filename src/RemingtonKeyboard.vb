@@ -773,7 +773,7 @@ Public Class RemingtonKeyboard
         Dim count As Integer = 1
 
         If given.Length > typed.Length Then
-            For j = 0 To given.Length - 1
+            For j = 0 To typed.Length - 1
                 If given.Chars(j) <> typed.Chars(j) Then
                     If given.Chars(j + 1) = typed.Chars(j) Then
                         j += 1

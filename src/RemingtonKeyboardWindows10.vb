@@ -363,7 +363,7 @@ Public Class RemingtonKeyboardWindows10
                         whereToType.SelectedText = String.Empty
                         whereToType.AppendText(My.Resources.Resources.zC + selectedTextSoFar.Substring(0, selectedTextSoFar.Length - 1) + My.Resources.Resources.ooMatra)
                     ElseIf hindiAadhaWordCharacterArray.Contains(whereToType.Text.Substring(whereToType.Text.Length - 4, 3)) Then
-                        whereToType.Select(whereToType.Text.Length - 3, 3)
+                        whereToType.Select(whereToType.Text.Length - 4, 4)
                         Dim selectedTextSoFar As String = whereToType.SelectedText
                         whereToType.SelectedText = String.Empty
                         whereToType.AppendText(My.Resources.Resources.zC + selectedTextSoFar.Substring(0, 3) + selectedTextSoFar.Substring(3, 1))
@@ -719,12 +719,12 @@ Public Class RemingtonKeyboardWindows10
         End Try
     End Function
     ''' <summary>
-    ''' Callers reach this only when the text ends with a three-character aadha entry. The last
-    ''' character is deleted and a replacement is appended.
+    ''' Callers reach this only when the text ends with a three-character aadha entry. That whole
+    ''' entry is deleted and a replacement is appended.
     ''' </summary>
     Function badaAaKiMatraJodo() As String
         Try
-            whereToType.Select(whereToType.Text.Length - 1, 1)
+            whereToType.Select(whereToType.Text.Length - 3, 3)
             Dim selectCharacterSoFar As String = whereToType.SelectedText
             ' Read before the deletion below, so Length-3 still indexes the consonant of the aadha
             ' entry. For text ending "क्" plus the joiner, this is क.
@@ -945,7 +945,7 @@ Public Class RemingtonKeyboardWindows10
     Function halfMistakeSpellingErrorUnequalCharacter(given As String, typed As String) As Integer
         Dim numberOfMissedCharacters As Integer = 1
         If given.Length > typed.Length Then
-            For i As Integer = 0 To given.Length - 1
+            For i As Integer = 0 To typed.Length - 1
                 If Not given(i) = typed(i) Then
                     If given(i + 1) = typed(i) Then
                         i = i + 1

@@ -81,8 +81,8 @@ Public Class S3Helper
         ' default. The setting is process-wide.
         System.Net.ServicePointManager.SecurityProtocol = System.Net.ServicePointManager.SecurityProtocol Or System.Net.SecurityProtocolType.Tls12
 
-        ' EscapeUriString leaves "/" unescaped, so folder-style keys stay as path segments.
-        Dim requestUrl As String = $"https://{bucketName}.s3.amazonaws.com/{Uri.EscapeUriString(s3Key)}"
+        ' The whole key is escaped and "/" is restored, so folder-style keys stay as path segments.
+        Dim requestUrl As String = $"https://{bucketName}.s3.amazonaws.com/{Uri.EscapeDataString(s3Key).Replace("%2F", "/")}"
 
         ' Create the web request
         Dim request As HttpWebRequest = DirectCast(WebRequest.Create(requestUrl), HttpWebRequest)
@@ -100,47 +100,54 @@ Public Class S3Helper
 
             ' Create directory if needed
             Dim directoryPath As String = Path.GetDirectoryName(destinationPath)
-            If Not Directory.Exists(directoryPath) Then
+            If Not String.IsNullOrEmpty(directoryPath) AndAlso Not Directory.Exists(directoryPath) Then
                 Directory.CreateDirectory(directoryPath)
             End If
 
             ' Download the file with progress reporting
             Using responseStream As Stream = response.GetResponseStream()
-                ' File.Create overwrites an existing file, and a failure after this point
-                ' leaves a partial file behind.
-                Using fileStream As FileStream = File.Create(destinationPath)
-                    Dim buffer() As Byte = New Byte(8191) {}
-                    Dim bytesRead As Integer
+                ' The body goes to a temporary file that replaces the destination only once
+                ' complete; a failure removes the partial file.
+                Dim tempPath As String = destinationPath & ".part"
+                Try
+                    Using fileStream As FileStream = File.Create(tempPath)
+                        Dim buffer() As Byte = New Byte(8191) {}
+                        Dim bytesRead As Integer
 
-                    ' Read and write bytes with progress reporting
-                    Do
-                        bytesRead = responseStream.Read(buffer, 0, buffer.Length)
-                        ' Read returns 0 only at the end of the stream.
-                        If bytesRead <= 0 Then Exit Do
+                        ' Read and write bytes with progress reporting
+                        Do
+                            bytesRead = responseStream.Read(buffer, 0, buffer.Length)
+                            ' Read returns 0 only at the end of the stream.
+                            If bytesRead <= 0 Then Exit Do
 
-                        fileStream.Write(buffer, 0, bytesRead)
-                        totalBytesRead += bytesRead
+                            fileStream.Write(buffer, 0, bytesRead)
+                            totalBytesRead += bytesRead
 
-                        ' Update progress based on content length
-                        If contentLength > 0 Then
-                            ' ContentLength is -1 when the header is absent, so per-chunk
-                            ' progress is skipped. Example: 12288 of 16384 bytes gives 75.
-                            Dim percent As Integer = CInt((totalBytesRead * 100) / contentLength)
-                            ' This guards against a body longer than the declared
-                            ' ContentLength.
-                            If percent > 100 Then percent = 100
+                            ' Update progress based on content length
+                            If contentLength > 0 Then
+                                ' ContentLength is -1 when the header is absent, so per-chunk
+                                ' progress is skipped. Example: 12288 of 16384 bytes gives 75.
+                                Dim percent As Integer = CInt((totalBytesRead * 100) / contentLength)
+                                ' This guards against a body longer than the declared
+                                ' ContentLength.
+                                If percent > 100 Then percent = 100
 
-                            ' Report progress only for the external callback
-                            UpdateProgress(percent, externalProgressCallback)
+                                ' Report progress only for the external callback
+                                UpdateProgress(percent, externalProgressCallback)
+                            End If
+                        Loop
+
+                        ' Final progress update
+                        If externalProgressCallback IsNot Nothing Then
+                            ' 100 is reported even when the length was unknown.
+                            UpdateProgress(100, externalProgressCallback)
                         End If
-                    Loop
-
-                    ' Final progress update
-                    If externalProgressCallback IsNot Nothing Then
-                        ' 100 is reported even when the length was unknown.
-                        UpdateProgress(100, externalProgressCallback)
-                    End If
-                End Using
+                    End Using
+                Catch
+                    File.Delete(tempPath)
+                    Throw
+                End Try
+                If File.Exists(destinationPath) Then File.Replace(tempPath, destinationPath, Nothing) Else File.Move(tempPath, destinationPath)
             End Using
         End Using
     End Sub

@@ -138,12 +138,12 @@ Public Class SimpleBackupManager
             Dim directoryPath As String = Path.GetDirectoryName(settingsFilePath)
             If Not Directory.Exists(directoryPath) Then Directory.CreateDirectory(directoryPath)
 
-            ' This is the smallest document that still has the userSettings element the validator
-            ' looks for.
+            ' This is a minimal document that still has the userSettings element the validator
+            ' looks for and is long enough to pass its size check.
             Dim defaultSettings As String =
                 "<?xml version=""1.0"" encoding=""utf-8""?>" & vbCrLf &
                 "<configuration>" & vbCrLf &
-                "  <userSettings />" & vbCrLf &
+                "  <userSettings></userSettings>" & vbCrLf &
                 "</configuration>"
 
             File.WriteAllText(settingsFilePath, defaultSettings)

@@ -108,7 +108,12 @@ Public Class SimplePdfWriter
             ' width as rightMarginSpace.
             Dim reserveForCount As Single = If(_showCumulativeWordCount, 60.0F, 0.0F)
             Dim availableWidth As Single = _pageWidth - _marginLeft - _marginRight - reserveForCount
-            Dim lines As List(Of String) = WrapText(paragraphText, f, availableWidth)
+            Dim lines As New List(Of String)()
+            Dim lastLines As New HashSet(Of Integer)()
+            For Each hardLine As String In paragraphText.Replace(vbCrLf, vbLf).Replace(vbCr, vbLf).Split(New Char() {ControlChars.Lf})
+                lines.AddRange(WrapText(hardLine, f, availableWidth))
+                lastLines.Add(lines.Count - 1)
+            Next
 
             For i As Integer = 0 To lines.Count - 1
                 If _cursorY + lineHeight > _pageHeight - _marginBottom Then
@@ -118,7 +123,7 @@ Public Class SimplePdfWriter
                 If _showCumulativeWordCount Then _cumulativeWordCount += CountWords(lines(i))
                 ' The last line of a paragraph stays left-aligned. A value of -1 suppresses the
                 ' count.
-                Me.DrawJustifiedLine(lines(i), f, (i < lines.Count - 1), availableWidth, If(_showCumulativeWordCount, _cumulativeWordCount, -1))
+                Me.DrawJustifiedLine(lines(i), f, Not lastLines.Contains(i), availableWidth, If(_showCumulativeWordCount, _cumulativeWordCount, -1))
                 _cursorY += lineHeight
             Next
         End Using

@@ -265,11 +265,12 @@ Public Class TypingComparisonEngine
             If mistake.DetectedType = MistakeType.SpacingType1 AndAlso Not _options.CheckSpacingType1 Then
                 AddSpacingType1Fallback(result, mistake)
             ElseIf mistake.DetectedType = MistakeType.SpacingType2 AndAlso Not _options.CheckSpacingType2 Then
-                AddSpacingType2Fallback(result, mistake, fallbackAccuracyPenalty)
+                AddSpacingType2Fallback(result, mistake)
             Else
                 If IsErrorSelected(mistake.DetectedType) Then
                     mistake.EffectiveType = mistake.DetectedType
                     IncrementCategory(result, mistake.DetectedType)
+                    If mistake.DetectedType = MistakeType.ExtraSpace Then result.ExtraSpaces += 1
                 Else
                     mistake.EffectiveType = MistakeType.WronglyTyped
                     ' A two-word swap carries a space in GivenText and counts as two wrongly typed
@@ -369,10 +370,10 @@ Public Class TypingComparisonEngine
 
     ''' <summary>
     ''' Mirror of the Type 1 fallback on the typed side: the first typed part is wrongly typed and
-    ''' the second becomes an extra word. The accuracy penalty is added here only when extra words
-    ''' are checked; otherwise the second pass adds it.
+    ''' the second becomes an extra word. When extra words are checked it is counted here as an
+    ''' extra word; otherwise the second pass counts it and adds the accuracy penalty.
     ''' </summary>
-    Private Sub AddSpacingType2Fallback(result As TypingComparisonResult, source As MistakeDetail, ByRef fallbackAccuracyPenalty As Integer)
+    Private Sub AddSpacingType2Fallback(result As TypingComparisonResult, source As MistakeDetail)
         Dim separatorIndex As Integer = source.TypedText.IndexOf(" "c)
         If separatorIndex < 0 Then
             source.DetectedType = MistakeType.WronglyTyped
@@ -387,7 +388,6 @@ Public Class TypingComparisonEngine
                                              source.GivenStartIndex, source.GivenLength, source.TypedStartIndex, firstWord.Length))
             If _options.CheckExtraWords Then
                 result.ExtraAddedWords += 1
-                fallbackAccuracyPenalty += 1
             End If
             result.Mistakes.Add(CreateDetail(MistakeType.ExtraWord, MistakeType.ExtraWord, "", secondWord,
                                              -1, 0, source.TypedStartIndex + separatorIndex + 1, secondWord.Length))
@@ -1657,7 +1657,7 @@ Public Class TypingComparisonEngine
             Case "\"c, "{"c, "}"c
                 rtf.Append("\").Append(character)
             Case ControlChars.Lf
-                rtf.Append("\line ")
+                rtf.Append("\par ")
             Case ControlChars.Cr
                 rtf.Append("\line ")
             Case ControlChars.Tab

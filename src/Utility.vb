@@ -250,7 +250,7 @@ Public Class Utility
         Dim dateArr As String() = datee.Split("-")
         If dateArr.Length = 3 Then
             If dateArr(1) = 12 Then
-                dd = CInt(dateArr(0) - 1)
+                dd = If(dateArr(0) = 1, 1, CInt(dateArr(0) - 1))
                 mm = 1
                 yy = CInt(dateArr(2) + 1)
             Else
@@ -327,18 +327,24 @@ Public Class Utility
     End Sub
     Public Sub getUserDetailsFromIxraliaTyping1()
         request = WebRequest.Create("https://userdata.example/Users/" & My.Settings.userIdFromDateTime & ".json")
-        Dim response As WebResponse = request.GetResponse()
-        Dim reader As StreamReader = New StreamReader(response.GetResponseStream())
-        Dim json As String = reader.ReadToEnd()
+        Dim json As String
+        Using response As WebResponse = request.GetResponse()
+            Using reader As StreamReader = New StreamReader(response.GetResponseStream())
+                json = reader.ReadToEnd()
+            End Using
+        End Using
         Dim person As UserDetailsBean = JsonHelper.FromJson(Of UserDetailsBean)(json)
         Dim x As String = person.fullName
         MessageBox.Show(x)
     End Sub
     Public Sub getUserDetailsFromIxraliaTyping()
         request = WebRequest.Create("https://userdata.example/Users/" & My.Settings.userIdFromDateTime & "/validTill.json")
-        Dim response As WebResponse = request.GetResponse()
-        Dim reader As StreamReader = New StreamReader(response.GetResponseStream())
-        Dim json As String = reader.ReadToEnd()
+        Dim json As String
+        Using response As WebResponse = request.GetResponse()
+            Using reader As StreamReader = New StreamReader(response.GetResponseStream())
+                json = reader.ReadToEnd()
+            End Using
+        End Using
         Dim person As String = JsonHelper.FromJson(Of String)(json)
         Dim x As String = person
         MessageBox.Show(x)

@@ -96,10 +96,12 @@ Public Class UtilityMethods
                 setExamSelectionGroupBeanObject(mapObject)
                 Return mapObject
             Catch ex As Exception
-                Return createExamSettingFileWithDefaultValues(examTypeMap)
+                setExamSelectionGroupBeanObject(createExamSettingFileWithDefaultValues(examTypeMap))
+                Return examTypeMap
             End Try
         Else
-            Return createExamSettingFileWithDefaultValues(examTypeMap)
+            setExamSelectionGroupBeanObject(createExamSettingFileWithDefaultValues(examTypeMap))
+            Return examTypeMap
         End If
     End Function
 

@@ -32,7 +32,7 @@ Partial Public Class allInOneResult
             Dim shift As Integer = previousCount.Height + 3
             Dim rowTop As Integer = previousCount.Top + previousCount.Height - 4
             For Each child As Control In container.Controls
-                If child.Top > previousCount.Top Then
+                If child.Top > previousCount.Top + 4 Then
                     child.Top += shift
                 End If
             Next

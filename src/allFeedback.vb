@@ -37,8 +37,13 @@ Public Class allFeedback
                 MessageBox.Show("No reviews available right now. please try after some time.")
             End If
             Cursor.Current = Cursors.Default
-        Catch
+        Catch ex As Net.WebException
             MessageBox.Show("No internet connection.")
+        Catch ex As Exception
+            DataGridView1.Rows.Clear()
+            overallRatingValue.Text = ""
+            Cursor.Current = Cursors.Default
+            MessageBox.Show("Unable to load reviews: " & ex.Message)
         End Try
     End Sub
 

@@ -75,8 +75,8 @@ Partial Public Class allInOneResult
                 ommitedWordMistake += 1
                 ommitedWordMistakeKeystrokeCount += givenLen
             ElseIf mt = MistakeType.ExtraSpace Then
-                ommitedWordMistake += 1
-                ommitedWordMistakeKeystrokeCount += typedLen - 1
+                spacingMistake += 1
+                spacingMistakeKeystrokeCount += typedLen - 1
             ElseIf mt = MistakeType.ExtraWord Then
                 ' Extra words have no given text, so the typed length is charged instead.
                 extraTypedWordMistake += 1

@@ -59,10 +59,10 @@ Public Class rrbNtpcTypingResponse
         Dim result As TypingComparisonResult = comparisonEngine.CompareSelectedErrors(ag3GivenContent, ag3UserResponse, My.Settings.ParaType, 35,
                                                       New TypingComparisonOptions() With {.CheckHindiSpellingError = False})
 
-        ' An extra space group is counted with the omitted words, as the other result forms do.
+        ' An extra space group is counted with the spacing mistakes, as the other result forms do.
         For Each detail As MistakeDetail In result.Mistakes
             Select Case detail.EffectiveType
-                Case MistakeType.SpacingType1, MistakeType.SpacingType2
+                Case MistakeType.SpacingType1, MistakeType.SpacingType2, MistakeType.ExtraSpace
                     spacingMistake += 1
                 Case MistakeType.Punctuation
                     punctuationMistake += 1
@@ -72,7 +72,7 @@ Public Class rrbNtpcTypingResponse
                     transpositionMistake += 1
                 Case MistakeType.WronglyTyped
                     incrtWord += 1
-                Case MistakeType.OmittedWord, MistakeType.ExtraSpace
+                Case MistakeType.OmittedWord
                     ommitedWordMistake += 1
                 Case MistakeType.ExtraWord
                     extraTypedWordMistake += 1

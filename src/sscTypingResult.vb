@@ -107,8 +107,8 @@ Public Class sscTypingResult
                     ommitedWordMistake += 1
                     ommitedWordMistakeKeystrokeCount += detail.GivenText.Length
                 Case MistakeType.ExtraSpace
-                    ommitedWordMistake += 1
-                    ommitedWordMistakeKeystrokeCount += detail.TypedText.Length - 1
+                    spacingMistake += 1
+                    spacingMistakeKeystrokeCount += detail.TypedText.Length - 1
                 Case MistakeType.ExtraWord
                     extraTypedWordMistake += 1
                     extraTypedWordMistakeKeystrokeCount += detail.TypedText.Length

@@ -93,6 +93,8 @@ Public Class dictationForm
 
             Me.Close()
 
+            Exit Sub
+
         End If
 
         ' Borrow a minute: 05 : 00 becomes 04 : 59 once the next line subtracts one.
@@ -157,9 +159,9 @@ Public Class dictationForm
             Timer1.Enabled = True
         End If
 
-        ' Counts space-separated pieces, so empty text reads 1 and a double space adds an extra
+        ' Counts non-empty space-separated pieces, so empty text reads 0 and extra spaces add no
         ' word.
-        totalWord.Text = "Total word : " & dictationContent.Text.Split(" "c).Length
+        totalWord.Text = "Total word : " & dictationContent.Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries).Length
 
     End Sub
 

@@ -59,6 +59,7 @@ Public Class dictationRecheck
                 openForm(My.Forms.dictationResult)
             End If
             Me.Close()
+            Exit Sub
         End If
         ' At zero seconds the minute drops and ss becomes 60, so the decrement below shows 59: 01
         ' : 00 becomes 00 : 59.
@@ -101,9 +102,9 @@ Public Class dictationRecheck
     End Sub
 
     Private Sub dictationContent_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dictationContent.TextChanged
-        ' Counts pieces between single spaces, so empty text shows 1 and each extra space adds
-        ' one.
-        totalWord.Text = "Total word : " & dictationContent.Text.Split({" "c}).Length
+        ' Counts non-empty pieces between spaces, so empty text shows 0 and extra spaces add
+        ' nothing.
+        totalWord.Text = "Total word : " & dictationContent.Text.Split({" "c}, StringSplitOptions.RemoveEmptyEntries).Length
     End Sub
 
     Private Sub dictationContent_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dictationContent.KeyPress

@@ -10,9 +10,8 @@ Public Class dictationResult
         dictationContent.Text = My.Settings.userDictationContent
         userName.Text = "Name : " + My.Settings.userName
         rollNo.Text = "Roll No : " + My.Settings.rollNo
-        ' Counts space-separated pieces, so empty text shows 1, "a  b" with two spaces shows 3,
-        ' and line breaks do not separate words.
-        totalWord.Text = "Total Word : " & dictationContent.Text.Split(" ").Length
+        ' Counts pieces separated by spaces, tabs or line breaks, ignoring empty pieces.
+        totalWord.Text = "Total Word : " & dictationContent.Text.Split(New Char() {" "c, ControlChars.Tab, ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries).Length
 
         Me.BackColor = Color.WhiteSmoke
         Me.ForeColor = Color.Black

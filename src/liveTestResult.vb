@@ -50,7 +50,6 @@ Public Class liveTestResult
 
         Catch
         End Try
-        Me.Close()
 
     End Sub
 End Class

@@ -64,8 +64,10 @@ Public Class liveTestResultByDate
 
             Cursor.Current = Cursors.Default
 
-        Catch ex As Exception
+        Catch ex As Net.WebException
             MessageBox.Show("Not connected with internet")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
         setDataGridViewWidth()
 

@@ -317,8 +317,12 @@ Public Class moreSettingsForm
     ''' </summary>
     Private Sub resetSettingsButtonClick(sender As Object, e As EventArgs)
         Dim resetSettingBT As Button = CType(sender, Button)
-        updateExamSelectionGroupSetting(resetSettingBT.Name, UtilityMethods.getDefaultSettingOfExamGroup(resetSettingBT.Name))
-        MessageBox.Show("Exam Settings Reset Successfully.")
+        Try
+            updateExamSelectionGroupSetting(resetSettingBT.Name, UtilityMethods.getDefaultSettingOfExamGroup(resetSettingBT.Name))
+            MessageBox.Show("Exam Settings Reset Successfully.")
+        Catch ex As Exception
+            MessageBox.Show("Exam settings could not be reset: " & ex.Message)
+        End Try
         ' The file is read back after the write, so the controls show what was stored rather than
         ' the in-memory defaults object.
         examSelectionGroupBean = UtilityMethods.createOrReadFileAndSaveExamSetting()
@@ -327,16 +331,12 @@ Public Class moreSettingsForm
     End Sub
 
     Private Sub updateExamSelectionGroupSetting(ByVal examGpName As String, ByVal examGpData As ExamSelectionGroupBean)
-        Try
-            ' The whole group entry is replaced, then the shared copy and the settings file are
-            ' both updated from the same dictionary. Any exception in these steps is caught here
-            ' and not rethrown.
-            examSelectionGroupBean(examGpName) = examGpData
-            UtilityMethods.setExamSelectionGroupBeanObject(CType(examSelectionGroupBean, Dictionary(Of String, ExamSelectionGroupBean)))
-            UtilityMethods.createExamSettingFile(CType(examSelectionGroupBean, Dictionary(Of String, ExamSelectionGroupBean)))
-        Catch ex As Exception
-
-        End Try
+        ' The whole group entry is replaced, then the shared copy and the settings file are both
+        ' updated from the same dictionary. Any exception in these steps is passed on to the
+        ' caller.
+        examSelectionGroupBean(examGpName) = examGpData
+        UtilityMethods.setExamSelectionGroupBeanObject(CType(examSelectionGroupBean, Dictionary(Of String, ExamSelectionGroupBean)))
+        UtilityMethods.createExamSettingFile(CType(examSelectionGroupBean, Dictionary(Of String, ExamSelectionGroupBean)))
 
     End Sub
 
@@ -414,6 +414,14 @@ Public Class moreSettingsForm
             End If
         Next
 
+        Dim wordLimitValue As Integer = 0
+        Try
+            wordLimitValue = If(wordLimitTB.Trim() = "", 0, CInt(wordLimitTB))
+        Catch ex As Exception
+            MessageBox.Show("Word limit must be a number.")
+            Return
+        End Try
+
         Dim examSetting As ExamSelectionGroupBean = getExamSelectionGroupSettingObject()
         ' Exam objects are changed in place inside the shared dictionary before the file is
         ' written.
@@ -423,16 +431,20 @@ Public Class moreSettingsForm
                 exam.autoScroll = autoScrollChecked
                 exam.backspaceAllowed = backspaceCB
                 ' Blank or whitespace input is stored as 0, which the designer label describes as
-                ' no limit. For example, "250" becomes 250, and text that is not a number makes
-                ' CInt throw.
-                exam.wordLimit = If(wordLimitTB.Trim() = "", 0, CInt(wordLimitTB))
+                ' no limit. For example, "250" becomes 250, and text that is not a number is
+                ' rejected before any exam is changed.
+                exam.wordLimit = wordLimitValue
                 exam.backspaceType = getBackspaceTypeString(backspaceTypeRB)
 
             End If
         Next
 
-        updateExamSelectionGroupSetting(UtilityMethods.getWhoPressedMoreSettingButton, examSetting)
-        MessageBox.Show("Setting saved successfully")
+        Try
+            updateExamSelectionGroupSetting(UtilityMethods.getWhoPressedMoreSettingButton, examSetting)
+            MessageBox.Show("Setting saved successfully")
+        Catch ex As Exception
+            MessageBox.Show("Settings could not be saved: " & ex.Message)
+        End Try
     End Sub
     Private Sub setDockAndMargin(ByVal label As Label)
         label.Margin = New Padding(0, 5, 0, 0)

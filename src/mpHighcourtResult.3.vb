@@ -92,15 +92,16 @@ Partial Public Class mpHighcourtResult
         Dim ohWordsTyped As Integer = ag3GivenContent.Text.Split(" "c).Length - crtWord - incrtWord
 
         'code for calculating accuracy
-        accuracy.Text = Math.Round(
+        Dim grossRounded As Double = Math.Round(
+                                             (crtWord + incrtWord) /
+                                         (My.Settings.hour * 60 + My.Settings.min + (My.Settings.sec / 60)) _
+                                         , 2)
+        accuracy.Text = If(grossRounded = 0, 0, Math.Round(
                                     Math.Round(
                                              crtWord /
                                          (My.Settings.hour * 60 + My.Settings.min + (My.Settings.sec / 60)), 2) *
                                     100 /
-                                    Math.Round(
-                                             (crtWord + incrtWord) /
-                                         (My.Settings.hour * 60 + My.Settings.min + (My.Settings.sec / 60)) _
-                                         , 2), 2) & " %"
+                                    grossRounded, 2)) & " %"
 
         ' The elapsed minutes are hour * 60 + min + sec / 60, so 1 min 30 sec is 1.5 and 50 words
         ' give 33.33 wpm.

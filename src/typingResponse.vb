@@ -146,7 +146,7 @@ Public Class typingResponse
         pendingWords.Text = givenContent.Text.Split(" "c).Length - crtWord - incrtWord
         ' Minutes = hour*60 + min + sec/60. Example: 1 min 30 sec, 27 correct, 3 incorrect gives
         ' gross 20, net 18, accuracy 90 %.
-        accuracy.Text = Math.Round(Math.Round(crtWord / (My.Settings.hour * 60 + My.Settings.min + My.Settings.sec / 60), 2) * 100 / Math.Round((crtWord + incrtWord) / (My.Settings.hour * 60 + My.Settings.min + My.Settings.sec / 60), 2), 2) & " %"
+        accuracy.Text = If(crtWord + incrtWord = 0, 0, Math.Round(Math.Round(crtWord / (My.Settings.hour * 60 + My.Settings.min + My.Settings.sec / 60), 2) * 100 / Math.Round((crtWord + incrtWord) / (My.Settings.hour * 60 + My.Settings.min + My.Settings.sec / 60), 2), 2)) & " %"
         grossSpeed.Text = Math.Round(((crtWord + incrtWord) / (My.Settings.hour * 60 + My.Settings.min + My.Settings.sec / 60)), 2) & " wpm."
         netSpeed.Text = Math.Round(((crtWord) / (My.Settings.hour * 60 + My.Settings.min + My.Settings.sec / 60)), 2) & " wpm."
 

@@ -15,7 +15,7 @@ Public Class typingResult
         ' Accuracy is net speed over gross speed, each rounded to 2 places first, so it is about
         ' correct/(correct+error)*100. Example: 30 correct and 6 wrong in 1.5 minutes gives 20/24
         ' = 83.33 %.
-        accuracy.Text = Math.Round(((Math.Round((typingForm.correctWordCount / ((typingForm.hour * 60) + typingForm.min + (typingForm.sec / 60))), 2) * 100) / Math.Round(((typingForm.correctWordCount + typingForm.errorWordCount) / ((typingForm.hour * 60) + typingForm.min + (typingForm.sec / 60))), 2)), 2) & " %"
+        accuracy.Text = If(typingForm.correctWordCount + typingForm.errorWordCount = 0, 0, Math.Round(((Math.Round((typingForm.correctWordCount / ((typingForm.hour * 60) + typingForm.min + (typingForm.sec / 60))), 2) * 100) / Math.Round(((typingForm.correctWordCount + typingForm.errorWordCount) / ((typingForm.hour * 60) + typingForm.min + (typingForm.sec / 60))), 2)), 2)) & " %"
         ' Elapsed minutes are hour*60 + min + sec/60. Gross speed counts wrong words as well.
         grossSpeed.Text = Math.Round((typingForm.correctWordCount + typingForm.errorWordCount) / ((typingForm.hour * 60) + typingForm.min + (typingForm.sec / 60)), 2) & " wpm."
         netSpeed.Text = Math.Round(typingForm.correctWordCount / ((typingForm.hour * 60) + typingForm.min + (typingForm.sec / 60)), 2) & " wpm."

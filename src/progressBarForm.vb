@@ -43,6 +43,9 @@ Public Class progressBarForm
         ' Must Cast to Double or will show zero
         Dim bytesRx As Double = Double.Parse(e.BytesReceived.ToString)
         Dim bytesTot As Double = Double.Parse(e.TotalBytesToReceive.ToString)
+        If bytesTot <= 0 Then
+            Exit Sub
+        End If
         Dim perComp As Double = (bytesRx / bytesTot) * 100.0
         customLabel.Text = "Please wait while we setting up the environment..  " & Math.Round(perComp, 2) & " %"
 
@@ -51,6 +54,11 @@ Public Class progressBarForm
 
     Public Sub client_DownloadCompleted(ByVal sender As Object,
                                     ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+        If e.Cancelled OrElse e.Error IsNot Nothing Then
+            MessageBox.Show("Dictation audio could not be downloaded.")
+            Me.Close()
+            Return
+        End If
 
         Dim dictationPath As String = directoryPath + "/Live_Test_Dictation/Audio/"
         Dim dictationFileName As String = My.Settings.liveTestDictationName + ".mp3"

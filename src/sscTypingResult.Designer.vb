@@ -1566,7 +1566,7 @@ Partial Class sscTypingResult
         Me.TableLayoutPanel2.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.[Single]
         Me.TableLayoutPanel2.ColumnCount = 1
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel2.Controls.Add(Me.tabControl, 0, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.tabControl, 0, 1)
         Me.TableLayoutPanel2.Controls.Add(Me.testAgainButton, 0, 0)
         Me.TableLayoutPanel2.Controls.Add(Me.nextParagraph, 0, 2)
         Me.TableLayoutPanel2.Location = New System.Drawing.Point(13, 0)

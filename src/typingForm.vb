@@ -249,7 +249,7 @@ Partial Public Class typingForm
             Me.cw.Text = "Correct Words : " & 0
             Me.ewc.Text = "Error Words : " & 0
             Me.ttw.Text = "Total Typed Words : " & 0
-            Me.pw.Text = "Total Words : " & totalWord
+            Me.pw.Text = "Pending Words : " & totalWord
 
         End If
 
@@ -377,8 +377,15 @@ Partial Public Class typingForm
                 ElseIf My.Settings.liveTestExamName = "MP CPCT" Then
                     UtilityMethods.openForm(My.Forms.typingResponse)
                     Me.Close()
+                Else
+                    UtilityMethods.openForm(My.Forms.typingResponse)
+                    Me.Close()
                 End If
+            Else
+                UtilityMethods.openForm(My.Forms.typingResponse)
+                Me.Close()
             End If
+            Exit Sub
         End If
         ' This borrows a minute. sec is set to 60 so that the decrement below leaves 59.
         If (sec = 0) Then

@@ -87,17 +87,17 @@ Partial Public Class allInOneResult
         ' Detailed test
         duration.Text = My.Settings.duration
         timeTaken.Text = My.Settings.min & " min " & My.Settings.sec & " sec"
-        ' Split(" ") yields one entry per single space, so doubled spaces add empty "words" and
-        ' empty text still counts as one.
-        totalTypedWords.Text = whereToType.Text.Split(" ").Length
+        ' Empty entries are dropped, so an empty response counts as 0 words and runs of spaces
+        ' add no words.
+        totalTypedWords.Text = whereToType.Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries).Length
         keystrokeCount.Text = whereToType.Text.Length
         correctWord.Text = result.CorrectWords
         incorrectWord.Text = totalMistakes1
         backspaceCount.Text = My.Settings.backspaceCount
         ' Accuracy is net wpm over gross wpm, each rounded to two places first; 90 correct and 10
-        ' wrong in 10 min gives 9.00 * 100 / 10.00 = 90 %. With zero elapsed time, / divides as
-        ' Double and shows Infinity or NaN instead of throwing.
-        accuracy.Text = Math.Round((Math.Round((result.CorrectWords / (My.Settings.hour * 60 + My.Settings.min + My.Settings.sec / 60.0)), 2) * 100) / Math.Round(((result.CorrectWords + totalMistakes1) / (My.Settings.hour * 60 + My.Settings.min + My.Settings.sec / 60.0)), 2), 2) & " %"
+        ' wrong in 10 min gives 9.00 * 100 / 10.00 = 90 %. With no words it shows 0 %; with zero
+        ' elapsed time, / divides as Double and shows Infinity or NaN instead of throwing.
+        accuracy.Text = If(result.CorrectWords + totalMistakes1 = 0, 0, Math.Round((Math.Round((result.CorrectWords / (My.Settings.hour * 60 + My.Settings.min + My.Settings.sec / 60.0)), 2) * 100) / Math.Round(((result.CorrectWords + totalMistakes1) / (My.Settings.hour * 60 + My.Settings.min + My.Settings.sec / 60.0)), 2), 2)) & " %"
         ' Five characters count as one word: 1000 characters in 10 min gives 1000 / 5 / 10 = 20
         ' wpm.
         grossSpeedFiveChar.Text = Math.Round(My.Settings.userResponse.Length / 5.0 / (My.Settings.hour * 60 + My.Settings.min + My.Settings.sec / 60.0), 2) & " wpm."
@@ -113,7 +113,7 @@ Partial Public Class allInOneResult
         '  RRB EXAM 
         rrb_duration.Text = My.Settings.duration
         rrb_timeTaken.Text = My.Settings.min & " min " & My.Settings.sec & " sec"
-        rrb_totalTypedWords.Text = whereToType1.Text.Split(" ").Length
+        rrb_totalTypedWords.Text = whereToType1.Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries).Length
         rrb_keystrokeCount.Text = whereToType1.Text.Length
         rrb_keystrokeCountPerHour.Text = "(" & Math.Ceiling(whereToType1.Text.Length / (My.Settings.hour + My.Settings.min / 60.0 + My.Settings.sec / 3600.0)) & " per hour.)"
         rrb_spacingMistakes.Text = spacingMistake
@@ -156,7 +156,7 @@ Partial Public Class allInOneResult
 
         allahabadHC_duration.Text = My.Settings.duration
         allahabadHC_timeTaken.Text = My.Settings.min & " min " & My.Settings.sec & " sec"
-        allahabadHC_totalTypedWords.Text = whereToType1.Text.Split(" ").Length
+        allahabadHC_totalTypedWords.Text = whereToType1.Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries).Length
         allahabadHC_keystrokeCount.Text = whereToType1.Text.Length
         allahabadHC_spacingMistakes.Text = spacingMistake
         allahabadHC_punctuationMistakes.Text = punctuationMistake
@@ -178,7 +178,7 @@ Partial Public Class allInOneResult
 
         mpPoliceTestDuration.Text = My.Settings.duration
         mpPoliceTimeTaken.Text = My.Settings.min & " min " & My.Settings.sec & " sec"
-        mpPoliceTotalTypedWord.Text = whereToType1.Text.Split(" ").Length
+        mpPoliceTotalTypedWord.Text = whereToType1.Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries).Length
         mpPoliceTotalKeystrokeCount.Text = whereToType1.Text.Length
         mpPoliceTotalKeystrokePerHour.Text = "(" & Math.Ceiling(whereToType1.Text.Length / (My.Settings.hour + My.Settings.min / 60.0 + My.Settings.sec / 3600.0)) & " per hour.)"
         mpPoliceSpacingMistake.Text = spacingMistake
@@ -204,7 +204,7 @@ Partial Public Class allInOneResult
 
         bsfTestDuration.Text = My.Settings.duration
         bsfTimeTaken.Text = My.Settings.min & " min " & My.Settings.sec & " sec"
-        bsfTotalTypedWords.Text = whereToType1.Text.Split(" ").Length
+        bsfTotalTypedWords.Text = whereToType1.Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries).Length
         bsfTotalKeystrokeCount.Text = whereToType1.Text.Length
         bsfKeystrokeCountPerHour.Text = "(" & Math.Ceiling(whereToType1.Text.Length / (My.Settings.hour + My.Settings.min / 60.0 + My.Settings.sec / 3600.0)) & " per hour.)"
         bsfSpacingMistakes.Text = spacingMistake

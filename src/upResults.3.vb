@@ -67,9 +67,9 @@ Partial Public Class upResults
 
         duration.Text = My.Settings.duration
         timeTaken.Text = My.Settings.min & " min " & My.Settings.sec & " sec"
-        ' Words are counted by splitting on single spaces, so an empty response still counts as 1
-        ' word, and leading or trailing spaces add empty entries.
-        totalTypedWords.Text = whereToType.Text.Split(" "c).Length
+        ' Words are counted by splitting on spaces and dropping empty entries, so an empty response
+        ' counts as 0 words and runs of spaces add no words.
+        totalTypedWords.Text = whereToType.Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries).Length
         keystrokeCount.Text = whereToType.Text.Length
         correctWord.Text = result.CorrectWords
         incorrectWord.Text = incorrectWords
@@ -77,7 +77,7 @@ Partial Public Class upResults
         ' Accuracy is the ratio of two per-minute rates, each rounded to two places before
         ' dividing. For example, 40 correct and 10 incorrect words in 2 minutes give 20.00 * 100 /
         ' 25.00 = 80 %.
-        accuracy.Text = Math.Round(((Math.Round((result.CorrectWords / ((My.Settings.hour * 60) + My.Settings.min + (My.Settings.sec / 60))), 2) * 100) / (Math.Round(((result.CorrectWords + incorrectWords) / ((My.Settings.hour * 60) + My.Settings.min + (My.Settings.sec / 60))), 2))), 2) & " %"
+        accuracy.Text = If(result.CorrectWords + incorrectWords = 0, 0, Math.Round(((Math.Round((result.CorrectWords / ((My.Settings.hour * 60) + My.Settings.min + (My.Settings.sec / 60))), 2) * 100) / (Math.Round(((result.CorrectWords + incorrectWords) / ((My.Settings.hour * 60) + My.Settings.min + (My.Settings.sec / 60))), 2))), 2)) & " %"
         ' Gross speed here counts every five typed characters as one word. For example, 600
         ' characters in 2 min 30 s is 120 / 2.5 = 48 wpm.
         grossSpeedFiveChar.Text = Math.Round((My.Settings.userResponse.Length / 5) / ((My.Settings.hour * 60) + My.Settings.min + (My.Settings.sec / 60)), 2) & " wpm."
@@ -98,8 +98,8 @@ Partial Public Class upResults
         timeTaken.Text = My.Settings.min & " min " & My.Settings.sec & " sec"
         correctWord.Text = result.CorrectWords
         incorrectWord.Text = incorrectWords
-        totalTypedWords.Text = whereToType.Text.Split(" "c).Length
-        accuracy.Text = Math.Round(((Math.Round((result.CorrectWords / ((My.Settings.hour * 60) + My.Settings.min + (My.Settings.sec / 60))), 2) * 100) / (Math.Round(((result.CorrectWords + incorrectWords) / ((My.Settings.hour * 60) + My.Settings.min + (My.Settings.sec / 60))), 2))), 2) & " %"
+        totalTypedWords.Text = whereToType.Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries).Length
+        accuracy.Text = If(result.CorrectWords + incorrectWords = 0, 0, Math.Round(((Math.Round((result.CorrectWords / ((My.Settings.hour * 60) + My.Settings.min + (My.Settings.sec / 60))), 2) * 100) / (Math.Round(((result.CorrectWords + incorrectWords) / ((My.Settings.hour * 60) + My.Settings.min + (My.Settings.sec / 60))), 2))), 2)) & " %"
         grossSpeed.Text = Math.Round((result.CorrectWords + incorrectWords) / ((My.Settings.hour * 60) + My.Settings.min + (My.Settings.sec / 60)), 2) & " wpm."
         netSpeed.Text = Math.Round(result.CorrectWords / ((My.Settings.hour * 60) + My.Settings.min + (My.Settings.sec / 60)), 2) & " wpm."
         duration.Text = My.Settings.duration
@@ -118,7 +118,7 @@ Partial Public Class upResults
         ' identical results.
         duration1.Text = My.Settings.duration
         timeTaken1.Text = My.Settings.min & " min " & My.Settings.sec & " sec"
-        totalTypedWords1.Text = whereToType.Text.Split(" "c).Length
+        totalTypedWords1.Text = whereToType.Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries).Length
         accuracy1.Text = Math.Round(((Math.Round((result.CorrectWords / ((My.Settings.hour * 60) + My.Settings.min + (My.Settings.sec / 60))), 2) * 100) / (Math.Round(((result.CorrectWords + incorrectWords) / ((My.Settings.hour * 60) + My.Settings.min + (My.Settings.sec / 60))), 2))), 2) & " %"
         correctWord1.Text = result.CorrectWords
         incorrectWord1.Text = incorrectWords
@@ -137,7 +137,7 @@ Partial Public Class upResults
 
         duration2.Text = My.Settings.duration
         timeTaken2.Text = My.Settings.min & " min " & My.Settings.sec & " sec"
-        totalTypedWords2.Text = whereToType.Text.Split(" "c).Length
+        totalTypedWords2.Text = whereToType.Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries).Length
         accuracy2.Text = Math.Round(((Math.Round((result.CorrectWords / ((My.Settings.hour * 60) + My.Settings.min + (My.Settings.sec / 60))), 2) * 100) / (Math.Round(((result.CorrectWords + incorrectWords) / ((My.Settings.hour * 60) + My.Settings.min + (My.Settings.sec / 60))), 2))), 2) & " %"
         correctWord2.Text = result.CorrectWords
         incorrectWord2.Text = incorrectWords
@@ -155,7 +155,7 @@ Partial Public Class upResults
 
         duration3.Text = My.Settings.duration
         timeTaken3.Text = My.Settings.min & " min " & My.Settings.sec & " sec"
-        totalTypedWords3.Text = whereToType.Text.Split(" "c).Length
+        totalTypedWords3.Text = whereToType.Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries).Length
         accuracy3.Text = Math.Round(((Math.Round((result.CorrectWords / ((My.Settings.hour * 60) + My.Settings.min + (My.Settings.sec / 60))), 2) * 100) / (Math.Round(((result.CorrectWords + incorrectWords) / ((My.Settings.hour * 60) + My.Settings.min + (My.Settings.sec / 60))), 2))), 2) & " %"
         correctWord3.Text = result.CorrectWords
         incorrectWord3.Text = incorrectWords

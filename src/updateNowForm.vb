@@ -9,6 +9,7 @@ Public Class updateNowForm
 
     Private Sub updateNowForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = appName
+        AddHandler wClient.DownloadFileCompleted, AddressOf wClient_DownloadFileCompleted
         getUpdate()
         Timer1.Enabled = True
     End Sub
@@ -16,12 +17,27 @@ Public Class updateNowForm
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         If ProgressBar1.Value >= 100 Then
-            UtilityMethods.openForm(LorbeVia.examSelection)
-            Me.Close()
+            If Not wClient.IsBusy Then
+                UtilityMethods.openForm(LorbeVia.examSelection)
+                Me.Close()
+            End If
         Else
             progressCompletion.Text = ProgressBar1.Value & " % Completing...."
             ProgressBar1.Value += 1
         End If
+    End Sub
+
+    Private Sub wClient_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs)
+        If e.Error IsNot Nothing AndAlso Not e.Cancelled Then
+            Timer1.Enabled = False
+            progressCompletion.Text = "Update failed"
+            MessageBox.Show(e.Error.Message)
+        End If
+    End Sub
+
+    Private Sub updateNowForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        wClient.CancelAsync()
+        wClient.Dispose()
     End Sub
 
     ''' <summary>

@@ -50,6 +50,29 @@ Public Class KeyboardLayoutTests
         Next
     End Sub
 
+    <Theory>
+    <InlineData(GetType(EnglishKeyboardLayout), "English")>
+    <InlineData(GetType(KrutidevKeyboardLayout), "Krutidev")>
+    Public Sub BackspaceIsNoMistakeAndWordsAfterTheLessonEndCompleteItOnce(layout As Type, area As String)
+        Dim names As String() = SettingNames(area)
+        Settings(names(0)) = 0
+        Settings(names(1)) = 0
+        Settings(names(2)) = ""
+        Dim form As Form = Open(layout)
+        Dim box As RichTextBox = Find(Of RichTextBox)(form, "userContent")
+        Dim lesson As String = Find(Of RichTextBox)(form, "paraContent").Text
+        Find(Of ComboBox)(form, "backspaceCB").SelectedIndex = 0
+        For Each highlighter As Integer In {0, 1}
+            Find(Of ComboBox)(form, "highlighterCB").SelectedIndex = highlighter
+            box.Clear()
+            ClosingMessageBoxes(Sub() TypeKeys(box, lesson.Substring(0, 1) & ControlChars.Back))
+            Assert.Equal(Drawing.Color.Green, Find(Of Label)(form, "infoLbl").BackColor)
+        Next
+        box.Clear()
+        Dim shown As List(Of String) = ClosingMessageBoxes(Sub() TypeKeys(box, lesson & " one more"))
+        Assert.Single(shown, Function(m) m.StartsWith("Lesson Completed"))
+    End Sub
+
     Private Shared Function SettingNames(area As String) As String()
         Return {LCase(area) & "LearningUnlockCount", "save" & area & "LearningParagraphIndex", "save" & area & "LearningUserContent"}
     End Function
@@ -70,7 +93,7 @@ Public Class KeyboardLayoutTests
     Private Shared Sub TypeKeys(box As Control, text As String)
         Dim wndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         For Each c As Char In text
-            Dim key As Integer = If(AscW(c) < 128 AndAlso Char.IsLetterOrDigit(c) OrElse c = " "c, AscW(Char.ToUpperInvariant(c)), 0)
+            Dim key As Integer = If(AscW(c) < 128 AndAlso Char.IsLetterOrDigit(c) OrElse c = " "c OrElse c = ControlChars.Back, AscW(Char.ToUpperInvariant(c)), 0)
             For Each m As Message In {Message.Create(box.Handle, &H100, New IntPtr(key), IntPtr.Zero), Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero), Message.Create(box.Handle, &H101, New IntPtr(key), IntPtr.Zero)}
                 wndProc.Invoke(box, New Object() {m})
             Next

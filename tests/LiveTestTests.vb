@@ -44,6 +44,25 @@ Public Class LiveTestTests
     End Sub
 
     <Fact>
+    Public Sub LiveTypingTestOfAnotherExamEndsWhenItsTimeIsOver()
+        Settings.chooseYourExam = "Live Test"
+        Settings.liveTestExamName = "SSC"
+        Settings.liveTestLanguage = "English"
+        Settings.duration = "10"
+        Settings.paragraphContent = "Regular practice is the surest way"
+        Using boxes As New MessageBoxes() With {.Answer = DialogResult.No}
+            Dim typing As typingForm = LorbeVia.My.MyProject.Forms.typingForm
+            typing.Show()
+            Dim onTick As MethodInfo = GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance)
+            For second As Integer = 1 To 600
+                onTick.Invoke(typing.Timer1, New Object() {EventArgs.Empty})
+            Next
+            Assert.Contains("!! Time Over !!", boxes.Texts)
+            Assert.True(PumpUntil(Function() Application.OpenForms("typingResponse") IsNot Nothing))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ShowResultStaysBehindTheActivationCheck()
         StartFirebaseStandIn()
         Using boxes As New MessageBoxes()

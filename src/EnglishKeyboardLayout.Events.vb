@@ -306,12 +306,8 @@ Partial Public Class EnglishKeyboardLayout
             infoLbl.BackColor = Color.Transparent
             infoLbl.Visible = False
 
-            Dim oldLeftImage As Image = leftHand.BackgroundImage
-            Dim oldRightImage As Image = rightHand.BackgroundImage
-            leftHand.BackgroundImage = Image.FromFile("Other Files/left.jpg")
-            rightHand.BackgroundImage = Image.FromFile("Other Files/right.jpg")
-            If oldLeftImage IsNot Nothing Then oldLeftImage.Dispose()
-            If oldRightImage IsNot Nothing Then oldRightImage.Dispose()
+            setHandImage(leftHand, "Other Files/left.jpg")
+            setHandImage(rightHand, "Other Files/right.jpg")
         Else
             ' Turning highlighting on also shows the on-screen keyboard.
             showKeyboard.Checked = True

@@ -29,12 +29,8 @@ Partial Public Class EnglishKeyboardLayout
             ' index, 5 thumb. No suffix means the neutral hand. Paths are relative to the current
             ' working directory, so "Other Files" must sit under it, or Image.FromFile throws
             ' FileNotFoundException here.
-            Dim oldLeftImage As Image = leftHand.BackgroundImage
-            Dim oldRightImage As Image = rightHand.BackgroundImage
-            leftHand.BackgroundImage = Image.FromFile("Other Files/left.jpg")
-            rightHand.BackgroundImage = Image.FromFile("Other Files/right.jpg")
-            If oldLeftImage IsNot Nothing Then oldLeftImage.Dispose()
-            If oldRightImage IsNot Nothing Then oldRightImage.Dispose()
+            setHandImage(leftHand, "Other Files/left.jpg")
+            setHandImage(rightHand, "Other Files/right.jpg")
 
             ' This is captured before any branch writes the label; the wrong-keystroke path below
             ' puts it back.
@@ -951,6 +947,14 @@ Partial Public Class EnglishKeyboardLayout
                 correctCharacterTyped = True
             End If
 
+        End If
+    End Sub
+
+    Private Sub setHandImage(ByVal hand As Control, ByVal path As String)
+        Dim oldImage As Image = hand.BackgroundImage
+        hand.BackgroundImage = Image.FromFile(path)
+        If oldImage IsNot Nothing Then
+            oldImage.Dispose()
         End If
     End Sub
 

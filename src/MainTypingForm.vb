@@ -569,11 +569,11 @@ Public Class mainTypingForm
         End If
 
         Dim inputParagraphFolder As String = "User Input Paragraph"
-        If language = "Hindi" Then
+        If language = "Hindi" Or language = "Hindi Court Matter" Then
             If Directory.Exists(Path.Combine(inputParagraphFolder, "Hindi")) Then
                 inputParagraphFolder = Path.Combine(inputParagraphFolder, "Hindi")
             End If
-        ElseIf language = "English" Then
+        ElseIf language = "English" Or language = "English Court Matter" Then
             If Directory.Exists(Path.Combine(inputParagraphFolder, "English")) Then
                 inputParagraphFolder = Path.Combine(inputParagraphFolder, "English")
             End If
@@ -632,7 +632,7 @@ Public Class mainTypingForm
             selectedParagraphCB.Items.Add(filename) ' to select all .txt file from Input_Paragraph folder.
             index = index + 1
         End While
-        Return index
+        Return files.Count(Function(f) f.EndsWith(".txt"))
     End Function
 
     Private Sub calculateLineHeightAndLines()

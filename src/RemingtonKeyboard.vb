@@ -783,7 +783,7 @@ Public Class RemingtonKeyboard
                 End If
             Next
         Else
-            For j = 0 To typed.Length - 1
+            For j = 0 To given.Length - 1
                 If given.Chars(j) <> typed.Chars(j) Then
                     If typed.Chars(j + 1) = given.Chars(j) Then
                         j += 1

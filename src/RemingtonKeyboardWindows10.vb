@@ -955,7 +955,7 @@ Public Class RemingtonKeyboardWindows10
                 End If
             Next
         Else
-            For i As Integer = 0 To typed.Length - 1
+            For i As Integer = 0 To given.Length - 1
                 If Not given(i) = typed(i) Then
                     If typed(i + 1) = given(i) Then
                         i = i + 1

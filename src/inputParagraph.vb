@@ -74,7 +74,7 @@ Public Class inputParagraph
                 End If
                 ' Paths are relative to the working directory. Saving again under the same name
                 ' lands in the catch, because overwriting a hidden file throws
-                ' UnauthorizedAccessException.
+                ' UnauthorizedAccessException; the Catch reports it and stops there.
                 Try
                     ' Hindi is saved as UTF-16 because Devanagari needs it. The ASCII writes below
                     ' turn any non-ASCII character into '?'.
@@ -83,6 +83,7 @@ Public Class inputParagraph
                     fileInfo.Attributes = FileAttributes.Hidden
                 Catch ex As Exception
                     MessageBox.Show("File name not valid.")
+                    Exit Sub
                 End Try
 
             ElseIf paragraphTypeCB.SelectedItem = "English" Or paragraphTypeCB.SelectedItem = "English Court Matter" Then
@@ -95,6 +96,7 @@ Public Class inputParagraph
                     fileInfo.Attributes = FileAttributes.Hidden
                 Catch ex As Exception
                     MessageBox.Show("File name not valid.")
+                    Exit Sub
                 End Try
             Else
                 If Not Directory.Exists("User Input Paragraph/Hindi Krutidev") Then
@@ -106,6 +108,7 @@ Public Class inputParagraph
                     fileInfo.Attributes = FileAttributes.Hidden
                 Catch ex As Exception
                     MessageBox.Show("File name not valid.")
+                    Exit Sub
                 End Try
             End If
             ' This counts the collapsed text, because content.Text was reassigned above.

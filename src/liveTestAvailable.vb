@@ -6,8 +6,7 @@ Public Class liveTestAvailable
     Dim data As Dictionary(Of String, LiveTestDateBean)
     Dim dataGridViewWidth = 0
     ''' <summary>
-    ''' Grid clicks look up a test in this array by row index. It holds 101 entries (0 to 100); a
-    ''' 102nd accepted test throws, and the outer Catch ends loading.
+    ''' Grid clicks look up a test in this array by row index. Load sizes it to the listed tests.
     ''' </summary>
     Dim liveTestDateBeanArray(100) As LiveTestDateBean
     Dim hiddenRowsOfLiveTest = 0
@@ -28,6 +27,7 @@ Public Class liveTestAvailable
             Else data = Nothing
             End If
             If (data IsNot Nothing) Then
+                ReDim liveTestDateBeanArray(data.Count - 1)
                 Dim count As Integer = 0
                 For Each KeyValue As KeyValuePair(Of String, LiveTestDateBean) In data
                     ' Keys and languages become file and folder names below. Entries that are not
@@ -300,7 +300,9 @@ Public Class liveTestAvailable
         Dim paraLimit = If(para.Length <= 20, para.Length, 20)
         For i As Integer = 0 To paraLimit - 1
             If remingtonKeyboard.hindiCharacterArray.Contains(para(i)) Then
+                ' The first Hindi letter decides, whatever spaces or digits follow it.
                 hindiCharAvailable = False
+                Exit For
             Else
                 hindiCharAvailable = True
             End If

@@ -134,25 +134,30 @@ Public Class liveTestResultByDate
             Exit Sub
         End If
         Dim j As Integer = 0
-        For Each item In data
-            If item.Value.fullName.ToLower().Contains(TextBox1.Text.ToLower()) Then
-                Dim paraWordsCount As Integer = My.Settings.paragraphContent.Split(" ").Length
-                Dim time() As String = item.Value.totalTimeTaken.Split(" ")
-                Dim grossSpeed As Double = Math.Round(((item.Value.correctWord + item.Value.incorrectWord) / (time(0) + (time(2) / 60))), 2)
-                Dim netSpeed As Double = Math.Round((item.Value.correctWord) / (time(0) + (time(2) / 60)), 2)
-                Dim accuracy As String = Math.Round(netSpeed * 100 / grossSpeed, 2) & " %"
-                Dim skippedWordCount As Integer = paraWordsCount - (item.Value.correctWord + item.Value.incorrectWord)
-                Dim marks As Double = (netSpeed * 30 / 100) - (item.Value.incorrectWord / 2) - (paraWordsCount - (item.Value.correctWord + item.Value.incorrectWord)) / 2
-                If marks < 0 Then
-                    marks = 0
+        Try
+            For Each item In data
+                If item.Value.fullName.ToLower().Contains(TextBox1.Text.ToLower()) Then
+                    Dim paraWordsCount As Integer = My.Settings.paragraphContent.Split(" ").Length
+                    Dim time() As String = item.Value.totalTimeTaken.Split(" ")
+                    Dim grossSpeed As Double = Math.Round(((item.Value.correctWord + item.Value.incorrectWord) / (time(0) + (time(2) / 60))), 2)
+                    Dim netSpeed As Double = Math.Round((item.Value.correctWord) / (time(0) + (time(2) / 60)), 2)
+                    Dim accuracy As String = Math.Round(netSpeed * 100 / grossSpeed, 2) & " %"
+                    Dim skippedWordCount As Integer = paraWordsCount - (item.Value.correctWord + item.Value.incorrectWord)
+                    Dim marks As Double = (netSpeed * 30 / 100) - (item.Value.incorrectWord / 2) - (paraWordsCount - (item.Value.correctWord + item.Value.incorrectWord)) / 2
+                    If marks < 0 Then
+                        marks = 0
+                    End If
+
+                    'add data into table
+                    j += 1
+                    DataGridView1.Rows.Add(j, item.Key, item.Value.fullName, item.Value.totalTimeTaken, item.Value.correctWord, item.Value.incorrectWord, skippedWordCount, netSpeed & " wpm.", grossSpeed & " wpm.", accuracy, marks)
                 End If
 
-                'add data into table
-                j += 1
-                DataGridView1.Rows.Add(j, item.Key, item.Value.fullName, item.Value.totalTimeTaken, item.Value.correctWord, item.Value.incorrectWord, skippedWordCount, netSpeed & " wpm.", grossSpeed & " wpm.", accuracy, marks)
-            End If
-
-        Next
+            Next
+        Catch ex As Exception
+            ' An entry whose time text cannot be read ends the list here, as on load.
+            MessageBox.Show(ex.Message)
+        End Try
         ' Ranks are renumbered among the matching rows only.
         DataGridView1.Sort(DataGridView1.Columns(10), System.ComponentModel.ListSortDirection.Descending)
         For i = 0 To DataGridView1.Rows.Count - 1

@@ -118,23 +118,28 @@ Public Class liveTestResultOfCPCT
     DataGridView1.Rows.Clear()
     Dim index As Integer = 0
     If Not data Is Nothing Then
-      For Each key As KeyValuePair(Of String, LiveTestResultUserIdBean) In data
-        ' The match ignores case, and an empty search box matches every entry.
-        If key.Value.fullName.ToLower().Contains(TextBox1.Text.ToLower()) Then
-          Dim noOfWords As Integer = My.Settings.paragraphContent.Split(" ").Length
-          Dim totalTime() As String = key.Value.totalTimeTaken.Split(New Char() {" "c})
-          Dim grossSpeed As Double = System.Math.Round((key.Value.correctWord + key.Value.incorrectWord) / (CDbl(totalTime(0)) + (CDbl(totalTime(2))) / 60), 2)
-          Dim netSpeed As Double = System.Math.Round((key.Value.correctWord) / (CDbl(totalTime(0)) + (CDbl(totalTime(2))) / 60), 2)
-          Dim accurancy As String = CStr(System.Math.Round(System.Math.Round((key.Value.correctWord) / (CDbl(totalTime(0)) + (CDbl(totalTime(2))) / 60), 2) * 100 / (System.Math.Round((key.Value.correctWord + key.Value.incorrectWord) / (CDbl(totalTime(0)) + (CDbl(totalTime(2))) / 60), 2)), 2)) & " %"
-          Dim unTypedWord As Integer = noOfWords - (key.Value.correctWord + key.Value.incorrectWord)
-          Dim points As Double = (netSpeed * 30 / 100) - (key.Value.incorrectWord / 2) - ((noOfWords - (key.Value.correctWord + key.Value.incorrectWord)) / 2)
-          If (points < 0) Then
-            points = 0
+      Try
+        For Each key As KeyValuePair(Of String, LiveTestResultUserIdBean) In data
+          ' The match ignores case, and an empty search box matches every entry.
+          If key.Value.fullName.ToLower().Contains(TextBox1.Text.ToLower()) Then
+            Dim noOfWords As Integer = My.Settings.paragraphContent.Split(" ").Length
+            Dim totalTime() As String = key.Value.totalTimeTaken.Split(New Char() {" "c})
+            Dim grossSpeed As Double = System.Math.Round((key.Value.correctWord + key.Value.incorrectWord) / (CDbl(totalTime(0)) + (CDbl(totalTime(2))) / 60), 2)
+            Dim netSpeed As Double = System.Math.Round((key.Value.correctWord) / (CDbl(totalTime(0)) + (CDbl(totalTime(2))) / 60), 2)
+            Dim accurancy As String = CStr(System.Math.Round(System.Math.Round((key.Value.correctWord) / (CDbl(totalTime(0)) + (CDbl(totalTime(2))) / 60), 2) * 100 / (System.Math.Round((key.Value.correctWord + key.Value.incorrectWord) / (CDbl(totalTime(0)) + (CDbl(totalTime(2))) / 60), 2)), 2)) & " %"
+            Dim unTypedWord As Integer = noOfWords - (key.Value.correctWord + key.Value.incorrectWord)
+            Dim points As Double = (netSpeed * 30 / 100) - (key.Value.incorrectWord / 2) - ((noOfWords - (key.Value.correctWord + key.Value.incorrectWord)) / 2)
+            If (points < 0) Then
+              points = 0
+            End If
+            index = index + 1
+            DataGridView1.Rows.Add(index, key.Key, key.Value.fullName, key.Value.totalTimeTaken, key.Value.correctWord, key.Value.incorrectWord, accurancy, grossSpeed & " wpm.", netSpeed & " wpm.")
           End If
-          index = index + 1
-          DataGridView1.Rows.Add(index, key.Key, key.Value.fullName, key.Value.totalTimeTaken, key.Value.correctWord, key.Value.incorrectWord, accurancy, grossSpeed & " wpm.", netSpeed & " wpm.")
-        End If
-      Next
+        Next
+      Catch ex As Exception
+        ' An entry whose time text cannot be read ends the list here, as on load.
+        Windows.Forms.MessageBox.Show(ex.Message)
+      End Try
     End If
     ' Rows are added again on each keystroke, so the sort and renumbering are repeated.
     DataGridView1.Sort(Comparer(Of DataGridViewRow).Create(Function(a, b) Val(b.Cells(8).Value).CompareTo(Val(a.Cells(8).Value))))

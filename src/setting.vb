@@ -52,9 +52,11 @@ Public Class setting
         My.Settings.autoScroll = autoScroll.Checked
         My.Settings.defaultUserName = defaultUserName.Text
 
-        ' A blank or all-space box is saved as 0, which means no limit.
-        If setWordLimit.Text.Trim <> "" Then
-            My.Settings.wordLimit = setWordLimit.Text
+        ' A blank box, or pasted text that is no whole number from 0 to 999 (the key filter's
+        ' range), is saved as 0, which means no limit.
+        Dim limit As Integer
+        If Integer.TryParse(setWordLimit.Text, limit) AndAlso limit >= 0 AndAlso limit <= 999 Then
+            My.Settings.wordLimit = limit
         Else
             My.Settings.wordLimit = 0
         End If

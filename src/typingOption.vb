@@ -444,7 +444,7 @@ Public Class typingOption
             selectParagraphCB.Items.Add(paraName)
             slk = slk + 1
         End While
-        If k > 0 Or slk > 0 Then
+        If selectParagraphCB.Items.Count > 0 Then
             ' Setting the index fires selectParagraphCB_SelectedIndexChanged, which loads the
             ' content. With no files the list stays empty and paragraphContent keeps its earlier
             ' value.

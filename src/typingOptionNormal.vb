@@ -445,7 +445,7 @@ Public Class typingOptionNormal
             End If
         End While
 
-        If wordCheck > 0 Or wordCheck2 > 0 Then
+        If selectParagraphCB.Items.Count > 0 Then
             ' Selecting the first entry fires the selection handler, which loads paragraphContent
             ' for it.
             selectParagraphCB.SelectedIndex = 0

@@ -79,9 +79,8 @@ Public Class typingResponse
         givenContent.Font = New Font(My.Settings.fontName, My.Settings.englishFontSize, FontStyle.Regular)
         userResponse.Font = New Font(My.Settings.fontName, My.Settings.englishFontSize, FontStyle.Regular)
 
-        ' The typed text is not normalised, so a double space here gives an empty entry and shifts
-        ' every later comparison.
-        Dim userContentArray() As String = My.Settings.userResponse.Split(" "c)
+        ' Empty entries from a double space are dropped, so they do not shift later comparisons.
+        Dim userContentArray() As String = My.Settings.userResponse.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
         Dim paraContentArray() As String = paraContent.Split(" "c)
 
         ' Only positions present in both word lists are compared; extra typed words are ignored

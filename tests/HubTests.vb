@@ -120,6 +120,13 @@ Public Class HubTests
             form.setWordLimit.Text = " "
             Answered(AddressOf form.saveSettings.PerformClick)
             Assert.Equal(0, Settings.wordLimit)
+            ' So does pasted text that is no limit from 0 to 999.
+            For Each pasted As String In {"25O", "-5"}
+                Settings.wordLimit = 250
+                form.setWordLimit.Text = pasted
+                Assert.Equal({"Settings saved successfully."}, Answered(AddressOf form.saveSettings.PerformClick))
+                Assert.Equal(0, Settings.wordLimit)
+            Next
         Finally
             CloseForms()
             Settings.Save()

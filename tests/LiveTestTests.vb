@@ -25,7 +25,7 @@ Public Class LiveTestTests
             End Using
             Dim typing As typingForm = LorbeVia.My.MyProject.Forms.typingForm
             Assert.True(typing.Visible)
-            typing.whereToType.Text = "Regular practise is the surest way"
+            typing.whereToType.Text = "Regular practise is the  surest way" ' a double space shifts no word
             Using boxes As New MessageBoxes() With {.Answer = DialogResult.Yes}
                 typing.submit.PerformClick()
                 Assert.Contains(boxes.Texts, Function(t) t.StartsWith("Thankyou for your participation"))
@@ -63,6 +63,37 @@ Public Class LiveTestTests
     End Sub
 
     <Fact>
+    Public Sub EveryListedTestGetsItsRowAndAHindiParagraphIsKeptAsHindi()
+        StartFirebaseStandIn()
+        Dim helper As New FirebaseHelper()
+        Dim tests As String = helper.GetDataSync("liveTestsAvailable")
+        Dim paragraphs As String = helper.GetDataSync("liveTestParagraphs")
+        Dim keys As String() = Enumerable.Range(1, 102).Select(Function(i) "over-" & i.ToString("000")).ToArray()
+        helper.PutDataSync("liveTestsAvailable", "{" & String.Join(",", keys.Select(Function(k) """" & k & """:{""isLive"":false,""examName"":""SSC"",""examType"":""1"",""language"":""Hindi""}")) & "}")
+        ' The paragraph ends in a digit.
+        helper.PutDataSync("liveTestParagraphs", "{" & String.Join(",", keys.Select(Function(k) """" & k & """:{""paraContent"":""कप लाया 12""}")) & "}")
+        Using boxes As New MessageBoxes()
+            Try
+                Dim list As New liveTestAvailable()
+                list.Show()
+                Assert.Empty(boxes.Texts)
+                Assert.Equal(102, list.DataGridView1.Rows.Count)
+                Assert.True(File.Exists("Live_Test_Paragraphs/Hindi/over-001.txt"))
+                ClickCell(list.DataGridView1, "startTest", keyRow(list, "over-102"))
+                Assert.Equal({"Test completed :( try other live test. You can see the result of this test."}, boxes.Texts)
+            Finally
+                CloseAllForms()
+                helper.PutDataSync("liveTestsAvailable", tests)
+                helper.PutDataSync("liveTestParagraphs", paragraphs)
+                For Each key As String In keys
+                    File.Delete("Live_Test_Paragraphs/Hindi/" & key & ".txt")
+                    File.Delete("Live_Test_Paragraphs/English/" & key & ".txt")
+                Next
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ShowResultStaysBehindTheActivationCheck()
         StartFirebaseStandIn()
         Using boxes As New MessageBoxes()
@@ -96,6 +127,28 @@ Public Class LiveTestTests
             Assert.Equal({1, 2}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CInt(r.Cells(0).Value)).ToArray())
         Finally
             File.Delete("Live_Test_Result/16-12-2026.txt")
+        End Try
+    End Sub
+
+    <Theory>
+    <InlineData(GetType(liveTestResultByDate))>
+    <InlineData(GetType(liveTestResultOfCPCT))>
+    Public Sub SearchingATableWithAnUnreadableTimeShowsTheError(table As Type)
+        StartFirebaseStandIn()
+        Call New FirebaseHelper().PutDataSync("liveTestResult/14-12-2026", "{""u1"":{""fullName"":""Late, Agra"",""correctWord"":18,""incorrectWord"":2,""totalTimeTaken"":""2 min""}}")
+        Directory.CreateDirectory("Live_Test_Result")
+        Settings.attemptedLiveTestName = "14-12-2026"
+        Settings.paragraphContent = "word word"
+        Try
+            Dim form As Form = CType(Activator.CreateInstance(table), Form)
+            Using boxes As New MessageBoxes()
+                form.Show()
+                boxes.Texts.Clear()
+                CType(table.GetProperty("TextBox1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form), TextBox).Text = "agra"
+                Assert.Single(boxes.Texts)
+            End Using
+        Finally
+            File.Delete("Live_Test_Result/14-12-2026.txt")
         End Try
     End Sub
 

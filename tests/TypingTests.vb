@@ -244,6 +244,13 @@ Public Class TypingTests
     End Sub
 
     <Fact>
+    Public Sub RemingtonHalfMistakeOfALongerTypedWordCountsTheExtraLetter()
+        For Each keyboard As Object In {New RemingtonKeyboard(), New RemingtonKeyboardWindows10()}
+            Assert.Equal(1, keyboard.halfMistakeSpellingErrorUnequalCharacter("ab", "abc"))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub SscPracticeScoreWeighsHalfMistakesAndLeavesTheUntypedEndOut()
         Dim givenText As String = "One two three, four five six seven"
         Dim typedText As String = "one too three four"
@@ -251,6 +258,51 @@ Public Class TypingTests
         ' Capital and comma are half, too is full; five six seven are not attempted, not omitted.
         Assert.Equal({1, 2, 0, 3, 1}, {score.Full, score.Half, score.Omitted, score.NotAttempted, score.CorrectWords})
         Assert.Equal({2.0, 3.6, 1.6, 7.2, 3.2, 50.0}, {score.Weighted, score.StandardWords, score.NetWords, score.GrossWpm, score.NetWpm, score.Accuracy}.Select(Function(v) Math.Round(v, 2)).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub ParagraphListsOfFoldersWithNoTextFileOpenEmpty()
+        ' The shipped Krutidev paragraphs are put aside; their folders hold a note only.
+        Directory.Move("Hindi Krutidev", "Hindi Krutidev.kept")
+        Try
+            Directory.CreateDirectory("Hindi Krutidev/Medium Paragraph")
+            File.WriteAllText("Hindi Krutidev/notes.doc", "")
+            File.WriteAllText("Hindi Krutidev/Medium Paragraph/notes.doc", "")
+            Using boxes As New MessageBoxes()
+                Settings.chooseYourExam = "Krutidev Test Practice"
+                Dim options As New typingOptionNormal()
+                options.Show()
+                Assert.Equal(0, options.selectParagraphCB.Items.Count)
+                Dim hub As New examSelection()
+                hub.Show()
+                hub.hindiKrutidevTestPracticeBtn.PerformClick()
+                Assert.Equal(0, OpenForm(Of mainTypingForm)("mainTypingForm").selectedParagraphCB.Items.Count)
+            End Using
+        Finally
+            CloseAllForms()
+            Directory.Delete("Hindi Krutidev", True)
+            Directory.Move("Hindi Krutidev.kept", "Hindi Krutidev")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AddedParagraphIsSavedAndOneThatCannotBeSavedIsNotReportedAsInserted()
+        Dim words As String = "One two three four five six seven eight nine ten eleven"
+        Try
+            Using boxes As New MessageBoxes()
+                Dim form As New inputParagraph()
+                form.Show()
+                For Each name As String In {"My paragraph", "missing/name"}
+                    form.paraName.Text = name
+                    form.content.Text = words
+                    form.input.PerformClick()
+                Next
+                Assert.Equal({"Data Successfully Inserted.", "File name not valid."}, boxes.Texts)
+            End Using
+            Assert.Equal(words, File.ReadAllText("User Input Paragraph/Hindi/My paragraph.txt"))
+        Finally
+            File.Delete("User Input Paragraph/Hindi/My paragraph.txt")
+        End Try
     End Sub
 
     <Fact>
